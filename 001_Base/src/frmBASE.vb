@@ -1474,7 +1474,7 @@ exit_read_bytes:
         End If
 
         If Commands.SelectedItem.ToString = "Fusion Master Control Panel" Then
-            Dim frm As New frmFusionMasterControl
+            Dim frm As New frmoverview
             frm.NCDComponent1 = NcdComponent1
             frm.ShowDialog()
             Refresh()

@@ -1,5 +1,5 @@
-Imports ALDAVO
-Imports ConfigurationUtility.ALDAVOLib
+Imports NCD
+Imports ConfigurationUtility.NCDLib
 ''' <summary>
 ''' Edits the trigger values and events of one counter, chosen by DataSource, over three pages in
 ''' device memory. Each page is two 17-byte records: three counter values, twelve event indexes, a
@@ -7,7 +7,7 @@ Imports ConfigurationUtility.ALDAVOLib
 ''' </summary>
 Public Class frmFusionCounterEvents
 
-    Public ALDAVOComponent1 As ALDAVO.ALDAVOComponent
+    Public ALDAVOComponent1 As NCD.NCDComponent
 
     Public UsingAPI As Boolean = frmBASE.APISupport
     Public FormLoading = True
@@ -135,7 +135,7 @@ Public Class frmFusionCounterEvents
             address = 2764 + Block
         End If
 
-        WriteBytesAPI(ALDAVOComponent1, True, 0, 3, ConfigurationUtility.ALDAVOLib.Math.GetLSB(address), ConfigurationUtility.ALDAVOLib.Math.GetMSB(address))
+        WriteBytesAPI(ALDAVOComponent1, True, 0, 3, ConfigurationUtility.NCDLib.Math.GetLSB(address), ConfigurationUtility.NCDLib.Math.GetMSB(address))
         Temp = ReadBytesAPI(ALDAVOComponent1, True, 17)
 
         ' If the read returns Nothing, the controls keep what they showed before.
@@ -181,7 +181,7 @@ Public Class frmFusionCounterEvents
             address = 2780 + Block
         End If
 
-        WriteBytesAPI(ALDAVOComponent1, True, 0, 3, ConfigurationUtility.ALDAVOLib.Math.GetLSB(address), ConfigurationUtility.ALDAVOLib.Math.GetMSB(address))
+        WriteBytesAPI(ALDAVOComponent1, True, 0, 3, ConfigurationUtility.NCDLib.Math.GetLSB(address), ConfigurationUtility.NCDLib.Math.GetMSB(address))
         Temp = ReadBytesAPI(ALDAVOComponent1, True, 17)
 
         If Temp IsNot Nothing Then
@@ -262,7 +262,7 @@ Public Class frmFusionCounterEvents
             address = 2764 + Block
         End If
 
-        WriteBytesAPI(ALDAVOComponent1, True, 0, 4, ConfigurationUtility.ALDAVOLib.Math.GetLSB(address), ConfigurationUtility.ALDAVOLib.Math.GetMSB(address), WriteData(0), WriteData(1), WriteData(2), WriteData(3), WriteData(4), WriteData(5), WriteData(6), WriteData(7), WriteData(8), WriteData(9), WriteData(10), WriteData(11), WriteData(12), WriteData(13), WriteData(14), WriteData(15), Checksum)
+        WriteBytesAPI(ALDAVOComponent1, True, 0, 4, ConfigurationUtility.NCDLib.Math.GetLSB(address), ConfigurationUtility.NCDLib.Math.GetMSB(address), WriteData(0), WriteData(1), WriteData(2), WriteData(3), WriteData(4), WriteData(5), WriteData(6), WriteData(7), WriteData(8), WriteData(9), WriteData(10), WriteData(11), WriteData(12), WriteData(13), WriteData(14), WriteData(15), Checksum)
 
         ' WriteData is reused here, and byte 15 is still 0 from the first record.
         WriteData(0) = CounterD.Value
@@ -302,7 +302,7 @@ Public Class frmFusionCounterEvents
             address = 2780 + Block
         End If
 
-        WriteBytesAPI(ALDAVOComponent1, True, 0, 4, ConfigurationUtility.ALDAVOLib.Math.GetLSB(address), ConfigurationUtility.ALDAVOLib.Math.GetMSB(address), WriteData(0), WriteData(1), WriteData(2), WriteData(3), WriteData(4), WriteData(5), WriteData(6), WriteData(7), WriteData(8), WriteData(9), WriteData(10), WriteData(11), WriteData(12), WriteData(13), WriteData(14), WriteData(15), Checksum)
+        WriteBytesAPI(ALDAVOComponent1, True, 0, 4, ConfigurationUtility.NCDLib.Math.GetLSB(address), ConfigurationUtility.NCDLib.Math.GetMSB(address), WriteData(0), WriteData(1), WriteData(2), WriteData(3), WriteData(4), WriteData(5), WriteData(6), WriteData(7), WriteData(8), WriteData(9), WriteData(10), WriteData(11), WriteData(12), WriteData(13), WriteData(14), WriteData(15), Checksum)
 
 
     End Sub

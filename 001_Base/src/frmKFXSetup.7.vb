@@ -57,7 +57,7 @@ Partial Public Class frmKFXSetup
         ' blocks (16, 26, … 166). The settings block at &HB0 (176) follows directly after the last
         ' one.
         For Count1 = 16 To 166 Step 10
-            WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H35, Count1, 9})
+            WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H35, Count1, 9})
             BytesIn = ReadBytesAPI(NCDComponent1, UsingAPI, 10)
             ' When a block gets no reply, that channel's fields keep whatever they showed before.
             If BytesIn Is Nothing Then Continue For
@@ -139,7 +139,7 @@ Partial Public Class frmKFXSetup
             NCDComponent1.Sleep(50)
             ' Each channel write is 13 bytes: the two command bytes, the block address, the count
             ' and the nine data bytes.
-            WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H36, Count1, BytesOut(0), BytesOut(1), BytesOut(2), BytesOut(3), BytesOut(4), BytesOut(5), BytesOut(6), BytesOut(7), BytesOut(8), BytesOut(9)})
+            WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H36, Count1, BytesOut(0), BytesOut(1), BytesOut(2), BytesOut(3), BytesOut(4), BytesOut(5), BytesOut(6), BytesOut(7), BytesOut(8), BytesOut(9)})
             NCDComponent1.Sleep(50)
             Confirm = ReadByteAPI(NCDComponent1, UsingAPI)
             ' A reply other than 85 (&H55) shows a message, but the loop still goes on to the next
@@ -227,7 +227,7 @@ Partial Public Class frmKFXSetup
     End Sub
 
     Public Function GetEE(ByVal Addr As Integer)
-        WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H35, Addr})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H35, Addr})
         GetEE = Confirm()
         ' &HFFFFFFFF is the Integer -1, which Confirm returns when nothing is read, so a missing
         ' reply becomes 0.

@@ -41,7 +41,7 @@ Partial Public Class frmMirWSetup
         ' Sixteen output groups, ten addresses apart, starting at 16. Counter 46 gives group 3 and
         ' Counter 166 gives group 15.
         For Counter As Integer = 16 To 166 Step 10
-            NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {254, 53, Counter, 9})
+            NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 53, Counter, 9})
             ControllerResp = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 10)
             ' With no reply, that group's controls keep their current values and the loop goes on
             ' to the next group.
@@ -115,7 +115,7 @@ Partial Public Class frmMirWSetup
                 ' been sent.
                 DataToProcess(i) = Int(OutputChannelGrid(OutputGroup)(i - 1).text)
             Next
-            NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {254, 54, Counter, DataToProcess(0), DataToProcess(1), DataToProcess(2), DataToProcess(3), DataToProcess(4), DataToProcess(5), DataToProcess(6), DataToProcess(7), DataToProcess(8), DataToProcess(9)})
+            NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 54, Counter, DataToProcess(0), DataToProcess(1), DataToProcess(2), DataToProcess(3), DataToProcess(4), DataToProcess(5), DataToProcess(6), DataToProcess(7), DataToProcess(8), DataToProcess(9)})
         Next
 
         ' The buffer is reused from the group loop, so each slot of the settings block is written
@@ -196,7 +196,7 @@ Partial Public Class frmMirWSetup
 
     'This function reads one value from the device's memory at the given address.
     Public Function GetEE(ByVal Addr As Integer)
-        NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {254, 53, Addr})
+        NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 53, Addr})
         GetEE = Confirm()
         ' A failed read returns 0, so it cannot be told apart from a stored 0.
         If GetEE = -1 Then GetEE = 0

@@ -6,7 +6,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace ConfigurationUtility
 {
-    public partial class CaltaDex
+    public partial class NCDLib
     {
         /// <summary>
         /// These are shared by all callers and overwritten on each send or receive, so they reflect
@@ -36,20 +36,20 @@ namespace ConfigurationUtility
 
         public static void SetStringFormat(int format)
         {
-            CaltaDex.StringFormat = format;
+            NCDLib.StringFormat = format;
         }
 
         public static string GetLastTransmitString()
         {
             string result;
-            result = CaltaDex.LastSendString;
+            result = NCDLib.LastSendString;
             return result;
         }
 
         public static string GetLastReceivingString()
         {
             string result;
-            result = CaltaDex.LastRecString;
+            result = NCDLib.LastRecString;
             return result;
         }
 
@@ -60,7 +60,7 @@ namespace ConfigurationUtility
         private static string GetShowString(int num)
         {
             string result;
-            if (CaltaDex.StringFormat == 0)
+            if (NCDLib.StringFormat == 0)
             {
                 result = num + " ";
             }
@@ -79,7 +79,7 @@ namespace ConfigurationUtility
         /// </summary>
         public static bool WriteBytesAPI(ref NCD.NCDComponent ncdObj, bool UsingAPI, params byte[] data)
         {
-            CaltaDex.LastSendString = "";
+            NCDLib.LastSendString = "";
             // Discards pending input first, so the next read sees only the reply to this packet
             // and not leftovers from an earlier exchange.
             ncdObj.Purge();
@@ -90,9 +90,9 @@ namespace ConfigurationUtility
                 ncdObj.SetTcpWritePace(0);
                 ArrayList arrayList = new ArrayList();
                 arrayList.Add(170);
-                CaltaDex.LastSendString = CaltaDex.LastSendString + CaltaDex.GetShowString(170);
+                NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(170);
                 arrayList.Add(data.Length);
-                CaltaDex.LastSendString = CaltaDex.LastSendString + CaltaDex.GetShowString(data.Length);
+                NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(data.Length);
                 arrayList.AddRange(data);
                 // The sum starts from 170 plus the length, so the header bytes are part of the
                 // checksum, not only the payload.
@@ -102,13 +102,13 @@ namespace ConfigurationUtility
                 for (int num3 = first; num3 <= num2; num3 = checked(num3 + 1))
                 {
                     num = checked(num + data[num3]);
-                    CaltaDex.LastSendString = CaltaDex.LastSendString + CaltaDex.GetShowString(data[num3]);
+                    NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(data[num3]);
                 }
                 // Only the low byte of the running sum is kept. Overflow past 255 is expected
                 // here, not an error.
                 num %= 256;
                 arrayList.Add(num);
-                CaltaDex.LastSendString = CaltaDex.LastSendString + CaltaDex.GetShowString(num);
+                NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(num);
                 byte[] array = new byte[checked(arrayList.Count - 1 + 1)];
                 int start = 0;
                 int num5 = checked(arrayList.Count - 1);
@@ -127,7 +127,7 @@ namespace ConfigurationUtility
                 for (int i = 0; i < array.Length; i = checked(i + 1))
                 {
                     byte b = array[i];
-                    CaltaDex.LastSendString = CaltaDex.LastSendString + CaltaDex.GetShowString(b);
+                    NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(b);
                 }
             }
             return true;
@@ -142,7 +142,7 @@ namespace ConfigurationUtility
         /// </summary>
         public static byte[] ReadBytesAPI(ref NCD.NCDComponent ncdObj, bool UsingAPI, int bytesCount)
         {
-            CaltaDex.LastRecString = "";
+            NCDLib.LastRecString = "";
             // Gives the controller time to answer before the first read. Shortening this can make
             // the header read return -1 and the call fail.
             ncdObj.Sleep(200);
@@ -157,7 +157,7 @@ namespace ConfigurationUtility
                     result = null;
                     return result;
                 }
-                CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(170);
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(170);
                 int num2 = ncdObj.ReadByte();
                 // The expected length is fixed by the caller. A reply of any other size is
                 // rejected even if its checksum would be valid.
@@ -167,7 +167,7 @@ namespace ConfigurationUtility
                     result = null;
                     return result;
                 }
-                CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(num2);
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num2);
                 int num3 = checked(170 + num2);
                 int first = 0;
                 int num4 = checked(bytesCount - 1);
@@ -181,7 +181,7 @@ namespace ConfigurationUtility
                     }
                     arrayList.Add(num5);
                     num3 = checked(num3 + num5);
-                    CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(num5);
+                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num5);
                 }
                 int num6 = ncdObj.ReadByte();
                 // A timeout (-1) and a wrong checksum are treated alike: both purge and return
@@ -192,7 +192,7 @@ namespace ConfigurationUtility
                     result = null;
                     return result;
                 }
-                CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(num6);
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num6);
             }
             else
             {
@@ -207,7 +207,7 @@ namespace ConfigurationUtility
                         return result;
                     }
                     arrayList.Add(num8);
-                    CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(num8);
+                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num8);
                 }
             }
             // The result always holds exactly bytesCount bytes taken from the list, in the order
@@ -229,7 +229,7 @@ namespace ConfigurationUtility
         /// </summary>
         public static byte[] ReadUnknownNumberOfBytesAPI(ref NCD.NCDComponent ncdObj, bool UsingAPI)
         {
-            CaltaDex.LastRecString = "";
+            NCDLib.LastRecString = "";
             int num = 0;
             int num2 = 0;
             ArrayList arrayList = new ArrayList();
@@ -242,9 +242,9 @@ namespace ConfigurationUtility
                     byte[] result = null;
                     return result;
                 }
-                CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(170);
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(170);
                 num2 = ncdObj.ReadByte();
-                CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(num2);
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num2);
                 int num3 = checked(170 + num2);
                 // Placeholder at index 0, so list indices line up with the result array, where
                 // index 0 is overwritten with the length.
@@ -256,7 +256,7 @@ namespace ConfigurationUtility
                     int b = ncdObj.ReadByte();
                     arrayList.Add(b);
                     num3 = checked(num3 + b);
-                    CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(b);
+                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(b);
                 }
                 int num5 = ncdObj.ReadByte();
                 if (num5 == -1 | num5 != num3 % 256)
@@ -265,7 +265,7 @@ namespace ConfigurationUtility
                     byte[] result = null;
                     return result;
                 }
-                CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(num5);
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num5);
             }
             else
             {
@@ -280,7 +280,7 @@ namespace ConfigurationUtility
                         break;
                     }
                     arrayList.Add(num7);
-                    CaltaDex.LastRecString = CaltaDex.LastRecString + CaltaDex.GetShowString(num7);
+                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num7);
                     num6 = checked(num6 + 1);
                 }
                 while (num6 <= 255);
@@ -303,7 +303,7 @@ namespace ConfigurationUtility
         /// </summary>
         public static int ReadByteAPI(ref NCD.NCDComponent ncdObj, bool UsingAPI)
         {
-            byte[] array = CaltaDex.ReadBytesAPI(ref ncdObj, UsingAPI, 1);
+            byte[] array = NCDLib.ReadBytesAPI(ref ncdObj, UsingAPI, 1);
             int result;
             if (array == null)
             {
@@ -332,8 +332,8 @@ namespace ConfigurationUtility
             bytesOut[2] = checked((byte)num);
             bytesOut[3] = checked((byte)num2);
             Array.Copy(Bytes, 0, bytesOut, 4, Bytes.Length);
-            CaltaDex.WriteBytesAPI(ref ncdObj, true, bytesOut);
-            byte[] response = CaltaDex.ReadBytesAPI(ref ncdObj, true, 1);
+            NCDLib.WriteBytesAPI(ref ncdObj, true, bytesOut);
+            byte[] response = NCDLib.ReadBytesAPI(ref ncdObj, true, 1);
             object result = null;
             if (response != null)
             {
@@ -341,7 +341,7 @@ namespace ConfigurationUtility
             }
             else
             {
-                Interaction.MsgBox("Firmware Update Required for Fusion Controller: Unable to store extended data (CaltaDex.StoreExtendedEEPROMonCPU", MsgBoxStyle.OkOnly, null);
+                Interaction.MsgBox("Firmware Update Required for Fusion Controller: Unable to store extended data (NCDLib.StoreExtendedEEPROMonCPU", MsgBoxStyle.OkOnly, null);
             }
             return result;
         }
@@ -361,8 +361,8 @@ namespace ConfigurationUtility
             bytesOut[2] = checked((byte)num);
             bytesOut[3] = checked((byte)num2);
             bytesOut[4] = checked((byte)Length);
-            CaltaDex.WriteBytesAPI(ref ncdObj, true, bytesOut);
-            byte[] result = CaltaDex.ReadBytesAPI(ref ncdObj, true, Length);
+            NCDLib.WriteBytesAPI(ref ncdObj, true, bytesOut);
+            byte[] result = NCDLib.ReadBytesAPI(ref ncdObj, true, Length);
             return result;
         }
 
@@ -418,7 +418,7 @@ namespace ConfigurationUtility
                         data[i] = Conversions.ToByte(arrayList[i]);
                     }
                     // Sent with no pause between bytes.
-                    CaltaDex.WriteBytes(ref _ncd, 0, data);
+                    NCDLib.WriteBytes(ref _ncd, 0, data);
                 }
 
                 /// <summary>
@@ -695,8 +695,8 @@ namespace ConfigurationUtility
                 {
                     0,
                     4,
-                    CaltaDex.Math.GetLSB(checked((ushort)_BlockID)),
-                    CaltaDex.Math.GetMSB(checked((ushort)_BlockID)),
+                    NCDLib.Math.GetLSB(checked((ushort)_BlockID)),
+                    NCDLib.Math.GetMSB(checked((ushort)_BlockID)),
                     Conversions.ToByte(NewLateBinding.LateIndexGet(F, new object[] { 0 }, null)),
                     Conversions.ToByte(NewLateBinding.LateIndexGet(F, new object[] { 1 }, null)),
                     Conversions.ToByte(NewLateBinding.LateIndexGet(F, new object[] { 2 }, null)),
@@ -715,7 +715,7 @@ namespace ConfigurationUtility
                     Conversions.ToByte(NewLateBinding.LateIndexGet(F, new object[] { 15 }, null)),
                     checked((byte)num)
                 };
-                CaltaDex.WriteBytesAPI(ref _ncd, true, bytesOut);
+                NCDLib.WriteBytesAPI(ref _ncd, true, bytesOut);
             }
 
             /// <summary>
@@ -726,14 +726,14 @@ namespace ConfigurationUtility
             public static object LoadTLEEBlock(ref NCD.NCDComponent _ncd, int _BlockID)
             {
                 int num = 0;
-                CaltaDex.WriteBytesAPI(ref _ncd, true, new byte[]
+                NCDLib.WriteBytesAPI(ref _ncd, true, new byte[]
                 {
                     0,
                     3,
-                    CaltaDex.Math.GetLSB(checked((ushort)_BlockID)),
-                    CaltaDex.Math.GetMSB(checked((ushort)_BlockID))
+                    NCDLib.Math.GetLSB(checked((ushort)_BlockID)),
+                    NCDLib.Math.GetMSB(checked((ushort)_BlockID))
                 });
-                Array array = CaltaDex.ReadBytesAPI(ref _ncd, true, 17);
+                Array array = NCDLib.ReadBytesAPI(ref _ncd, true, 17);
                 if (array != null)
                 {
                     int num2 = 0;

@@ -1,0 +1,13 @@
+''' <summary>
+''' Opened by the entry "AD5252_I2CPOT"; only the members its callers use.
+''' </summary>
+Public Class frmAD5252_I2CPOT
+    Inherits System.Windows.Forms.Form
+
+    Public NCDComponent1 As NCD.NCDComponent
+    Public logWin As frmI2CDeviceTester
+
+    Public Sub New()
+        Text = "AD5252_I2CPOT"
+    End Sub
+End Class

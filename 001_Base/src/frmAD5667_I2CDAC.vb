@@ -1,0 +1,13 @@
+''' <summary>
+''' Opened by the entry "AD5667_I2CDAC"; only the members its callers use.
+''' </summary>
+Public Class frmAD5667_I2CDAC
+    Inherits System.Windows.Forms.Form
+
+    Public NCDComponent1 As NCD.NCDComponent
+    Public logWin As frmI2CDeviceTester
+
+    Public Sub New()
+        Text = "AD5667_I2CDAC"
+    End Sub
+End Class

@@ -1,0 +1,13 @@
+''' <summary>
+''' Opened by the entry "HIH6130_I2CS"; only the members its callers use.
+''' </summary>
+Public Class frmHIH6130_I2CS
+    Inherits System.Windows.Forms.Form
+
+    Public NCDComponent1 As NCD.NCDComponent
+    Public logWin As frmI2CDeviceTester
+
+    Public Sub New()
+        Text = "HIH6130_I2CS"
+    End Sub
+End Class

@@ -1,0 +1,12 @@
+''' <summary>
+''' Opened by the entry "ProXR Advanced Relay Control Command Set"; only the members its callers use.
+''' </summary>
+Public Class frmProXRFusion
+    Inherits System.Windows.Forms.Form
+
+    Public NCDComponent1 As NCD.NCDComponent
+
+    Public Sub New()
+        Text = "ProXR Advanced Relay Control Command Set"
+    End Sub
+End Class

@@ -1,0 +1,12 @@
+''' <summary>
+''' Opened by the entry "UXP SCAN Series Contact Closure Input Command Set (Port 2)"; only the members its callers use.
+''' </summary>
+Public Class frmSCANEnhanced_Port2
+    Inherits System.Windows.Forms.Form
+
+    Public NCDComponent1 As NCD.NCDComponent
+
+    Public Sub New()
+        Text = "UXP SCAN Series Contact Closure Input Command Set (Port 2)"
+    End Sub
+End Class
