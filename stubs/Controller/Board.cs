@@ -1,0 +1,132 @@
+// Stand-in for the controller board: its state and the commands it answers. Every answer is
+// computed from the state, and writes change it. Load reads a profile: one setting a line, a name
+// then decimal numbers, '#' starts a comment.
+using System;
+using System.Collections.Generic;
+using System.IO;
+using System.Linq;
+
+namespace Controller
+{
+    public partial class Board
+    {
+        public const int Run = 85, Configuration = 86, Lockdown = 87;
+
+        /// <summary>Whether framed (API) packets are answered; an older board answers raw only.</summary>
+        public bool Api = true;
+        public int Mode = Run;
+        public byte[] Identity = { 255, 255, 255 };
+        /// <summary>Answer to the R1x-family probe FE 04, or -1 for none.</summary>
+        public int FamilyProbe = -1;
+        public bool E3CEnabled = true;
+        public byte[] Eeprom = Enumerable.Repeat((byte)255, 256).ToArray();
+        /// <summary>Whether the TLEE expansion module is fitted (answers block reads and writes).</summary>
+        public bool Tlee;
+        public readonly Dictionary<int, byte[]> TleeBlocks = new Dictionary<int, byte[]>();
+        public byte[] SensorFocus = new byte[16];
+        /// <summary>IOSensor identity (FE 37 90 0F), or null on other boards.</summary>
+        public byte[] IOSensorIdentity;
+        public byte[] IOSensorInfo = { 0 };
+        public int Gateway;
+
+        /// <summary>Where the board sends what it gives out on its own.</summary>
+        public Action<byte[]> Output = data => { };
+
+        public static Board Load(string path)
+        {
+            var board = new Board();
+            foreach (string text in File.ReadAllLines(path))
+            {
+                string line = text.Split('#')[0].Trim();
+                if (line.Length == 0) continue;
+                string[] words = line.Split((char[])null, StringSplitOptions.RemoveEmptyEntries);
+                int[] n = words.Skip(1).Select(int.Parse).ToArray();
+                byte[] bytes = n.Select(v => (byte)v).ToArray();
+                board.Set(words[0], n, bytes);
+            }
+            return board;
+        }
+
+        private void Set(string name, int[] n, byte[] bytes)
+        {
+            switch (name)
+            {
+                case "api": Api = n[0] != 0; break;
+                case "mode": Mode = n[0]; break;
+                case "identity": Identity = bytes; break;
+                case "family": FamilyProbe = n[0]; break;
+                case "eeprom": Array.Copy(bytes, 1, Eeprom, n[0], bytes.Length - 1); break;
+                case "tlee": Tlee = n[0] != 0; break;
+                case "block": TleeBlocks[n[0]] = bytes.Skip(1).ToArray(); break;
+                case "sensorfocus": SensorFocus = bytes; break;
+                case "iosensor": IOSensorIdentity = bytes; break;
+                case "iosensorinfo": IOSensorInfo = bytes; break;
+                case "gateway": Gateway = n[0]; break;
+                default: throw new InvalidDataException("unknown profile setting " + name);
+            }
+        }
+
+        /// <summary>The answer to one command's payload, or null when the board stays silent.</summary>
+        public byte[] Execute(byte[] c)
+        {
+            lock (this)
+            {
+                return Dispatch(c);
+            }
+        }
+
+        private static bool Is(byte[] c, params int[] head)
+        {
+            if (c.Length < head.Length) return false;
+            for (int i = 0; i < head.Length; i++)
+            {
+                if (c[i] != head[i]) return false;
+            }
+            return true;
+        }
+
+        private byte[] Dispatch(byte[] c)
+        {
+            if (Is(c, 254, 33))
+            {
+                if (c.Length == 2) return new[] { (byte)Mode };
+                if (Is(c, 254, 33, 140, 86, 120)) Mode = Configuration;
+                else if (Is(c, 254, 33, 140, 99)) Mode = Run;
+                else return null;
+                return new[] { (byte)Mode };
+            }
+            if (Is(c, 254, 53) && c.Length == 3) return new[] { Eeprom[c[2]] };
+            if (Is(c, 254, 53) && c.Length == 4) return Eeprom.Skip(c[2]).Take(c[3] + 1).ToArray();
+            if (Is(c, 254, 54) && c.Length > 3)
+            {
+                Array.Copy(c, 3, Eeprom, c[2], Math.Min(c.Length - 3, 256 - c[2]));
+                return new byte[] { 85 };
+            }
+            if (Is(c, 254, 246)) return Identity;
+            if (Is(c, 254, 4)) return FamilyProbe < 0 ? null : new[] { (byte)FamilyProbe };
+            if (Is(c, 254, 248))
+            {
+                E3CEnabled = true;
+                return null;
+            }
+            if (Is(c, 0, 3) && c.Length == 4) return ReadBlock(c[2] + 256 * c[3]);
+            if (Is(c, 233, 109)) return SensorFocus;
+            if (IOSensorIdentity != null)
+            {
+                if (Is(c, 254, 55, 144, 15)) return IOSensorIdentity;
+                if (Is(c, 254, 55, 145)) return new[] { (byte)Gateway };
+                if (Is(c, 254, 55, 146)) return IOSensorInfo;
+            }
+            return null;
+        }
+
+        /// <summary>A TLEE block: 16 values and their checksum; erased blocks read 255.</summary>
+        private byte[] ReadBlock(int id)
+        {
+            if (!Tlee) return null;
+            byte[] values;
+            if (!TleeBlocks.TryGetValue(id, out values)) values = Enumerable.Repeat((byte)255, 16).ToArray();
+            return values.Concat(new[] { (byte)values.Sum(v => v) }).ToArray();
+        }
+    }
+}

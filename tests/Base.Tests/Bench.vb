@@ -1,0 +1,64 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms against the controller stand-in, started in-process on a free port.
+''' </summary>
+Public Module Bench
+
+    ''' <summary>The stand-in with one of the shipped profiles, listening on a free port.</summary>
+    Public Function StartBoard(ByVal profile As String) As BoardServer
+        Dim server As New BoardServer(Board.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "profiles", profile & ".txt")), 0)
+        server.Start()
+        Return server
+    End Function
+
+    ''' <summary>A component connected to the stand-in over TCP.</summary>
+    Public Function Connect(ByVal port As Integer) As NCD.NCDComponent
+        Dim ncd As New NCD.NCDComponent() With {.UsingComPort = False, .IPAddress = "127.0.0.1", .Port = port}
+        ncd.SetTcpWritePace(0)
+        ncd.OpenPort()
+        Return ncd
+    End Function
+
+    ''' <summary>Runs the test's body on its own STA thread, as the program runs its forms.</summary>
+    Public Sub OnUi(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    body()
+                                Catch ex As Exception
+                                    failure = ex
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' The main window, loaded against the stand-in at port as the program loads it after the
+    ''' connection dialog. The Shared device flags a previous load set are cleared first.
+    ''' </summary>
+    Public Function OpenBase(ByVal port As Integer) As frmBASE
+        frmBASE.FusionClassController = False
+        frmBASE.TLEEExpansionModuleInstalled = False
+        frmBASE.MirW = False
+        frmBASE.AnySensorFocus = False
+        frmBASE.Tunneling = True
+        Dim main As New frmBASE()
+        main.NcdComponent1.UsingComPort = False
+        main.NcdComponent1.IPAddress = "127.0.0.1"
+        main.NcdComponent1.Port = port
+        main.NcdComponent1.OpenPort()
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Public Function Items(ByVal main As frmBASE) As List(Of String)
+        Return main.Commands.Items.Cast(Of Object).Select(Function(i) i.ToString).ToList()
+    End Function
+End Module
