@@ -23,6 +23,8 @@ namespace Controller
         /// <summary>Whether the TLEE expansion module is fitted (answers block reads and writes).</summary>
         public bool Tlee;
         public readonly Dictionary<int, byte[]> TleeBlocks = new Dictionary<int, byte[]>();
+        /// <summary>Extended memory on the CPU (FE 37 / FE 38).</summary>
+        public byte[] Extended = Enumerable.Repeat((byte)255, 65536).ToArray();
         public byte[] SensorFocus = new byte[16];
         /// <summary>IOSensor identity (FE 37 90 0F), or null on other boards.</summary>
         public byte[] IOSensorIdentity;
@@ -58,6 +60,7 @@ namespace Controller
                 case "eeprom": Array.Copy(bytes, 1, Eeprom, n[0], bytes.Length - 1); break;
                 case "tlee": Tlee = n[0] != 0; break;
                 case "block": TleeBlocks[n[0]] = bytes.Skip(1).ToArray(); break;
+                case "extended": Array.Copy(bytes, 1, Extended, n[0], bytes.Length - 1); break;
                 case "sensorfocus": SensorFocus = bytes; break;
                 case "iosensor": IOSensorIdentity = bytes; break;
                 case "iosensorinfo": IOSensorInfo = bytes; break;
@@ -110,6 +113,17 @@ namespace Controller
                 return null;
             }
             if (Is(c, 0, 3) && c.Length == 4) return ReadBlock(c[2] + 256 * c[3]);
+            if (Is(c, 0, 4) && c.Length == 21 && Tlee && c[20] == (byte)c.Skip(4).Take(16).Sum(v => v))
+            {
+                TleeBlocks[c[2] + 256 * c[3]] = c.Skip(4).Take(16).ToArray();
+                return null;
+            }
+            if (Is(c, 254, 55) && c.Length == 5) return Extended.Skip(c[2] * 256 + c[3]).Take(c[4]).ToArray();
+            if (Is(c, 254, 56) && c.Length > 4)
+            {
+                Array.Copy(c, 4, Extended, c[2] * 256 + c[3], c.Length - 4);
+                return new byte[] { 85 };
+            }
             if (Is(c, 233, 109)) return SensorFocus;
             if (IOSensorIdentity != null)
             {
