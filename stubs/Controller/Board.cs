@@ -96,7 +96,8 @@ namespace Controller
                 if (Is(c, 254, 33, 140, 86, 120)) Mode = Configuration;
                 else if (Is(c, 254, 33, 140, 99)) Mode = Run;
                 else return null;
-                return new[] { (byte)Mode };
+                // The lock sequence with a trailing 1 is not answered: its callers read the mode next.
+                return c.Length == 6 ? null : new[] { (byte)Mode };
             }
             if (Is(c, 254, 53) && c.Length == 3) return new[] { Eeprom[c[2]] };
             if (Is(c, 254, 53) && c.Length == 4) return Eeprom.Skip(c[2]).Take(c[3] + 1).ToArray();

@@ -116,10 +116,23 @@ namespace Controller
                     int b;
                     while ((b = Next(socket, RawPause)) >= 0) raw.Add((byte)b);
                     if (b == -1) return;
-                    byte[] reply = Board.Execute(raw.ToArray());
+                    // A framed packet sent right behind a raw command ends the raw command.
+                    int split = raw.FindIndex(1, v => v == 170);
+                    while (split > 0 && !IsFrame(raw, split)) split = raw.FindIndex(split + 1, v => v == 170);
+                    byte[] reply = Board.Execute(raw.GetRange(0, split > 0 ? split : raw.Count).ToArray());
                     if (reply != null) Send(reply);
+                    if (split > 0 && Board.Api && (reply = Board.Execute(raw.GetRange(split + 2, raw[split + 1]).ToArray())) != null) Send(Frame(reply));
                 }
             }
+        }
+
+        /// <summary>Whether the bytes from start to the end are one framed packet.</summary>
+        private static bool IsFrame(List<byte> raw, int start)
+        {
+            if (start + 2 >= raw.Count || start + raw[start + 1] + 3 != raw.Count) return false;
+            int sum = 0;
+            for (int i = start; i < raw.Count - 1; i++) sum += raw[i];
+            return (byte)sum == raw[raw.Count - 1];
         }
 
         public static byte[] Frame(byte[] payload)

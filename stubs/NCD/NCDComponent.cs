@@ -1,12 +1,14 @@
 // Stand-in for the maker's communication component NCD.NCDComponent, which can't be had here.
 // It carries only the members the program calls: bytes to and from the controller over a serial
 // port (System.IO.Ports.SerialPort) or TCP (TcpClient), and the last connection settings in a
-// small file of the user's.
+// small file of the user's. A pseudo-terminal, whose modem lines Mono's SerialPort cannot set,
+// is used through the C library's open, poll, read and write instead.
 using System;
 using System.ComponentModel;
 using System.IO;
 using System.IO.Ports;
 using System.Net.Sockets;
+using System.Runtime.InteropServices;
 using System.Threading;
 
 namespace NCD
@@ -14,6 +16,7 @@ namespace NCD
     public class NCDComponent : Component
     {
         private SerialPort serial;
+        private int terminal = -1;
         private TcpClient tcp;
         private NetworkStream stream;
         private int writePace;
@@ -43,7 +46,7 @@ namespace NCD
 
         public bool IsOpen
         {
-            get { return UsingComPort ? serial != null && serial.IsOpen : tcp != null && tcp.Connected; }
+            get { return UsingComPort ? terminal >= 0 || serial != null && serial.IsOpen : tcp != null && tcp.Connected; }
         }
 
         public bool OpenPort()
@@ -54,7 +57,16 @@ namespace NCD
                 if (UsingComPort)
                 {
                     serial = new SerialPort(PortName, BaudRate);
-                    serial.Open();
+                    try
+                    {
+                        serial.Open();
+                    }
+                    catch (IOException) when (File.Exists(PortName))
+                    {
+                        serial = null;
+                        terminal = open(PortName, 2 | 256);
+                        if (terminal < 0) return false;
+                    }
                 }
                 else
                 {
@@ -74,6 +86,8 @@ namespace NCD
 
         public void ClosePort()
         {
+            if (terminal >= 0) close(terminal);
+            terminal = -1;
             try { serial?.Close(); } catch (Exception) { }
             try { tcp?.Close(); } catch (Exception) { }
             serial = null;
@@ -86,6 +100,12 @@ namespace NCD
         {
             try
             {
+                if (terminal >= 0)
+                {
+                    var poll = new PollFd { fd = terminal, events = 1 };
+                    var b = new byte[1];
+                    return Poll(ref poll, 1, Math.Max(1, ReadTimeOut)) > 0 && read(terminal, b, 1) == 1 ? b[0] : -1;
+                }
                 if (serial != null)
                 {
                     serial.ReadTimeout = Math.Max(1, ReadTimeOut);
@@ -110,7 +130,11 @@ namespace NCD
         {
             try
             {
-                if (serial != null)
+                if (terminal >= 0)
+                {
+                    write(terminal, data, data.Length);
+                }
+                else if (serial != null)
                 {
                     serial.Write(data, 0, data.Length);
                 }
@@ -141,7 +165,11 @@ namespace NCD
         {
             try
             {
-                if (serial != null)
+                if (terminal >= 0)
+                {
+                    tcflush(terminal, 0);
+                }
+                else if (serial != null)
                 {
                     serial.DiscardInBuffer();
                 }
@@ -196,6 +224,21 @@ namespace NCD
             }
             base.Dispose(disposing);
         }
+
+        [StructLayout(LayoutKind.Sequential)]
+        private struct PollFd
+        {
+            public int fd;
+            public short events;
+            public short revents;
+        }
+
+        [DllImport("libc", SetLastError = true)] private static extern int open(string path, int flags);
+        [DllImport("libc")] private static extern int close(int fd);
+        [DllImport("libc")] private static extern int read(int fd, byte[] buffer, int count);
+        [DllImport("libc")] private static extern int write(int fd, byte[] buffer, int count);
+        [DllImport("libc")] private static extern int tcflush(int fd, int queue);
+        [DllImport("libc", EntryPoint = "poll")] private static extern int Poll(ref PollFd fds, uint count, int timeout);
 
         public class R8xProTests
         {
