@@ -65,7 +65,9 @@ namespace Controller
                 case "iosensor": IOSensorIdentity = bytes; break;
                 case "iosensorinfo": IOSensorInfo = bytes; break;
                 case "gateway": Gateway = n[0]; break;
-                default: throw new InvalidDataException("unknown profile setting " + name);
+                default:
+                    if (SetI2C(name, n, bytes)) break;
+                    throw new InvalidDataException("unknown profile setting " + name);
             }
         }
 
@@ -131,6 +133,7 @@ namespace Controller
                 if (Is(c, 254, 55, 145)) return new[] { (byte)Gateway };
                 if (Is(c, 254, 55, 146)) return IOSensorInfo;
             }
+            byte[] i2c = DispatchI2C(c); if (i2c != null) return i2c;
             return null;
         }
 
