@@ -110,6 +110,11 @@ namespace Controller
                     byte[] reply = Board.Execute(payload);
                     if (reply != null) Send(Frame(reply));
                 }
+                else if (first == 126)
+                {
+                    byte[] reply = Board.Radio(() => Next(socket, 500));
+                    if (reply != null) Send(reply);
+                }
                 else
                 {
                     var raw = new List<byte> { (byte)first };
