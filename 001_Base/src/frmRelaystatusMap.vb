@@ -19,6 +19,18 @@ Partial Public Class frmRelayStatusMap
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' No command of the code reads the relays' use, so Load only marks the mode and ends loading.
+    ''' </summary>
+    Private Sub frmRelayStatusMap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If UsingAPI Then Me.Text = Me.Text & " (API Mode)"
+        FormLoading = False
+    End Sub
+
+    Private Sub frmRelayStatusMap_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        FormLoading = True
+    End Sub
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -14,6 +14,39 @@ Partial Public Class frmoverview
     Dim BinaryArray As ArrayList
     Friend WithEvents TriggerEvent As System.Windows.Forms.ComboBox
 
+    Private Sub frmoverview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TestCounterValueArray = New ArrayList(New Object() {Counter1Value, Counter2Value, Counter3Value, Counter4Value, Counter5Value, Counter6Value, Counter7Value, Counter8Value, Counter9Value, Counter10Value, Counter11Value, Counter12Value, Counter13Value, Counter14Value, Counter15Value, Counter16Value})
+        BinaryArray = New ArrayList
+        BinaryArray.Add(New Object() {Counter1Bit0, Counter1Bit1, Counter1Bit2, Counter1Bit3, Counter1Bit4, Counter1Bit5, Counter1Bit6, Counter1Bit7})
+        BinaryArray.Add(New Object() {Counter2Bit0, Counter2Bit1, Counter2Bit2, Counter2Bit3, Counter2Bit4, Counter2Bit5, Counter2Bit6, Counter2Bit7})
+        BinaryArray.Add(New Object() {Counter3Bit0, Counter3Bit1, Counter3Bit2, Counter3Bit3, Counter3Bit4, Counter3Bit5, Counter3Bit6, Counter3Bit7})
+        BinaryArray.Add(New Object() {Counter4Bit0, Counter4Bit1, Counter4Bit2, Counter4Bit3, Counter4Bit4, Counter4Bit5, Counter4Bit6, Counter4Bit7})
+        BinaryArray.Add(New Object() {Counter5Bit0, Counter5Bit1, Counter5Bit2, Counter5Bit3, Counter5Bit4, Counter5Bit5, Counter5Bit6, Counter5Bit7})
+        BinaryArray.Add(New Object() {Counter6Bit0, Counter6Bit1, Counter6Bit2, Counter6Bit3, Counter6Bit4, Counter6Bit5, Counter6Bit6, Counter6Bit7})
+        BinaryArray.Add(New Object() {Counter7Bit0, Counter7Bit1, Counter7Bit2, Counter7Bit3, Counter7Bit4, Counter7Bit5, Counter7Bit6, Counter7Bit7})
+        BinaryArray.Add(New Object() {Counter8Bit0, Counter8Bit1, Counter8Bit2, Counter8Bit3, Counter8Bit4, Counter8Bit5, Counter8Bit6, Counter8Bit7})
+        BinaryArray.Add(New Object() {Counter9Bit0, Counter9Bit1, Counter9Bit2, Counter9Bit3, Counter9Bit4, Counter9Bit5, Counter9Bit6, Counter9Bit7})
+        BinaryArray.Add(New Object() {Counter10Bit0, Counter10Bit1, Counter10Bit2, Counter10Bit3, Counter10Bit4, Counter10Bit5, Counter10Bit6, Counter10Bit7})
+        BinaryArray.Add(New Object() {Counter11Bit0, Counter11Bit1, Counter11Bit2, Counter11Bit3, Counter11Bit4, Counter11Bit5, Counter11Bit6, Counter11Bit7})
+        BinaryArray.Add(New Object() {Counter12Bit0, Counter12Bit1, Counter12Bit2, Counter12Bit3, Counter12Bit4, Counter12Bit5, Counter12Bit6, Counter12Bit7})
+        BinaryArray.Add(New Object() {Counter13Bit0, Counter13Bit1, Counter13Bit2, Counter13Bit3, Counter13Bit4, Counter13Bit5, Counter13Bit6, Counter13Bit7})
+        BinaryArray.Add(New Object() {Counter14Bit0, Counter14Bit1, Counter14Bit2, Counter14Bit3, Counter14Bit4, Counter14Bit5, Counter14Bit6, Counter14Bit7})
+        BinaryArray.Add(New Object() {Counter15Bit0, Counter15Bit1, Counter15Bit2, Counter15Bit3, Counter15Bit4, Counter15Bit5, Counter15Bit6, Counter15Bit7})
+        BinaryArray.Add(New Object() {Counter16Bit0, Counter16Bit1, Counter16Bit2, Counter16Bit3, Counter16Bit4, Counter16Bit5, Counter16Bit6, Counter16Bit7})
+        AddEventsToAllDropMenus()
+        ReadBinaryCounterValues()
+        FormLoading = False
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ReadBinaryCounterValues()
+    End Sub
+
+    Private Sub frmoverview_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        Timer1.Enabled = False
+    End Sub
+
 #Region "Formatting Routines: Add trigger events to combobox, Convert value pairs, Display event counters, Diplay binary values"
 
     Public Sub AddEventsToAllDropMenus()
