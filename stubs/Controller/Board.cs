@@ -67,6 +67,7 @@ namespace Controller
                 case "gateway": Gateway = n[0]; break;
                 default:
                     if (SetI2C(name, n, bytes)) break;
+                    if (SetOverview(name, n, bytes)) break;
                     throw new InvalidDataException("unknown profile setting " + name);
             }
         }
@@ -135,6 +136,7 @@ namespace Controller
                 if (Is(c, 254, 55, 146)) return IOSensorInfo;
             }
             byte[] i2c = DispatchI2C(c); if (i2c != null) return i2c;
+            byte[] overview = DispatchOverview(c); if (overview != null) return overview;
             return null;
         }
 
