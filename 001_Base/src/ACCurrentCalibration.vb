@@ -114,13 +114,13 @@ Public Class ACCurrentCalibration
             ' The checksum is the low 8 bits of the sum of the data bytes. On a mismatch or no
             ' reply, every control keeps its current value.
             If (Checksum And &HFF) = RecChecksum Then
-                ' Each value arrives high byte first.
+                ' Each value arrives high byte first; channels the monitor lacks keep their values.
                 CAL1.Value = NCDLib.Safe.Limit_16BIT((Received(0) * &H100) + Received(1))
-                CAL2.Value = NCDLib.Safe.Limit_16BIT((Received(2) * &H100) + Received(3))
-                CAL3.Value = NCDLib.Safe.Limit_16BIT((Received(4) * &H100) + Received(5))
-                CAL4.Value = NCDLib.Safe.Limit_16BIT((Received(6) * &H100) + Received(7))
-                CAL5.Value = NCDLib.Safe.Limit_16BIT((Received(8) * &H100) + Received(9))
-                CAL6.Value = NCDLib.Safe.Limit_16BIT((Received(10) * &H100) + Received(11))
+                If ACChannels >= 2 Then CAL2.Value = NCDLib.Safe.Limit_16BIT((Received(2) * &H100) + Received(3))
+                If ACChannels >= 3 Then CAL3.Value = NCDLib.Safe.Limit_16BIT((Received(4) * &H100) + Received(5))
+                If ACChannels >= 4 Then CAL4.Value = NCDLib.Safe.Limit_16BIT((Received(6) * &H100) + Received(7))
+                If ACChannels >= 5 Then CAL5.Value = NCDLib.Safe.Limit_16BIT((Received(8) * &H100) + Received(9))
+                If ACChannels >= 6 Then CAL6.Value = NCDLib.Safe.Limit_16BIT((Received(10) * &H100) + Received(11))
             End If
         End If
 
