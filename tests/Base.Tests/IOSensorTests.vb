@@ -1,0 +1,92 @@
+Public Class IOSensorTests
+
+    ''' <summary>Runs body against the IOSensor profile with the connection the main window would hand on.</summary>
+    Private Sub OnIOSensor(ByVal body As Action(Of Board, NCD.NCDComponent))
+        Dim server = StartBoard("iosensor")
+        OnUi(Sub()
+                 frmBASE.APISupport = True
+                 Dim ncd = Connect(server.Port)
+                 body(server.Board, ncd)
+                 ncd.ClosePort()
+             End Sub)
+        server.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub StartupEntriesAreStoredAndReadBack()
+        OnIOSensor(Sub(board, ncd)
+                       Dim frm As New StartupConfiguration : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                       frm.LengthA.Value = 3 : frm.ByteA1.Value = 160 : frm.ByteH7.Value = 77
+                       frm.Baud.SelectedIndex = 4 : frm.UI.SelectedIndex = 0 : frm.CPUPriority.Value = 9
+                       frm.SaveSettings.PerformClick()
+                       frm.Close()
+                       Assert.Equal(New Byte() {3, 160}, board.Eeprom.Take(2).ToArray())
+                       Assert.Equal(New Byte() {4, 0, 9}, board.Eeprom.Skip(240).Take(3).ToArray())
+                       board.Eeprom(241) = 1
+                       frm = New StartupConfiguration : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                       Assert.Equal(New Decimal() {3, 160, 77, 9}, {frm.LengthA.Value, frm.ByteA1.Value, frm.ByteH7.Value, frm.CPUPriority.Value})
+                       Assert.Equal(4, frm.Baud.SelectedIndex)
+                       Assert.True(frm.ByteA1.Hexadecimal)
+                       frm.Close()
+                   End Sub)
+    End Sub
+
+    ''' <summary>Opens the calibration through the monitoring form and runs check in it while its dialog is up.</summary>
+    Private Sub Calibrate(ByVal ncd As NCD.NCDComponent, ByVal channels As Integer, ByVal check As Action(Of ACCurrentCalibration))
+        Dim mon As New ACCurrentMonitoring : mon.NCDComponent1 = ncd : mon.Show() : Application.DoEvents()
+        mon.Channels.Value = channels
+        Dim failure As Exception = Nothing
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Dim cal = Application.OpenForms.OfType(Of ACCurrentCalibration).Last()
+                               Try
+                                   check(cal)
+                               Catch ex As Exception
+                                   failure = ex
+                               End Try
+                               cal.Close()
+                           End Sub
+        t.Start()
+        mon.Calibrate.PerformClick()
+        mon.Close()
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationIsWrittenAndReadBackThroughTheMonitor()
+        OnIOSensor(Sub(board, ncd)
+                       board.MonitorCalibration = {401, 402, 403, 404, 405, 1000}
+                       Calibrate(ncd, 6, Sub(cal)
+                                             Assert.Equal(84D, cal.DeviceAddress)
+                                             Assert.Equal(New Decimal() {401, 402, 403, 404, 405, 1000}, {cal.CAL1.Value, cal.CAL2.Value, cal.CAL3.Value, cal.CAL4.Value, cal.CAL5.Value, cal.CAL6.Value})
+                                             cal.CAL1.Value = 440 : cal.CAL6.Value = 65535
+                                             cal.WriteButton.PerformClick()
+                                             cal.CAL1.Value = 1
+                                             cal.ReadButton.PerformClick()
+                                             Assert.Equal(440D, cal.CAL1.Value)
+                                         End Sub)
+                       Assert.Equal(New Integer() {440, 402, 403, 404, 405, 65535}, board.MonitorCalibration)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MonitorWithFewerChannelsShowsOnlyThose()
+        OnIOSensor(Sub(board, ncd)
+                       board.MonitorCalibration = {500, 501}
+                       Calibrate(ncd, 2, Sub(cal) Assert.Equal(New Decimal() {500, 501, 440}, {cal.CAL1.Value, cal.CAL2.Value, cal.CAL3.Value}))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CalculatorScalesTheErrantValue()
+        OnUi(Sub()
+                 Dim cal As New ACCurrentCalibration
+                 cal.MeterReading.Value = 19250 : cal.SensorReading.Value = 20000 : cal.ErrantCalibrationValue.Value = 440
+                 Assert.Equal("423", cal.Result.Text)
+                 ' A sensor reading of 0 leaves the last result.
+                 cal.SensorReading.Value = 0
+                 Assert.Equal("423", cal.Result.Text)
+             End Sub)
+    End Sub
+End Class
