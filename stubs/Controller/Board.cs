@@ -68,6 +68,7 @@ namespace Controller
                 default:
                     if (SetI2C(name, n, bytes)) break;
                     if (SetOverview(name, n, bytes)) break;
+                    if (SetIOSensor(name, n, bytes)) break;
                     throw new InvalidDataException("unknown profile setting " + name);
             }
         }
@@ -137,6 +138,7 @@ namespace Controller
             }
             byte[] i2c = DispatchI2C(c); if (i2c != null) return i2c;
             byte[] overview = DispatchOverview(c); if (overview != null) return overview;
+            byte[] iosensor = DispatchIOSensor(c); if (iosensor != null) return iosensor;
             return null;
         }
 
