@@ -60,7 +60,8 @@ Public Class frmFusionCounterEvents
         PopulateDropMenus()
         ' Page 1 matches LastPageSelected and the radio button checked at design time.
         LoadBlock(1, DataSource)
-        
+        FormLoading = False
+
     End Sub
 
     Public Sub PopulateDropMenus()
@@ -328,6 +329,9 @@ Public Class frmFusionCounterEvents
     ''' changes sends each write to the page the controls were loaded from.
     ''' </summary>
     Private Sub Page1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Page1.CheckedChanged
+        ' Page1.Checked is set while the form is built, before the connection and the page's
+        ' values are there: nothing is stored then.
+        If FormLoading Then Exit Sub
         StoreBlock(LastPageSelected, DataSource)
         LastPageSelected = 1
         LoadBlock(LastPageSelected, DataSource)
