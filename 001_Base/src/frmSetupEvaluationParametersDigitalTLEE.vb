@@ -8,6 +8,79 @@ Imports ConfigurationUtility.NCDLib.Math
 Partial Public Class frmSetupEvaluationParametersDigitalTLEE
     Inherits System.Windows.Forms.Form
 
+    Public NCDComponent1 As NCD.NCDComponent
+    ''' <summary>
+    ''' Zero-based evaluator number (shown to the user plus one).
+    ''' </summary>
+    Public Evaluator As Int32
+    Public FormLoading = True
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub frmSetupEvaluationParametersDigitalTLEE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Text = Text & ": Evaluator " & (Evaluator + 1).ToString
+        AddBitEventstoDropMenus()
+        InterpretationMethod.Items.AddRange(InterpreterList())
+        ReadEvalOnOff(Evaluator)
+        ReadInterpretationMethod(Evaluator)
+        ReadDrops(Evaluator)
+        FormLoading = False
+        ' The live bits are read while the form is open.
+        Timer1.Enabled = True
+
+    End Sub
+
+    Private Sub frmSetupEvaluationParametersDigitalTLEE_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        Timer1.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' The on/off byte of evaluator Index: 1 on, 0 off (ReadEvalOnOff reads any nonzero as on).
+    ''' </summary>
+    Public Sub TurnEvalOn(ByVal Index As Int32)
+        StoreExtendedEEPROMonCPU(NCDComponent1, 296 + (32 * Index), New Byte() {1})
+    End Sub
+
+    Public Sub TurnEvalOff(ByVal Index As Int32)
+        StoreExtendedEEPROMonCPU(NCDComponent1, 296 + (32 * Index), New Byte() {0})
+    End Sub
+
+    ''' <summary>
+    ''' The inverse of ReadDrops: the events in extended memory at 315 + 32 * Index, the match
+    ''' values with their events in block 2616 + Index and the second bit group in block 2632 +
+    ''' Index. A box with no selection is stored as 0.
+    ''' </summary>
+    Public Sub WriteDrops(ByVal Index As Int32)
+
+        Dim Drops() As ComboBox = {GEA1, GEA2, GEA3, GEA4, EventBG1_ON_B0, EventBG1_ON_B1, EventBG1_ON_B2, EventBG1_ON_B3, EventBG1_ON_B4, EventBG1_ON_B5, EventBG1_ON_B6, EventBG1_ON_B7}
+        Dim Buffer(11) As Byte
+
+        For LoopCount As Int32 = 0 To 11
+            Buffer(LoopCount) = Safe.Limit_8BIT(Drops(LoopCount).SelectedIndex)
+        Next
+        StoreExtendedEEPROMonCPU(NCDComponent1, 315 + (32 * Index), Buffer)
+
+        Fusion.SaveTLEEBlock(NCDComponent1, 2616 + Index, New Integer() {MatchValue1.Value, GEB1.SelectedIndex, MatchValue2.Value, GEB2.SelectedIndex, MatchValue3.Value, GEB3.SelectedIndex, MatchValue4.Value, GEB4.SelectedIndex, _
+            EventBG1_OFF_B0.SelectedIndex, EventBG1_OFF_B1.SelectedIndex, EventBG1_OFF_B2.SelectedIndex, EventBG1_OFF_B3.SelectedIndex, EventBG1_OFF_B4.SelectedIndex, EventBG1_OFF_B5.SelectedIndex, EventBG1_OFF_B6.SelectedIndex, EventBG1_OFF_B7.SelectedIndex})
+
+        Fusion.SaveTLEEBlock(NCDComponent1, 2632 + Index, New Integer() {EventBG2_ON_B0.SelectedIndex, EventBG2_ON_B1.SelectedIndex, EventBG2_ON_B2.SelectedIndex, EventBG2_ON_B3.SelectedIndex, EventBG2_ON_B4.SelectedIndex, EventBG2_ON_B5.SelectedIndex, EventBG2_ON_B6.SelectedIndex, EventBG2_ON_B7.SelectedIndex, _
+            EventBG2_OFF_B0.SelectedIndex, EventBG2_OFF_B1.SelectedIndex, EventBG2_OFF_B2.SelectedIndex, EventBG2_OFF_B3.SelectedIndex, EventBG2_OFF_B4.SelectedIndex, EventBG2_OFF_B5.SelectedIndex, EventBG2_OFF_B6.SelectedIndex, EventBG2_OFF_B7.SelectedIndex})
+
+    End Sub
+
+    ''' <summary>
+    ''' Reads the stored settings back into the boxes; FormLoading keeps DropChange from writing
+    ''' them again.
+    ''' </summary>
+    Public Sub ReloadLimits()
+        FormLoading = True
+        ReadDrops(Evaluator)
+        FormLoading = False
+    End Sub
+
 
     Public Sub ReadDrops(ByVal Index As Int32)
 
@@ -176,7 +249,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
     End Sub
 
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         Dim Arry As Byte()
         Dim Msb As Int32
@@ -385,7 +458,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
 
     End Sub
 
-    Private Sub InterpretationMethod_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InterpretationMethod_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InterpretationMethod.SelectedIndexChanged
 
         ' FormLoading blocks the write while ReadInterpretationMethod fills the box, so loaded
         ' values are not written straight back to the controller.
@@ -393,7 +466,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
 
     End Sub
 
-    Private Sub EvalOFF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EvalOFF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EvalOFF.CheckedChanged
 
         ' The setting groups are hidden while the evaluator is off.
         TurnEvalOff(Evaluator)
@@ -403,7 +476,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
 
     End Sub
 
-    Private Sub EvalON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EvalON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EvalON.CheckedChanged
 
         TurnEvalOn(Evaluator)
         Sets.Visible = True
@@ -440,7 +513,27 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
 
     End Sub
 
-    Private Sub DropChange(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DropChange(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles GEA1.SelectedIndexChanged, GEA2.SelectedIndexChanged, GEA3.SelectedIndexChanged, _
+            GEA4.SelectedIndexChanged, GEB1.SelectedIndexChanged, GEB2.SelectedIndexChanged, _
+            GEB3.SelectedIndexChanged, GEB4.SelectedIndexChanged, EventBG1_ON_B0.SelectedIndexChanged, _
+            EventBG1_ON_B1.SelectedIndexChanged, EventBG1_ON_B2.SelectedIndexChanged, _
+            EventBG1_ON_B3.SelectedIndexChanged, EventBG1_ON_B4.SelectedIndexChanged, _
+            EventBG1_ON_B5.SelectedIndexChanged, EventBG1_ON_B6.SelectedIndexChanged, _
+            EventBG1_ON_B7.SelectedIndexChanged, EventBG1_OFF_B0.SelectedIndexChanged, _
+            EventBG1_OFF_B1.SelectedIndexChanged, EventBG1_OFF_B2.SelectedIndexChanged, _
+            EventBG1_OFF_B3.SelectedIndexChanged, EventBG1_OFF_B4.SelectedIndexChanged, _
+            EventBG1_OFF_B5.SelectedIndexChanged, EventBG1_OFF_B6.SelectedIndexChanged, _
+            EventBG1_OFF_B7.SelectedIndexChanged, EventBG2_ON_B0.SelectedIndexChanged, _
+            EventBG2_ON_B1.SelectedIndexChanged, EventBG2_ON_B2.SelectedIndexChanged, _
+            EventBG2_ON_B3.SelectedIndexChanged, EventBG2_ON_B4.SelectedIndexChanged, _
+            EventBG2_ON_B5.SelectedIndexChanged, EventBG2_ON_B6.SelectedIndexChanged, _
+            EventBG2_ON_B7.SelectedIndexChanged, EventBG2_OFF_B0.SelectedIndexChanged, _
+            EventBG2_OFF_B1.SelectedIndexChanged, EventBG2_OFF_B2.SelectedIndexChanged, _
+            EventBG2_OFF_B3.SelectedIndexChanged, EventBG2_OFF_B4.SelectedIndexChanged, _
+            EventBG2_OFF_B5.SelectedIndexChanged, EventBG2_OFF_B6.SelectedIndexChanged, _
+            EventBG2_OFF_B7.SelectedIndexChanged, MatchValue1.ValueChanged, MatchValue2.ValueChanged, _
+            MatchValue3.ValueChanged, MatchValue4.ValueChanged
 
         ' This shares the FormLoading guard so that filling the boxes from the controller does not
         ' write them back. The drops are written before ReloadLimits runs.

@@ -37,4 +37,48 @@ Public Class FusionEventTests
              End Sub)
         server.Stop()
     End Sub
+
+    <Fact>
+    Public Sub EvaluatorSettingsAreStoredAndReadBackAndItsLiveBitsShown()
+        Dim server = StartBoard("fusion")
+        frmBASE.FirmwareVersionSmall = 8
+        server.Board.EvaluatorBits(2) = New Byte() {0, 5}
+        OnUi(Sub()
+                 Dim ncd = Connect(server.Port)
+                 Dim frm As New frmSetupEvaluationParametersDigitalTLEE
+                 frm.NCDComponent1 = ncd
+                 frm.Evaluator = 2
+                 frm.Show()
+                 Application.DoEvents()
+                 Assert.True(frm.EvalOFF.Checked)
+                 Assert.False(frm.Sets.Visible)
+                 frm.EvalON.Checked = True
+                 Assert.Equal(1, server.Board.Extended(296 + 64))
+                 frm.GEA2.SelectedIndex = 3
+                 frm.MatchValue2.Value = 77
+                 frm.EventBG2_OFF_B7.SelectedIndex = 12
+                 Assert.Equal(3, server.Board.Extended(315 + 64 + 1))
+                 Assert.Equal(77, server.Board.TleeBlocks(2618)(2))
+                 Assert.Equal(12, server.Board.TleeBlocks(2634)(15))
+                 Dim until = Now.AddSeconds(3)
+                 While frm.TextBox1.Text <> "5" AndAlso Now < until
+                     Application.DoEvents()
+                 End While
+                 Assert.Equal({"1", "0", "1", "0"}, {frm.B0L.Text, frm.B1L.Text, frm.B2L.Text, frm.B7L.Text})
+                 frm.Close()
+
+                 frm = New frmSetupEvaluationParametersDigitalTLEE
+                 frm.NCDComponent1 = ncd
+                 frm.Evaluator = 2
+                 frm.Show()
+                 Application.DoEvents()
+                 Assert.True(frm.EvalON.Checked)
+                 Assert.Equal(3, frm.GEA2.SelectedIndex)
+                 Assert.Equal(77, frm.MatchValue2.Value)
+                 Assert.Equal(12, frm.EventBG2_OFF_B7.SelectedIndex)
+                 frm.Close()
+                 ncd.ClosePort()
+             End Sub)
+        server.Stop()
+    End Sub
 End Class
