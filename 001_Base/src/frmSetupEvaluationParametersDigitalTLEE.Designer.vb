@@ -140,28 +140,28 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         Me.InterpretationMethod.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.InterpretationMethod.DropDownWidth = 250
         Me.InterpretationMethod.Location = New System.Drawing.Point(375, 12)
-        Me.InterpretationMethod.Size = New System.Drawing.Size(250, 21)
+        Me.InterpretationMethod.Size = New System.Drawing.Size(220, 21)
         Me.InterpretationMethod.Name = "InterpretationMethod"
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(640, 15)
+        Me.Label2.Location = New System.Drawing.Point(605, 15)
         Me.Label2.Size = New System.Drawing.Size(65, 18)
         Me.Label2.Text = "Live Value"
         Me.Label2.Name = "Label2"
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(708, 12)
+        Me.TextBox1.Location = New System.Drawing.Point(672, 12)
         Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(40, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(36, 20)
         Me.TextBox1.Name = "TextBox1"
         '
         'B0L
         '
         Me.B0L.BackColor = System.Drawing.Color.White
         Me.B0L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.B0L.Location = New System.Drawing.Point(910, 12)
+        Me.B0L.Location = New System.Drawing.Point(869, 12)
         Me.B0L.Size = New System.Drawing.Size(20, 20)
         Me.B0L.Text = "0"
         Me.B0L.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -171,7 +171,7 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         '
         Me.B1L.BackColor = System.Drawing.Color.White
         Me.B1L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.B1L.Location = New System.Drawing.Point(888, 12)
+        Me.B1L.Location = New System.Drawing.Point(847, 12)
         Me.B1L.Size = New System.Drawing.Size(20, 20)
         Me.B1L.Text = "0"
         Me.B1L.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -181,7 +181,7 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         '
         Me.B2L.BackColor = System.Drawing.Color.White
         Me.B2L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.B2L.Location = New System.Drawing.Point(866, 12)
+        Me.B2L.Location = New System.Drawing.Point(825, 12)
         Me.B2L.Size = New System.Drawing.Size(20, 20)
         Me.B2L.Text = "0"
         Me.B2L.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -191,7 +191,7 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         '
         Me.B3L.BackColor = System.Drawing.Color.White
         Me.B3L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.B3L.Location = New System.Drawing.Point(844, 12)
+        Me.B3L.Location = New System.Drawing.Point(803, 12)
         Me.B3L.Size = New System.Drawing.Size(20, 20)
         Me.B3L.Text = "0"
         Me.B3L.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -201,7 +201,7 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         '
         Me.B4L.BackColor = System.Drawing.Color.White
         Me.B4L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.B4L.Location = New System.Drawing.Point(822, 12)
+        Me.B4L.Location = New System.Drawing.Point(781, 12)
         Me.B4L.Size = New System.Drawing.Size(20, 20)
         Me.B4L.Text = "0"
         Me.B4L.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -211,7 +211,7 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         '
         Me.B5L.BackColor = System.Drawing.Color.White
         Me.B5L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.B5L.Location = New System.Drawing.Point(800, 12)
+        Me.B5L.Location = New System.Drawing.Point(759, 12)
         Me.B5L.Size = New System.Drawing.Size(20, 20)
         Me.B5L.Text = "0"
         Me.B5L.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -221,7 +221,7 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         '
         Me.B6L.BackColor = System.Drawing.Color.White
         Me.B6L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.B6L.Location = New System.Drawing.Point(778, 12)
+        Me.B6L.Location = New System.Drawing.Point(737, 12)
         Me.B6L.Size = New System.Drawing.Size(20, 20)
         Me.B6L.Text = "0"
         Me.B6L.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -231,7 +231,7 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         '
         Me.B7L.BackColor = System.Drawing.Color.White
         Me.B7L.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.B7L.Location = New System.Drawing.Point(756, 12)
+        Me.B7L.Location = New System.Drawing.Point(715, 12)
         Me.B7L.Size = New System.Drawing.Size(20, 20)
         Me.B7L.Text = "0"
         Me.B7L.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -81,4 +81,47 @@ Public Class FusionEventTests
              End Sub)
         server.Stop()
     End Sub
+
+    ''' <summary>Looks at the next form shown (a dialog) once it is up, then closes it.</summary>
+    Private Sub WhenShown(ByVal look As Action(Of Form))
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Dim f = Application.OpenForms(Application.OpenForms.Count - 1)
+                               look(f)
+                               f.Close()
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub TheEventControllerOpensTheEvaluatorChosenAndTheCounterNumbersOpenTheirEvents()
+        Dim server = StartBoard("fusion")
+        frmBASE.FirmwareVersionSmall = 8
+        Dim evaluator As frmSetupEvaluationParametersDigitalTLEE = Nothing
+        Dim events As frmFusionCounterEvents = Nothing
+        OnUi(Sub()
+                 Dim ncd = Connect(server.Port)
+                 Dim frm As New frmTaralistIIB_Fusion
+                 frm.NCDComponent1 = ncd
+                 frm.Show()
+                 frm.EvaluatorNumber.Value = 3
+                 WhenShown(Sub(f) evaluator = f)
+                 frm.btnEvaluator.PerformClick()
+                 WhenShown(Sub(counters)
+                               WhenShown(Sub(f) events = f)
+                               Dim number = DirectCast(counters, frmFusionCounters).Label35
+                               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(number, {EventArgs.Empty})
+                           End Sub)
+                 frm.btnCounters.PerformClick()
+                 frm.Close()
+                 Assert.Same(ncd, evaluator.NCDComponent1)
+                 Assert.Same(ncd, events.ALDAVOComponent1)
+                 ncd.ClosePort()
+             End Sub)
+        server.Stop()
+        Assert.Equal(2, evaluator.Evaluator)
+        Assert.Equal(3, events.DataSource)
+        Assert.StartsWith("Counter 4 Events", events.CounterSelection.Text)
+    End Sub
 End Class
