@@ -69,6 +69,7 @@ namespace Controller
                     if (SetI2C(name, n, bytes)) break;
                     if (SetOverview(name, n, bytes)) break;
                     if (SetIOSensor(name, n, bytes)) break;
+                    if (SetFusion(name, n, bytes)) break;
                     throw new InvalidDataException("unknown profile setting " + name);
             }
         }
@@ -139,6 +140,7 @@ namespace Controller
             byte[] i2c = DispatchI2C(c); if (i2c != null) return i2c;
             byte[] overview = DispatchOverview(c); if (overview != null) return overview;
             byte[] iosensor = DispatchIOSensor(c); if (iosensor != null) return iosensor;
+            byte[] fusion = DispatchFusion(c); if (fusion != null) return fusion;
             return null;
         }
 

@@ -1,0 +1,127 @@
+Public Class FusionEventTests
+
+    <Fact>
+    Public Sub CounterEventsAreStoredAndReadBack()
+        Dim server = StartBoard("fusion")
+        frmBASE.FirmwareVersionSmall = 8
+        OnUi(Sub()
+                 Dim ncd = Connect(server.Port)
+                 Dim frm As New frmFusionCounterEvents
+                 Assert.Empty(server.Board.TleeBlocks.Keys.Where(Function(k) k >= 2700))
+                 frm.ALDAVOComponent1 = ncd
+                 frm.DataSource = 3
+                 frm.Show()
+                 Application.DoEvents()
+                 frm.CounterA.Value = 200
+                 frm.Event1.SelectedIndex = 7
+                 frm.CounterD.Value = 9
+                 frm.Event24.SelectedIndex = 254
+                 frm.Page2.Checked = True
+                 Application.DoEvents()
+                 Assert.Equal(New Byte() {200, 0, 0, 7}, server.Board.TleeBlocks(2703).Take(4).ToArray())
+                 Assert.Equal(254, server.Board.TleeBlocks(2719)(14))
+                 Assert.Equal(0, frm.CounterA.Value)
+                 frm.Close()
+
+                 frm = New frmFusionCounterEvents
+                 frm.ALDAVOComponent1 = ncd
+                 frm.DataSource = 3
+                 frm.Show()
+                 Application.DoEvents()
+                 Assert.Equal(200, frm.CounterA.Value)
+                 Assert.Equal(7, frm.Event1.SelectedIndex)
+                 Assert.Equal(9, frm.CounterD.Value)
+                 Assert.Equal(254, frm.Event24.SelectedIndex)
+                 frm.Close()
+                 ncd.ClosePort()
+             End Sub)
+        server.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub EvaluatorSettingsAreStoredAndReadBackAndItsLiveBitsShown()
+        Dim server = StartBoard("fusion")
+        frmBASE.FirmwareVersionSmall = 8
+        server.Board.EvaluatorBits(2) = New Byte() {0, 5}
+        OnUi(Sub()
+                 Dim ncd = Connect(server.Port)
+                 Dim frm As New frmSetupEvaluationParametersDigitalTLEE
+                 frm.NCDComponent1 = ncd
+                 frm.Evaluator = 2
+                 frm.Show()
+                 Application.DoEvents()
+                 Assert.True(frm.EvalOFF.Checked)
+                 Assert.False(frm.Sets.Visible)
+                 frm.EvalON.Checked = True
+                 Assert.Equal(1, server.Board.Extended(296 + 64))
+                 frm.GEA2.SelectedIndex = 3
+                 frm.MatchValue2.Value = 77
+                 frm.EventBG2_OFF_B7.SelectedIndex = 12
+                 Assert.Equal(3, server.Board.Extended(315 + 64 + 1))
+                 Assert.Equal(77, server.Board.TleeBlocks(2618)(2))
+                 Assert.Equal(12, server.Board.TleeBlocks(2634)(15))
+                 Dim until = Now.AddSeconds(3)
+                 While frm.TextBox1.Text <> "5" AndAlso Now < until
+                     Application.DoEvents()
+                 End While
+                 Assert.Equal({"1", "0", "1", "0"}, {frm.B0L.Text, frm.B1L.Text, frm.B2L.Text, frm.B7L.Text})
+                 frm.Close()
+
+                 frm = New frmSetupEvaluationParametersDigitalTLEE
+                 frm.NCDComponent1 = ncd
+                 frm.Evaluator = 2
+                 frm.Show()
+                 Application.DoEvents()
+                 Assert.True(frm.EvalON.Checked)
+                 Assert.Equal(3, frm.GEA2.SelectedIndex)
+                 Assert.Equal(77, frm.MatchValue2.Value)
+                 Assert.Equal(12, frm.EventBG2_OFF_B7.SelectedIndex)
+                 frm.Close()
+                 ncd.ClosePort()
+             End Sub)
+        server.Stop()
+    End Sub
+
+    ''' <summary>Looks at the next form shown (a dialog) once it is up, then closes it.</summary>
+    Private Sub WhenShown(ByVal look As Action(Of Form))
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Dim f = Application.OpenForms(Application.OpenForms.Count - 1)
+                               look(f)
+                               f.Close()
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub TheEventControllerOpensTheEvaluatorChosenAndTheCounterNumbersOpenTheirEvents()
+        Dim server = StartBoard("fusion")
+        frmBASE.FirmwareVersionSmall = 8
+        Dim evaluator As frmSetupEvaluationParametersDigitalTLEE = Nothing
+        Dim events As frmFusionCounterEvents = Nothing
+        OnUi(Sub()
+                 Dim ncd = Connect(server.Port)
+                 Dim frm As New frmTaralistIIB_Fusion
+                 frm.NCDComponent1 = ncd
+                 frm.Show()
+                 frm.EvaluatorNumber.Value = 3
+                 WhenShown(Sub(f) evaluator = f)
+                 frm.btnEvaluator.PerformClick()
+                 WhenShown(Sub(counters)
+                               WhenShown(Sub(f) events = f)
+                               Dim number = DirectCast(counters, frmFusionCounters).Label35
+                               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(number, {EventArgs.Empty})
+                           End Sub)
+                 frm.btnCounters.PerformClick()
+                 frm.Close()
+                 Assert.Same(ncd, evaluator.NCDComponent1)
+                 Assert.Same(ncd, events.ALDAVOComponent1)
+                 ncd.ClosePort()
+             End Sub)
+        server.Stop()
+        Assert.Equal(2, evaluator.Evaluator)
+        Assert.Equal(3, events.DataSource)
+        Assert.StartsWith("Counter 4 Events", events.CounterSelection.Text)
+    End Sub
+End Class
