@@ -65,7 +65,9 @@ namespace Controller
                 case "iosensor": IOSensorIdentity = bytes; break;
                 case "iosensorinfo": IOSensorInfo = bytes; break;
                 case "gateway": Gateway = n[0]; break;
-                default: throw new InvalidDataException("unknown profile setting " + name);
+                default:
+                    if (SetAnalog(name, n, bytes)) break;
+                    throw new InvalidDataException("unknown profile setting " + name);
             }
         }
 
@@ -131,6 +133,7 @@ namespace Controller
                 if (Is(c, 254, 55, 145)) return new[] { (byte)Gateway };
                 if (Is(c, 254, 55, 146)) return IOSensorInfo;
             }
+            byte[] analog = DispatchAnalog(c); if (analog != null) return analog;
             return null;
         }
 
