@@ -263,9 +263,9 @@ Partial Public Class frmKFXSetup
         Dim i As Integer
         If (frm.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             num.Value = frm.Data(1)
-            ' The loop runs Data(1)+1 times. With Data(1)=3 it copies Data(2) to Data(5) into
-            ' textArr(0) to textArr(3), so textArr must hold at least that many items.
-            For i = 0 To frm.Data(1)
+            ' The loop runs Data(1) times. With Data(1)=3 it copies Data(2) to Data(4) into
+            ' textArr(0) to textArr(2).
+            For i = 0 To frm.Data(1) - 1
                 ' ArrayList items are Object, so .Text is resolved at run time against whatever
                 ' each item is.
                 textArr(i).Text = frm.Data(i + 2).ToString
