@@ -718,7 +718,7 @@ Partial Class frmMirWSetup
         '
         Me.TXType1.DropDownWidth = 200
         Me.TXType1.FormattingEnabled = True
-        Me.TXType1.Items.AddRange(New Object() {"State Change", "Time Slot"})
+        Me.TXType1.Items.AddRange(New Object() {"State Change", "Time Slot", "Smart Mode"})
         Me.TXType1.Location = New System.Drawing.Point(9, 19)
         Me.TXType1.Name = "TXType1"
         Me.TXType1.Size = New System.Drawing.Size(269, 21)

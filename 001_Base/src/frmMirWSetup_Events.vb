@@ -36,13 +36,16 @@ Partial Public Class frmMirWSetup
         End If
 
         ' This runs after the bank override, so bank systems always get the two-item list. With RA
-        ' checked, the list keeps whatever items it already had.
+        ' checked, the list keeps whatever items it already had. The choice read from the device
+        ' is selected again in the rebuilt list.
         If API.Checked Or RAW.Checked Then
+            Dim TriggerMethod As Integer = TXType1.SelectedIndex
             ' Clearing first stops the two entries from building up. Index 0 is State Change and
             ' index 1 is Time Slot, so moving these lines changes what each index means.
             TXType1.Items.Clear()
             TXType1.Items.Add("State Change")
             TXType1.Items.Add("Time Slot")
+            TXType1.SelectedIndex = TriggerMethod
         End If
     End Sub
 
