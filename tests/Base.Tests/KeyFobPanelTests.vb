@@ -1,0 +1,142 @@
+''' <summary>The KFX and MirW configuration panels against the enhanced board.</summary>
+Public Class KeyFobPanelTests
+
+    Private Function Open(Of T As {Form, New})(ByVal ncd As NCD.NCDComponent) As T
+        frmBASE.APISupport = True
+        Dim frm As New T()
+        CallByName(frm, "NCDComponent1", CallType.Let, ncd)
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    Private Sub Pump(ByVal ms As Integer)
+        Dim start = Environment.TickCount
+        Do While Environment.TickCount - start < ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub KfxStoredConfigurationReadsBack()
+        Dim server = StartBoard("enhanced")
+        OnUi(Sub()
+                 Dim ncd = Connect(server.Port)
+                 Dim frm = Open(Of frmKFXSetup)(ncd)
+                 Assert.Equal(Board.Configuration, server.Board.Mode)
+                 Assert.Equal({3D, "254", "111", "1"}, {frm.TX4C.Value, frm.M4C1.Text, frm.M4C2.Text, frm.M4C3.Text})
+                 Assert.True(frm.API.Checked)
+                 Assert.False(frm.Changes_Not_Stored_Timer.Enabled)
+                 frm.Set9.PerformClick()
+                 Assert.True(frm.Changes_Not_Stored_Timer.Enabled)
+                 frm.M8O9.Text = "77"
+                 frm.RA.Checked = True
+                 frm.KeyFobButtons.SelectedIndex = 4
+                 frm.LED8.Value = 9
+                 frm.Ref8.Checked = True
+                 frm.btnStoreMemory.PerformClick()
+                 Assert.False(frm.Changes_Not_Stored_Timer.Enabled)
+                 frm.Close()
+                 Assert.Equal(Board.Run, server.Board.Mode)
+                 Assert.Equal(77, server.Board.Eeprom(175))
+
+                 frm = Open(Of frmKFXSetup)(ncd)
+                 Assert.Equal({9D, 9D, "77"}, {frm.TX1C.Value, frm.TX8O.Value, frm.M8O9.Text})
+                 Assert.True(frm.RA.Checked)
+                 Assert.Equal({4, 9}, {frm.KeyFobButtons.SelectedIndex, CInt(frm.LED8.Value)})
+                 Assert.True(frm.Ref8.Checked And frm.Ref1.Checked And Not frm.Ref2.Checked)
+                 frm.Close()
+             End Sub)
+        server.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub KfxCommandBuiltLandsInChannelBoxes()
+        Dim server = StartBoard("enhanced")
+        OnUi(Sub()
+                 Dim frm = Open(Of frmKFXSetup)(Connect(server.Port))
+                 Dim drive As New Timer With {.Interval = 100}
+                 AddHandler drive.Tick, Sub()
+                                            Dim cmd = Application.OpenForms.OfType(Of frmKFX_Commands).FirstOrDefault()
+                                            If cmd Is Nothing Then Return
+                                            drive.Stop()
+                                            cmd.TriggerEvent.SelectedItem = "Turn a Relay On"
+                                            cmd.SetRelay.Value = 5
+                                            cmd.SetBank.Value = 2
+                                            cmd.OK.PerformClick()
+                                        End Sub
+                 drive.Start()
+                 frm.Setup4.PerformClick()
+                 Assert.Equal(3D, frm.TX2O.Value)
+                 Assert.Equal({"254", "113", "2", "0"}, {frm.M2O1.Text, frm.M2O2.Text, frm.M2O3.Text, frm.M2O4.Text})
+                 frm.Close()
+             End Sub)
+        server.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub KfxBarsShowTheInputLevels()
+        Dim server = StartBoard("enhanced")
+        OnUi(Sub()
+                 Dim frm = Open(Of frmKFXSetup)(Connect(server.Port))
+                 Dim bars = {frm.AD1, frm.AD2, frm.AD3, frm.AD4, frm.AD5, frm.AD6, frm.AD7, frm.AD8}
+                 Pump(1200)
+                 Assert.Equal(server.Board.Analog.Select(Function(v) CInt(v)), bars.Select(Function(b) b.Value))
+                 server.Board.Analog = {200, 1, 2, 3, 4, 5, 6, 7}
+                 Pump(1200)
+                 Assert.Equal(server.Board.Analog.Select(Function(v) CInt(v)), bars.Select(Function(b) b.Value))
+                 frm.Close()
+             End Sub)
+        server.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub MirwStoredConfigurationReadsBack()
+        Dim server = StartBoard("enhanced")
+        OnUi(Sub()
+                 Dim ncd = Connect(server.Port)
+                 Dim frm = Open(Of frmMirWSetup)(ncd)
+                 Assert.Equal(Board.Configuration, server.Board.Mode)
+                 Assert.True(frm.API.Checked)
+                 Assert.Equal(1, frm.TXType1.SelectedIndex)
+                 Assert.Equal({2D, 1D}, {frm.BankMonitor.Value, frm.TimeSlotInterval.Value})
+                 frm.RA.Checked = True
+                 frm.TXType1.SelectedIndex = 2
+                 frm.BankMonitor.Value = 4
+                 frm.TimeSlotInterval.Value = 184
+                 frm.TX5C.Value = 4
+                 frm.M5C4.Text = "12"
+                 frm.LED1.Value = 9
+                 frm.Ref2.Checked = True
+                 frm.btnStoreMemory.PerformClick()
+                 frm.Close()
+                 Assert.Equal(12, server.Board.Eeprom(100))
+
+                 frm = Open(Of frmMirWSetup)(ncd)
+                 Assert.True(frm.RA.Checked)
+                 Assert.Equal("Smart Mode", frm.TXType1.Text)
+                 Assert.Equal({4D, 184D, 4D, 9D}, {frm.BankMonitor.Value, frm.TimeSlotInterval.Value, frm.TX5C.Value, frm.LED1.Value})
+                 Assert.Equal("12", frm.M5C4.Text)
+                 Assert.True(frm.Ref2.Checked)
+                 frm.Close()
+             End Sub)
+        server.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub BankSystemOffersOnlyRaw()
+        Dim server = StartBoard("enhanced")
+        server.Board.Eeprom(9) = 10
+        OnUi(Sub()
+                 Dim ncd = Connect(server.Port)
+                 Dim kfx = Open(Of frmKFXSetup)(ncd)
+                 Assert.True(kfx.RAW.Checked And Not kfx.API.Enabled And Not kfx.RA.Enabled)
+                 kfx.Close()
+                 Dim mirw = Open(Of frmMirWSetup)(ncd)
+                 Assert.True(mirw.RAW.Checked And Not mirw.API.Enabled And Not mirw.RA.Enabled)
+                 mirw.Close()
+             End Sub)
+        server.Stop()
+    End Sub
+End Class
