@@ -70,6 +70,7 @@ namespace Controller
                     if (SetOverview(name, n, bytes)) break;
                     if (SetIOSensor(name, n, bytes)) break;
                     if (SetFusion(name, n, bytes)) break;
+                    if (SetAnalog(name, n, bytes)) break;
                     throw new InvalidDataException("unknown profile setting " + name);
             }
         }
@@ -141,6 +142,7 @@ namespace Controller
             byte[] overview = DispatchOverview(c); if (overview != null) return overview;
             byte[] iosensor = DispatchIOSensor(c); if (iosensor != null) return iosensor;
             byte[] fusion = DispatchFusion(c); if (fusion != null) return fusion;
+            byte[] analog = DispatchAnalog(c); if (analog != null) return analog;
             return null;
         }
 
