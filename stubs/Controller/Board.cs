@@ -65,7 +65,11 @@ namespace Controller
                 case "iosensor": IOSensorIdentity = bytes; break;
                 case "iosensorinfo": IOSensorInfo = bytes; break;
                 case "gateway": Gateway = n[0]; break;
-                default: throw new InvalidDataException("unknown profile setting " + name);
+                default:
+                    if (SetE3C(name, n, bytes)) break;
+                    if (SetPeripherals(name, n, bytes)) break;
+                    if (SetTimers(name, n, bytes)) break;
+                    throw new InvalidDataException("unknown profile setting " + name);
             }
         }
 
@@ -131,6 +135,9 @@ namespace Controller
                 if (Is(c, 254, 55, 145)) return new[] { (byte)Gateway };
                 if (Is(c, 254, 55, 146)) return IOSensorInfo;
             }
+            byte[] e3c = DispatchE3C(c); if (e3c != null) return e3c;
+            byte[] peripherals = DispatchPeripherals(c); if (peripherals != null) return peripherals;
+            byte[] timers = DispatchTimers(c); if (timers != null) return timers;
             return null;
         }
 
