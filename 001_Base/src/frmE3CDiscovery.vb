@@ -128,8 +128,9 @@ Public Class frmE3CDiscovery
     End Sub
 
     Private Sub Devices_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Devices.SelectedIndexChanged
-        frmE3C.E3C.Value = 10
-        frmE3C.TextBox3.Text = "10"
+        If Devices.SelectedIndex < 0 Then Return
+        CType(Owner, frmE3C).E3C.Value = Int(Devices.Text.Substring(0, 3))
+        CType(Owner, frmE3C).TextBox3.Text = Int(Devices.Text.Substring(0, 3))
     End Sub
 
     Private Sub frmE3CDiscovery_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
