@@ -71,6 +71,9 @@ namespace Controller
                     if (SetIOSensor(name, n, bytes)) break;
                     if (SetFusion(name, n, bytes)) break;
                     if (SetAnalog(name, n, bytes)) break;
+                    if (SetE3C(name, n, bytes)) break;
+                    if (SetPeripherals(name, n, bytes)) break;
+                    if (SetTimers(name, n, bytes)) break;
                     throw new InvalidDataException("unknown profile setting " + name);
             }
         }
@@ -143,6 +146,9 @@ namespace Controller
             byte[] iosensor = DispatchIOSensor(c); if (iosensor != null) return iosensor;
             byte[] fusion = DispatchFusion(c); if (fusion != null) return fusion;
             byte[] analog = DispatchAnalog(c); if (analog != null) return analog;
+            byte[] e3c = DispatchE3C(c); if (e3c != null) return e3c;
+            byte[] peripherals = DispatchPeripherals(c); if (peripherals != null) return peripherals;
+            byte[] timers = DispatchTimers(c); if (timers != null) return timers;
             return null;
         }
 
