@@ -5,7 +5,6 @@
 using System;
 using System.Collections.Generic;
 using System.Linq;
-using System.Reflection;
 
 namespace Controller
 {
@@ -14,7 +13,7 @@ namespace Controller
         /// <summary>Each counter's bit byte and its value, as E9 65 06 reports them.</summary>
         public byte[] CounterBits = new byte[16];
         public byte[] Counters = new byte[16];
-        /// <summary>The board within radio reach: a copy of this one, made at the first radio frame.</summary>
+        /// <summary>The board within radio reach, of the same profile, made at the first radio frame.</summary>
         private Board neighbour;
 
         private byte[] DispatchOverview(byte[] c)
@@ -54,7 +53,7 @@ namespace Controller
             bool framed = payload != null && data[0] == 170 && data.SequenceEqual(BoardServer.Frame(payload));
             lock (this)
             {
-                if (neighbour == null) neighbour = Copy();
+                if (neighbour == null) neighbour = Load(Profile);
             }
             byte[] answer = neighbour.Execute(framed ? payload : data);
             if (answer == null) return null;
@@ -65,21 +64,6 @@ namespace Controller
             r.AddRange(answer);
             r.Add((byte)(255 - r.Skip(3).Sum(v => v)));
             return r.ToArray();
-        }
-
-        /// <summary>A second board in this one's state; it shares no memory and gives nothing out.</summary>
-        private Board Copy()
-        {
-            var copy = new Board();
-            foreach (FieldInfo f in typeof(Board).GetFields(BindingFlags.Instance | BindingFlags.Public | BindingFlags.NonPublic))
-            {
-                object v = f.GetValue(this);
-                if (v is Delegate || v is Board) continue;
-                if (v is Array) v = ((Array)v).Clone();
-                else if (v is Dictionary<int, byte[]>) v = new Dictionary<int, byte[]>((Dictionary<int, byte[]>)v);
-                f.SetValue(copy, v);
-            }
-            return copy;
         }
     }
 }

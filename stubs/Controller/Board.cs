@@ -34,9 +34,12 @@ namespace Controller
         /// <summary>Where the board sends what it gives out on its own.</summary>
         public Action<byte[]> Output = data => { };
 
+        /// <summary>The profile file the board was loaded from.</summary>
+        public string Profile;
+
         public static Board Load(string path)
         {
-            var board = new Board();
+            var board = new Board { Profile = path };
             foreach (string text in File.ReadAllLines(path))
             {
                 string line = text.Split('#')[0].Trim();
