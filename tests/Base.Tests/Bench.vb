@@ -39,6 +39,34 @@ Public Module Bench
     End Sub
 
     ''' <summary>
+    ''' Runs body on its own STA thread against the stand-in with profile, through a connection as
+    ''' the main window hands it on to its panels, with the API flag set as the main window sets it
+    ''' for these boards.
+    ''' </summary>
+    Public Sub OnBoard(ByVal profile As String, ByVal body As Action(Of Board, NCD.NCDComponent))
+        Dim server = StartBoard(profile)
+        Try
+            OnUi(Sub()
+                     frmBASE.APISupport = True
+                     Dim ncd = Connect(server.Port)
+                     body(server.Board, ncd)
+                     ncd.ClosePort()
+                 End Sub)
+        Finally
+            server.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>Lets the forms' timers and events run until done holds or ms have passed.</summary>
+    Public Sub Pump(ByVal done As Func(Of Boolean), ByVal ms As Integer)
+        Dim start = Environment.TickCount
+        Do Until done() OrElse Environment.TickCount - start > ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>
     ''' The main window, loaded against the stand-in at port as the program loads it after the
     ''' connection dialog. The Shared device flags a previous load set are cleared first.
     ''' </summary>

@@ -8,24 +8,10 @@ Public Class EnhancedPanelsTests
 
     ''' <summary>Runs body against the enhanced board with the main window's API flag set.</summary>
     Private Sub Panel(ByVal body As Action(Of Board, NCD.NCDComponent))
-        Dim server = StartBoard("enhanced")
-        Try
-            OnUi(Sub()
-                     frmBASE.APISupport = True
-                     frmBASE.MirW = False
-                     body(server.Board, Connect(server.Port))
-                 End Sub)
-        Finally
-            server.Stop()
-        End Try
-    End Sub
-
-    Private Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal seconds As Integer = 10)
-        Dim limit = Date.Now.AddSeconds(seconds)
-        Do Until until() OrElse Date.Now > limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        OnBoard("enhanced", Sub(board, ncd)
+                                frmBASE.MirW = False
+                                body(board, ncd)
+                            End Sub)
     End Sub
 
     ''' <summary>Moves a scroll bar as the user does, raising its Scroll event.</summary>
@@ -47,7 +33,7 @@ Public Class EnhancedPanelsTests
                   frm.btnEnableSelectedOnly.PerformClick()
                   Assert.True(board.E3CEnabled)
                   frm.DisableAll.PerformClick()
-                  Pump(Function() Not board.E3CEnabled, 2)
+                  Pump(Function() Not board.E3CEnabled, 2000)
                   Assert.False(board.E3CEnabled)
                   frm.Close()
               End Sub)
@@ -75,7 +61,7 @@ Public Class EnhancedPanelsTests
                   frm.StartE3CDevice.Value = 2
                   frm.StopE3CDevice.Value = 8
                   frm.TestRange.PerformClick()
-                  Pump(Function() frm.txtFail.Text.Contains("2 Failed"))
+                  Pump(Function() frm.txtFail.Text.Contains("2 Failed"), 10000)
                   frm.TestRange.PerformClick()
                   Dim failed = frm.txtFail.Lines.Where(Function(l) l <> "").ToArray()
                   Assert.Equal({"4 Failed", "5 Failed", "6 Failed", "8 Failed", "2 Failed"}, failed)
@@ -146,7 +132,7 @@ Public Class EnhancedPanelsTests
                   Dim frm As New frmAD8_Basic_Limits : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
                   Assert.Equal({0, 1}, {frm.LimitType1.SelectedIndex, frm.LimitType2.SelectedIndex})
                   Assert.Equal({50D, 200D}, {frm.LL1.Value, frm.UL1.Value})
-                  Pump(Function() frm.AD8.Value = 255, 3)
+                  Pump(Function() frm.AD8.Value = 255, 3000)
                   Assert.Equal({32, 255}, {frm.AD2.Value, frm.AD8.Value})
                   frm.LimitType1.SelectedIndex = 1
                   frm.LL1.Value = 250

@@ -2,12 +2,10 @@ Public Class FusionEventTests
 
     <Fact>
     Public Sub CounterEventsAreStoredAndReadBack()
-        Dim server = StartBoard("fusion")
         frmBASE.FirmwareVersionSmall = 8
-        OnUi(Sub()
-                 Dim ncd = Connect(server.Port)
+        OnBoard("fusion", Sub(board, ncd)
                  Dim frm As New frmFusionCounterEvents
-                 Assert.Empty(server.Board.TleeBlocks.Keys.Where(Function(k) k >= 2700))
+                 Assert.Empty(board.TleeBlocks.Keys.Where(Function(k) k >= 2700))
                  frm.ALDAVOComponent1 = ncd
                  frm.DataSource = 3
                  frm.Show()
@@ -18,8 +16,8 @@ Public Class FusionEventTests
                  frm.Event24.SelectedIndex = 254
                  frm.Page2.Checked = True
                  Application.DoEvents()
-                 Assert.Equal(New Byte() {200, 0, 0, 7}, server.Board.TleeBlocks(2703).Take(4).ToArray())
-                 Assert.Equal(254, server.Board.TleeBlocks(2719)(14))
+                 Assert.Equal(New Byte() {200, 0, 0, 7}, board.TleeBlocks(2703).Take(4).ToArray())
+                 Assert.Equal(254, board.TleeBlocks(2719)(14))
                  Assert.Equal(0, frm.CounterA.Value)
                  frm.Close()
 
@@ -33,18 +31,14 @@ Public Class FusionEventTests
                  Assert.Equal(9, frm.CounterD.Value)
                  Assert.Equal(254, frm.Event24.SelectedIndex)
                  frm.Close()
-                 ncd.ClosePort()
              End Sub)
-        server.Stop()
     End Sub
 
     <Fact>
     Public Sub EvaluatorSettingsAreStoredAndReadBackAndItsLiveBitsShown()
-        Dim server = StartBoard("fusion")
         frmBASE.FirmwareVersionSmall = 8
-        server.Board.EvaluatorBits(2) = New Byte() {0, 5}
-        OnUi(Sub()
-                 Dim ncd = Connect(server.Port)
+        OnBoard("fusion", Sub(board, ncd)
+                 board.EvaluatorBits(2) = New Byte() {0, 5}
                  Dim frm As New frmSetupEvaluationParametersDigitalTLEE
                  frm.NCDComponent1 = ncd
                  frm.Evaluator = 2
@@ -53,13 +47,13 @@ Public Class FusionEventTests
                  Assert.True(frm.EvalOFF.Checked)
                  Assert.False(frm.Sets.Visible)
                  frm.EvalON.Checked = True
-                 Assert.Equal(1, server.Board.Extended(296 + 64))
+                 Assert.Equal(1, board.Extended(296 + 64))
                  frm.GEA2.SelectedIndex = 3
                  frm.MatchValue2.Value = 77
                  frm.EventBG2_OFF_B7.SelectedIndex = 12
-                 Assert.Equal(3, server.Board.Extended(315 + 64 + 1))
-                 Assert.Equal(77, server.Board.TleeBlocks(2618)(2))
-                 Assert.Equal(12, server.Board.TleeBlocks(2634)(15))
+                 Assert.Equal(3, board.Extended(315 + 64 + 1))
+                 Assert.Equal(77, board.TleeBlocks(2618)(2))
+                 Assert.Equal(12, board.TleeBlocks(2634)(15))
                  Dim until = Now.AddSeconds(3)
                  While frm.TextBox1.Text <> "5" AndAlso Now < until
                      Application.DoEvents()
@@ -77,9 +71,7 @@ Public Class FusionEventTests
                  Assert.Equal(77, frm.MatchValue2.Value)
                  Assert.Equal(12, frm.EventBG2_OFF_B7.SelectedIndex)
                  frm.Close()
-                 ncd.ClosePort()
              End Sub)
-        server.Stop()
     End Sub
 
     ''' <summary>Looks at the next form shown (a dialog) once it is up, then closes it.</summary>
@@ -96,12 +88,10 @@ Public Class FusionEventTests
 
     <Fact>
     Public Sub TheEventControllerOpensTheEvaluatorChosenAndTheCounterNumbersOpenTheirEvents()
-        Dim server = StartBoard("fusion")
         frmBASE.FirmwareVersionSmall = 8
         Dim evaluator As frmSetupEvaluationParametersDigitalTLEE = Nothing
         Dim events As frmFusionCounterEvents = Nothing
-        OnUi(Sub()
-                 Dim ncd = Connect(server.Port)
+        OnBoard("fusion", Sub(board, ncd)
                  Dim frm As New frmTaralistIIB_Fusion
                  frm.NCDComponent1 = ncd
                  frm.Show()
@@ -117,9 +107,7 @@ Public Class FusionEventTests
                  frm.Close()
                  Assert.Same(ncd, evaluator.NCDComponent1)
                  Assert.Same(ncd, events.ALDAVOComponent1)
-                 ncd.ClosePort()
              End Sub)
-        server.Stop()
         Assert.Equal(2, evaluator.Evaluator)
         Assert.Equal(3, events.DataSource)
         Assert.StartsWith("Counter 4 Events", events.CounterSelection.Text)

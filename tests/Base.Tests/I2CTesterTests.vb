@@ -2,21 +2,14 @@ Public Class I2CTesterTests
 
     ''' <summary>The tester as frmBASE opens it on a Fusion in API mode, against the Fusion stand-in.</summary>
     Private Sub WithTester(ByVal body As Action(Of frmI2CDeviceTester, Board))
-        Dim server = StartBoard("fusion")
-        Try
-            OnUi(Sub()
-                     frmBASE.APISupport = True
-                     Dim tester As New frmI2CDeviceTester
-                     tester.NCDComponent1 = Connect(server.Port)
-                     tester.Show()
-                     Application.DoEvents()
-                     body(tester, server.Board)
-                     tester.NCDComponent1.ClosePort()
-                     tester.Close()
-                 End Sub)
-        Finally
-            server.Stop()
-        End Try
+        OnBoard("fusion", Sub(board, ncd)
+                              Dim tester As New frmI2CDeviceTester
+                              tester.NCDComponent1 = ncd
+                              tester.Show()
+                              Application.DoEvents()
+                              body(tester, board)
+                              tester.Close()
+                          End Sub)
     End Sub
 
     ''' <summary>Selects a device in the tree and runs body in the dialog it opens, then closes that.</summary>

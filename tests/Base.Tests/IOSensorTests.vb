@@ -1,20 +1,8 @@
 Public Class IOSensorTests
 
-    ''' <summary>Runs body against the IOSensor profile with the connection the main window would hand on.</summary>
-    Private Sub OnIOSensor(ByVal body As Action(Of Board, NCD.NCDComponent))
-        Dim server = StartBoard("iosensor")
-        OnUi(Sub()
-                 frmBASE.APISupport = True
-                 Dim ncd = Connect(server.Port)
-                 body(server.Board, ncd)
-                 ncd.ClosePort()
-             End Sub)
-        server.Stop()
-    End Sub
-
     <Fact>
     Public Sub StartupEntriesAreStoredAndReadBack()
-        OnIOSensor(Sub(board, ncd)
+        OnBoard("iosensor", Sub(board, ncd)
                        Dim frm As New StartupConfiguration : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
                        frm.LengthA.Value = 3 : frm.ByteA1.Value = 160 : frm.ByteH7.Value = 77
                        frm.Baud.SelectedIndex = 4 : frm.UI.SelectedIndex = 0 : frm.CPUPriority.Value = 9
@@ -55,7 +43,7 @@ Public Class IOSensorTests
 
     <Fact>
     Public Sub CalibrationIsWrittenAndReadBackThroughTheMonitor()
-        OnIOSensor(Sub(board, ncd)
+        OnBoard("iosensor", Sub(board, ncd)
                        CType(board.I2C(42), Board.AcCurrentMonitor).Calibration = {401, 402, 403, 404, 405, 1000}
                        Calibrate(ncd, 6, Sub(cal)
                                              Assert.Equal(84D, cal.DeviceAddress)
@@ -72,7 +60,7 @@ Public Class IOSensorTests
 
     <Fact>
     Public Sub MonitorWithFewerChannelsShowsOnlyThose()
-        OnIOSensor(Sub(board, ncd)
+        OnBoard("iosensor", Sub(board, ncd)
                        CType(board.I2C(42), Board.AcCurrentMonitor).Calibration = {500, 501}
                        Calibrate(ncd, 2, Sub(cal) Assert.Equal(New Decimal() {500, 501, 440}, {cal.CAL1.Value, cal.CAL2.Value, cal.CAL3.Value}))
                    End Sub)

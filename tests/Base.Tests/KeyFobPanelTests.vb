@@ -2,7 +2,6 @@
 Public Class KeyFobPanelTests
 
     Private Function Open(Of T As {Form, New})(ByVal ncd As NCD.NCDComponent) As T
-        frmBASE.APISupport = True
         Dim frm As New T()
         CallByName(frm, "NCDComponent1", CallType.Let, ncd)
         frm.Show()
@@ -10,21 +9,11 @@ Public Class KeyFobPanelTests
         Return frm
     End Function
 
-    Private Sub Pump(ByVal ms As Integer)
-        Dim start = Environment.TickCount
-        Do While Environment.TickCount - start < ms
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub KfxStoredConfigurationReadsBack()
-        Dim server = StartBoard("enhanced")
-        OnUi(Sub()
-                 Dim ncd = Connect(server.Port)
+        OnBoard("enhanced", Sub(board, ncd)
                  Dim frm = Open(Of frmKFXSetup)(ncd)
-                 Assert.Equal(Board.Configuration, server.Board.Mode)
+                 Assert.Equal(Board.Configuration, board.Mode)
                  Assert.Equal({3D, "254", "111", "1"}, {frm.TX4C.Value, frm.M4C1.Text, frm.M4C2.Text, frm.M4C3.Text})
                  Assert.True(frm.API.Checked)
                  Assert.False(frm.Changes_Not_Stored_Timer.Enabled)
@@ -38,8 +27,8 @@ Public Class KeyFobPanelTests
                  frm.btnStoreMemory.PerformClick()
                  Assert.False(frm.Changes_Not_Stored_Timer.Enabled)
                  frm.Close()
-                 Assert.Equal(Board.Run, server.Board.Mode)
-                 Assert.Equal(77, server.Board.Eeprom(175))
+                 Assert.Equal(Board.Run, board.Mode)
+                 Assert.Equal(77, board.Eeprom(175))
 
                  frm = Open(Of frmKFXSetup)(ncd)
                  Assert.Equal({9D, 9D, "77"}, {frm.TX1C.Value, frm.TX8O.Value, frm.M8O9.Text})
@@ -48,14 +37,12 @@ Public Class KeyFobPanelTests
                  Assert.True(frm.Ref8.Checked And frm.Ref1.Checked And Not frm.Ref2.Checked)
                  frm.Close()
              End Sub)
-        server.Stop()
     End Sub
 
     <Fact>
     Public Sub KfxCommandBuiltLandsInChannelBoxes()
-        Dim server = StartBoard("enhanced")
-        OnUi(Sub()
-                 Dim frm = Open(Of frmKFXSetup)(Connect(server.Port))
+        OnBoard("enhanced", Sub(board, ncd)
+                 Dim frm = Open(Of frmKFXSetup)(ncd)
                  Dim drive As New Timer With {.Interval = 100}
                  AddHandler drive.Tick, Sub()
                                             Dim cmd = Application.OpenForms.OfType(Of frmKFX_Commands).FirstOrDefault()
@@ -72,32 +59,27 @@ Public Class KeyFobPanelTests
                  Assert.Equal({"254", "113", "2", "0"}, {frm.M2O1.Text, frm.M2O2.Text, frm.M2O3.Text, frm.M2O4.Text})
                  frm.Close()
              End Sub)
-        server.Stop()
     End Sub
 
     <Fact>
     Public Sub KfxBarsShowTheInputLevels()
-        Dim server = StartBoard("enhanced")
-        OnUi(Sub()
-                 Dim frm = Open(Of frmKFXSetup)(Connect(server.Port))
+        OnBoard("enhanced", Sub(board, ncd)
+                 Dim frm = Open(Of frmKFXSetup)(ncd)
                  Dim bars = {frm.AD1, frm.AD2, frm.AD3, frm.AD4, frm.AD5, frm.AD6, frm.AD7, frm.AD8}
-                 Pump(1200)
-                 Assert.Equal(server.Board.Analog.Select(Function(v) CInt(v)), bars.Select(Function(b) b.Value))
-                 server.Board.Analog = {200, 1, 2, 3, 4, 5, 6, 7}
-                 Pump(1200)
-                 Assert.Equal(server.Board.Analog.Select(Function(v) CInt(v)), bars.Select(Function(b) b.Value))
+                 Pump(Function() False, 1200)
+                 Assert.Equal(board.Analog.Select(Function(v) CInt(v)), bars.Select(Function(b) b.Value))
+                 board.Analog = {200, 1, 2, 3, 4, 5, 6, 7}
+                 Pump(Function() False, 1200)
+                 Assert.Equal(board.Analog.Select(Function(v) CInt(v)), bars.Select(Function(b) b.Value))
                  frm.Close()
              End Sub)
-        server.Stop()
     End Sub
 
     <Fact>
     Public Sub MirwStoredConfigurationReadsBack()
-        Dim server = StartBoard("enhanced")
-        OnUi(Sub()
-                 Dim ncd = Connect(server.Port)
+        OnBoard("enhanced", Sub(board, ncd)
                  Dim frm = Open(Of frmMirWSetup)(ncd)
-                 Assert.Equal(Board.Configuration, server.Board.Mode)
+                 Assert.Equal(Board.Configuration, board.Mode)
                  Assert.True(frm.API.Checked)
                  Assert.Equal(1, frm.TXType1.SelectedIndex)
                  Assert.Equal({2D, 1D}, {frm.BankMonitor.Value, frm.TimeSlotInterval.Value})
@@ -111,7 +93,7 @@ Public Class KeyFobPanelTests
                  frm.Ref2.Checked = True
                  frm.btnStoreMemory.PerformClick()
                  frm.Close()
-                 Assert.Equal(12, server.Board.Eeprom(100))
+                 Assert.Equal(12, board.Eeprom(100))
 
                  frm = Open(Of frmMirWSetup)(ncd)
                  Assert.True(frm.RA.Checked)
@@ -121,15 +103,12 @@ Public Class KeyFobPanelTests
                  Assert.True(frm.Ref2.Checked)
                  frm.Close()
              End Sub)
-        server.Stop()
     End Sub
 
     <Fact>
     Public Sub BankSystemOffersOnlyRaw()
-        Dim server = StartBoard("enhanced")
-        server.Board.Eeprom(9) = 10
-        OnUi(Sub()
-                 Dim ncd = Connect(server.Port)
+        OnBoard("enhanced", Sub(board, ncd)
+                 board.Eeprom(9) = 10
                  Dim kfx = Open(Of frmKFXSetup)(ncd)
                  Assert.True(kfx.RAW.Checked And Not kfx.API.Enabled And Not kfx.RA.Enabled)
                  kfx.Close()
@@ -137,6 +116,5 @@ Public Class KeyFobPanelTests
                  Assert.True(mirw.RAW.Checked And Not mirw.API.Enabled And Not mirw.RA.Enabled)
                  mirw.Close()
              End Sub)
-        server.Stop()
     End Sub
 End Class

@@ -2,11 +2,10 @@ Public Class OverviewTests
 
     <Fact>
     Public Sub OverviewShowsTheCountersAndKeepsThemCurrent()
-        Dim server = StartBoard("fusion")
-        OnUi(Sub()
+        OnBoard("fusion", Sub(board, ncd)
                  frmBASE.FirmwareVersionSmall = 8
                  Dim frm As New frmoverview
-                 frm.NCDComponent1 = Connect(server.Port)
+                 frm.NCDComponent1 = ncd
                  frm.Show()
                  Application.DoEvents()
                  Assert.Equal(255, frm.TriggerEvent.Items.Count)
@@ -15,31 +14,26 @@ Public Class OverviewTests
                  Assert.Equal("1", frm.Counter3Bit2.Text)
                  Assert.Equal(Drawing.Color.Red, frm.Counter16Bit7.BackColor)
                  Assert.Equal("0", frm.Counter3Bit1.Text)
-                 server.Board.Counters(1) = 7
-                 Dim until = Now.AddSeconds(3)
-                 While frm.Counter2Value.Text <> "7" AndAlso Now < until
-                     Application.DoEvents()
-                 End While
+                 board.Counters(1) = 7
+                 Pump(Function() frm.Counter2Value.Text = "7", 3000)
                  Assert.Equal("7", frm.Counter2Value.Text)
                  frm.Close()
                  Assert.False(frm.Timer1.Enabled)
              End Sub)
-        server.Stop()
     End Sub
 
     <Fact>
     Public Sub ViewerWritesABlockAndReadsItBack()
-        Dim server = StartBoard("fusion")
-        OnUi(Sub()
+        OnBoard("fusion", Sub(board, ncd)
                  Dim frm As New frmTLEEBlockViewer
-                 frm.NCDComponent1 = Connect(server.Port)
+                 frm.NCDComponent1 = ncd
                  frm.Show()
                  frm.Block.Value = 2700
                  frm.Value3.Text = "30"
                  frm.Value15.Text = "150"
                  frm.btnWrite.PerformClick()
                  Threading.Thread.Sleep(100)
-                 Assert.Equal(150, server.Board.TleeBlocks(2700)(15))
+                 Assert.Equal(150, board.TleeBlocks(2700)(15))
                  frm.Value3.Text = ""
                  frm.Value15.Text = ""
                  frm.btnRead.PerformClick()
@@ -48,15 +42,13 @@ Public Class OverviewTests
                  Assert.Equal("0", frm.Value0.Text)
                  frm.Close()
              End Sub)
-        server.Stop()
     End Sub
 
     <Fact>
     Public Sub TunnelledCommandIsAnsweredByTheNeighbour()
-        Dim server = StartBoard("fusion")
-        OnUi(Sub()
+        OnBoard("fusion", Sub(board, ncd)
                  Dim frm As New frmTunnel
-                 frm.NCDComponent1 = Connect(server.Port)
+                 frm.NCDComponent1 = ncd
                  frm.Show()
                  frm.Address.Text = "0 19 162 0 64 161 178 195"
                  frm.TXData.Text = "254 53 240 7"
@@ -65,6 +57,5 @@ Public Class OverviewTests
                  Assert.Equal("0 8 0 3 128 129 160 0", frm.RXData.Text)
                  frm.Close()
              End Sub)
-        server.Stop()
     End Sub
 End Class
