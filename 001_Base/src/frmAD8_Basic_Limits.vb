@@ -632,7 +632,7 @@ Public Class frmAD8_Basic_Limits
 
 
     Private Sub LimitType1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitType1.SelectedIndexChanged, LimitType2.SelectedIndexChanged, LimitType3.SelectedIndexChanged, LimitType4.SelectedIndexChanged, LimitType5.SelectedIndexChanged, LimitType6.SelectedIndexChanged, LimitType7.SelectedIndexChanged, LimitType8.SelectedIndexChanged
-
+        LimitRules()
     End Sub
 
     Private Sub LL1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LL1.ValueChanged, LL2.ValueChanged, LL3.ValueChanged, LL4.ValueChanged, LL5.ValueChanged, LL6.ValueChanged, LL7.ValueChanged, LL8.ValueChanged

@@ -530,7 +530,7 @@ Partial Class frmMCP23017_I2CR32X
         'CheckBox13
         '
         Me.CheckBox13.AutoSize = True
-        Me.CheckBox13.Location = New System.Drawing.Point(292, 43)
+        Me.CheckBox13.Location = New System.Drawing.Point(236, 43)
         Me.CheckBox13.Name = "CheckBox13"
         Me.CheckBox13.Size = New System.Drawing.Size(46, 20)
         Me.CheckBox13.TabIndex = 519
@@ -541,7 +541,7 @@ Partial Class frmMCP23017_I2CR32X
         'CheckBox14
         '
         Me.CheckBox14.AutoSize = True
-        Me.CheckBox14.Location = New System.Drawing.Point(236, 43)
+        Me.CheckBox14.Location = New System.Drawing.Point(292, 43)
         Me.CheckBox14.Name = "CheckBox14"
         Me.CheckBox14.Size = New System.Drawing.Size(46, 20)
         Me.CheckBox14.TabIndex = 518

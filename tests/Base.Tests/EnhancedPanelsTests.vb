@@ -2,13 +2,14 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The E3C, potentiometer, scratchpad, AD8 limit and timer calibration panels of an enhanced ProXR
-''' controller, against the enhanced profile.
+''' controller, against the enhanced profile; the AD8 limits against the mirw profile, where the
+''' main window opens them (bit 32 of feature byte E).
 ''' </summary>
 Public Class EnhancedPanelsTests
 
-    ''' <summary>Runs body against the enhanced board with the main window's API flag set.</summary>
-    Private Sub Panel(ByVal body As Action(Of Board, NCD.NCDComponent))
-        OnBoard("enhanced", Sub(board, ncd)
+    ''' <summary>Runs body against the board of profile with the main window's API flag set.</summary>
+    Private Sub Panel(ByVal body As Action(Of Board, NCD.NCDComponent), Optional ByVal profile As String = "enhanced")
+        OnBoard(profile, Sub(board, ncd)
                                 frmBASE.MirW = False
                                 body(board, ncd)
                             End Sub)
@@ -134,8 +135,8 @@ Public Class EnhancedPanelsTests
                   Assert.Equal({50D, 200D}, {frm.LL1.Value, frm.UL1.Value})
                   Pump(Function() frm.AD8.Value = 255, 3000)
                   Assert.Equal({32, 255}, {frm.AD2.Value, frm.AD8.Value})
-                  frm.LimitType1.SelectedIndex = 1
                   frm.LL1.Value = 250
+                  frm.LimitType1.SelectedIndex = 1
                   Assert.Equal(199D, frm.LL1.Value)
                   frm.UL3.Value = 7
                   frm.StoreSettings.PerformClick()
@@ -146,7 +147,7 @@ Public Class EnhancedPanelsTests
                   Assert.Equal({199D, 7D}, {again.LL1.Value, again.UL3.Value})
                   Assert.Equal({1, 199, 7}, {CInt(board.Eeprom(192)), board.Eeprom(200), board.Eeprom(210)})
                   again.Close()
-              End Sub)
+              End Sub, "mirw")
     End Sub
 
     <Fact>

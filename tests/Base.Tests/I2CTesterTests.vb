@@ -71,6 +71,9 @@ Public Class I2CTesterTests
                        Assert.Equal(New Byte() {0, 0}, chip2.Registers.Take(2))
                        Click(r32.CheckBox3)
                        Assert.Equal(4, chip1.Registers(&H12))
+                       Dim r5 = r32.GroupBox5.Controls.OfType(Of Label)().Single(Function(l) l.Text = "R5")
+                       Click(r32.GroupBox5.Controls.OfType(Of CheckBox)().Single(Function(b) System.Math.Abs(b.Left - r5.Left) < 10))
+                       Assert.Equal(&H10, chip1.Registers(&H13))
                        r32.btnAllOn4.PerformClick()
                        Assert.Equal(&HFF, chip2.Registers(&H13))
                        chip2.Registers(&H12) = &H81

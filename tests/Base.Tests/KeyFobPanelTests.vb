@@ -1,4 +1,4 @@
-''' <summary>The KFX and MirW configuration panels against the enhanced board.</summary>
+''' <summary>The KFX panel against the enhanced board and the MirW panel against the mirw board.</summary>
 Public Class KeyFobPanelTests
 
     Private Function Open(Of T As {Form, New})(ByVal ncd As NCD.NCDComponent) As T
@@ -77,7 +77,7 @@ Public Class KeyFobPanelTests
 
     <Fact>
     Public Sub MirwStoredConfigurationReadsBack()
-        OnBoard("enhanced", Sub(board, ncd)
+        OnBoard("mirw", Sub(board, ncd)
                  Dim frm = Open(Of frmMirWSetup)(ncd)
                  Assert.Equal(Board.Configuration, board.Mode)
                  Assert.True(frm.API.Checked)
@@ -112,6 +112,9 @@ Public Class KeyFobPanelTests
                  Dim kfx = Open(Of frmKFXSetup)(ncd)
                  Assert.True(kfx.RAW.Checked And Not kfx.API.Enabled And Not kfx.RA.Enabled)
                  kfx.Close()
+             End Sub)
+        OnBoard("mirw", Sub(board, ncd)
+                 board.Eeprom(9) = 10
                  Dim mirw = Open(Of frmMirWSetup)(ncd)
                  Assert.True(mirw.RAW.Checked And Not mirw.API.Enabled And Not mirw.RA.Enabled)
                  mirw.Close()

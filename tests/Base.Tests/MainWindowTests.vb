@@ -28,6 +28,7 @@ Public Class MainWindowTests
     Public Sub EnhancedProXRListsItsFeaturesInApiMode()
         WithMain("enhanced", Sub(main, board)
                                  Assert.Contains("KFX Series Configuration Control Panel", Items(main))
+                                 Assert.DoesNotContain("MirW Series Configuration Control Panel", Items(main))
                                  Assert.Contains("E3C Device Networking Command Set", Items(main))
                                  Assert.Contains("Device Firmware Version: 3.5", main.Text)
                                  Assert.True(main.UseAPI.Checked)
