@@ -1,6 +1,6 @@
 // Stand-in for the controller board: its state and the commands it answers. Every answer is
 // computed from the state, and writes change it. Load reads a profile: one setting a line, a name
-// then decimal numbers, '#' starts a comment.
+// then decimal numbers (or "include" and another profile's file name), '#' starts a comment.
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -40,16 +40,27 @@ namespace Controller
         public static Board Load(string path)
         {
             var board = new Board { Profile = path };
+            board.Read(path);
+            return board;
+        }
+
+        /// <summary>Applies a profile's settings; "include FILE" first applies another profile beside it.</summary>
+        private void Read(string path)
+        {
             foreach (string text in File.ReadAllLines(path))
             {
                 string line = text.Split('#')[0].Trim();
                 if (line.Length == 0) continue;
                 string[] words = line.Split((char[])null, StringSplitOptions.RemoveEmptyEntries);
+                if (words[0] == "include")
+                {
+                    Read(Path.Combine(Path.GetDirectoryName(path), words[1]));
+                    continue;
+                }
                 int[] n = words.Skip(1).Select(int.Parse).ToArray();
                 byte[] bytes = n.Select(v => (byte)v).ToArray();
-                board.Set(words[0], n, bytes);
+                Set(words[0], n, bytes);
             }
-            return board;
         }
 
         private void Set(string name, int[] n, byte[] bytes)
