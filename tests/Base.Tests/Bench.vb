@@ -86,6 +86,44 @@ Public Module Bench
         Return main
     End Function
 
+    ''' <summary>A panel of type T opened on the connection ncd, as the main window opens its panels.</summary>
+    Public Function Open(Of T As {Form, New})(ByVal ncd As NCD.NCDComponent) As T
+        Dim frm As New T()
+        CallByName(frm, "NCDComponent1", CallType.Let, ncd)
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>Clicks a control as the user does, raising its Click event.</summary>
+    Public Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs show, which opens a dialog of type T; once the dialog is up, runs look in it, then closes
+    ''' it unless look has answered it. A failure in look is thrown when show returns.
+    ''' </summary>
+    Public Sub WithDialog(Of T As Form)(ByVal show As Action, ByVal look As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim poll As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler poll.Tick, Sub()
+                                  Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal)
+                                  If dialog Is Nothing Then Return
+                                  poll.Stop()
+                                  Try
+                                      look(dialog)
+                                  Catch ex As Exception
+                                      failure = ex
+                                  End Try
+                                  If dialog.DialogResult = DialogResult.None Then dialog.Close()
+                              End Sub
+        poll.Start()
+        show()
+        poll.Dispose()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
     Public Function Items(ByVal main As frmBASE) As List(Of String)
         Return main.Commands.Items.Cast(Of Object).Select(Function(i) i.ToString).ToList()
     End Function

@@ -24,7 +24,7 @@ Public Class EnhancedPanelsTests
     <Fact>
     Public Sub E3CShowsTheNumberEnablesOneDeviceAndDisablesAll()
         Panel(Sub(board, ncd)
-                  Dim frm As New frmE3C : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                  Dim frm = Open(Of frmE3C)(ncd)
                   Assert.Equal("7", frm.TextBox3.Text)
                   frm.chkE3CHint.Checked = True
                   frm.E3C.Value = 12
@@ -43,7 +43,7 @@ Public Class EnhancedPanelsTests
     <Fact>
     Public Sub DiscoveryListsTheNetworkAndTestsARange()
         Panel(Sub(board, ncd)
-                  Dim e3c As New frmE3C : e3c.NCDComponent1 = ncd : e3c.Show() : Application.DoEvents()
+                  Dim e3c = Open(Of frmE3C)(ncd)
                   Dim frm As New frmE3CDiscovery : frm.NCDComponent1 = ncd : frm.Show(e3c) : Application.DoEvents()
                   Dim cancel As New Timer With {.Interval = 1500}
                   AddHandler cancel.Tick, Sub()
@@ -76,7 +76,7 @@ Public Class EnhancedPanelsTests
     <Fact>
     Public Sub PotentiometerIsSetStoredAndLoaded()
         Panel(Sub(board, ncd)
-                  Dim frm As New frmPOT : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                  Dim frm = Open(Of frmPOT)(ncd)
                   Scroll(frm.PotSelect, 2)
                   Scroll(frm.PotValue, 77)
                   Assert.Equal(77, board.Pots(2))
@@ -97,7 +97,7 @@ Public Class EnhancedPanelsTests
     <Fact>
     Public Sub ScratchpadIsReadAndWrittenInDecimalAndHex()
         Panel(Sub(board, ncd)
-                  Dim frm As New frmDeviceMemory : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                  Dim frm = Open(Of frmDeviceMemory)(ncd)
                   Assert.Equal("3", frm.PubMem3.Text)
                   frm.PubMem3.Text = "200"
                   frm.btnStoreMemory.PerformClick()
@@ -119,7 +119,7 @@ Public Class EnhancedPanelsTests
         Panel(Sub(board, ncd)
                   board.Eeprom(0) = 2
                   board.Mode = Controller.Board.Configuration
-                  Dim frm As New frmDeviceMemory : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                  Dim frm = Open(Of frmDeviceMemory)(ncd)
                   frm.PubMem8.Text = "42"
                   frm.btnStoreMemory.PerformClick()
                   Assert.Equal(42, board.Scratchpad(7))
@@ -130,7 +130,7 @@ Public Class EnhancedPanelsTests
     <Fact>
     Public Sub AD8LimitsAreStoredAndReadBackAndInputsShowLive()
         Panel(Sub(board, ncd)
-                  Dim frm As New frmAD8_Basic_Limits : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                  Dim frm = Open(Of frmAD8_Basic_Limits)(ncd)
                   Assert.Equal({0, 1}, {frm.LimitType1.SelectedIndex, frm.LimitType2.SelectedIndex})
                   Assert.Equal({50D, 200D}, {frm.LL1.Value, frm.UL1.Value})
                   Pump(Function() frm.AD8.Value = 255, 3000)
@@ -142,7 +142,7 @@ Public Class EnhancedPanelsTests
                   frm.StoreSettings.PerformClick()
                   frm.Close()
 
-                  Dim again As New frmAD8_Basic_Limits : again.NCDComponent1 = ncd : again.Show() : Application.DoEvents()
+                  Dim again = Open(Of frmAD8_Basic_Limits)(ncd)
                   Assert.Equal(1, again.LimitType1.SelectedIndex)
                   Assert.Equal({199D, 7D}, {again.LL1.Value, again.UL3.Value})
                   Assert.Equal({1, 199, 7}, {CInt(board.Eeprom(192)), board.Eeprom(200), board.Eeprom(210)})
@@ -153,7 +153,7 @@ Public Class EnhancedPanelsTests
     <Fact>
     Public Sub CalibrationIsSetAndReadBackAndTimersAreMeasured()
         Panel(Sub(board, ncd)
-                  Dim frm As New frmTimerCalibration : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                  Dim frm = Open(Of frmTimerCalibration)(ncd)
                   Assert.Equal("10000", frm.TextBox3.Text)
                   ' A five second test lasts one second at a fifth of the board's clock rate.
                   frm.TimeCalSlider.Value = 2000

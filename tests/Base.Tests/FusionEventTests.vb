@@ -54,10 +54,7 @@ Public Class FusionEventTests
                  Assert.Equal(3, board.Extended(315 + 64 + 1))
                  Assert.Equal(77, board.TleeBlocks(2618)(2))
                  Assert.Equal(12, board.TleeBlocks(2634)(15))
-                 Dim until = Now.AddSeconds(3)
-                 While frm.TextBox1.Text <> "5" AndAlso Now < until
-                     Application.DoEvents()
-                 End While
+                 Pump(Function() frm.TextBox1.Text = "5", 3000)
                  Assert.Equal({"1", "0", "1", "0"}, {frm.B0L.Text, frm.B1L.Text, frm.B2L.Text, frm.B7L.Text})
                  frm.Close()
 
@@ -74,18 +71,6 @@ Public Class FusionEventTests
              End Sub)
     End Sub
 
-    ''' <summary>Looks at the next form shown (a dialog) once it is up, then closes it.</summary>
-    Private Sub WhenShown(ByVal look As Action(Of Form))
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               Dim f = Application.OpenForms(Application.OpenForms.Count - 1)
-                               look(f)
-                               f.Close()
-                           End Sub
-        t.Start()
-    End Sub
-
     <Fact>
     Public Sub TheEventControllerOpensTheEvaluatorChosenAndTheCounterNumbersOpenTheirEvents()
         frmBASE.FirmwareVersionSmall = 8
@@ -96,14 +81,9 @@ Public Class FusionEventTests
                  frm.NCDComponent1 = ncd
                  frm.Show()
                  frm.EvaluatorNumber.Value = 3
-                 WhenShown(Sub(f) evaluator = f)
-                 frm.btnEvaluator.PerformClick()
-                 WhenShown(Sub(counters)
-                               WhenShown(Sub(f) events = f)
-                               Dim number = DirectCast(counters, frmFusionCounters).Label35
-                               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(number, {EventArgs.Empty})
-                           End Sub)
-                 frm.btnCounters.PerformClick()
+                 WithDialog(Of frmSetupEvaluationParametersDigitalTLEE)(Sub() frm.btnEvaluator.PerformClick(), Sub(f) evaluator = f)
+                 WithDialog(Of frmFusionCounters)(Sub() frm.btnCounters.PerformClick(),
+                                                  Sub(counters) WithDialog(Of frmFusionCounterEvents)(Sub() Click(counters.Label35), Sub(f) events = f))
                  frm.Close()
                  Assert.Same(ncd, evaluator.NCDComponent1)
                  Assert.Same(ncd, events.ALDAVOComponent1)

@@ -14,21 +14,8 @@ Public Class I2CTesterTests
 
     ''' <summary>Selects a device in the tree and runs body in the dialog it opens, then closes that.</summary>
     Private Sub Choose(ByVal tester As frmI2CDeviceTester, ByVal device As String, ByVal body As Action(Of Form))
-        Dim handler As EventHandler = Nothing
-        handler = Sub()
-                      Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
-                      If dialog Is Nothing Then Return
-                      RemoveHandler Application.Idle, handler
-                      body(dialog)
-                      dialog.Close()
-                  End Sub
-        AddHandler Application.Idle, handler
         tester.Samples.SelectedNode = Nothing
-        tester.Samples.SelectedNode = tester.Samples.Nodes.Find(device, True).First()
-    End Sub
-
-    Private Sub Click(ByVal box As CheckBox)
-        box.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
+        WithDialog(Sub() tester.Samples.SelectedNode = tester.Samples.Nodes.Find(device, True).First(), body)
     End Sub
 
     <Fact>

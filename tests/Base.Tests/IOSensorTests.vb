@@ -3,7 +3,7 @@ Public Class IOSensorTests
     <Fact>
     Public Sub StartupEntriesAreStoredAndReadBack()
         OnBoard("iosensor", Sub(board, ncd)
-                       Dim frm As New StartupConfiguration : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                       Dim frm = Open(Of StartupConfiguration)(ncd)
                        frm.LengthA.Value = 3 : frm.ByteA1.Value = 160 : frm.ByteH7.Value = 77
                        frm.Baud.SelectedIndex = 4 : frm.UI.SelectedIndex = 0 : frm.CPUPriority.Value = 9
                        frm.SaveSettings.PerformClick()
@@ -11,7 +11,7 @@ Public Class IOSensorTests
                        Assert.Equal(New Byte() {3, 160}, board.Eeprom.Take(2).ToArray())
                        Assert.Equal(New Byte() {4, 0, 9}, board.Eeprom.Skip(240).Take(3).ToArray())
                        board.Eeprom(241) = 1
-                       frm = New StartupConfiguration : frm.NCDComponent1 = ncd : frm.Show() : Application.DoEvents()
+                       frm = Open(Of StartupConfiguration)(ncd)
                        Assert.Equal(New Decimal() {3, 160, 77, 9}, {frm.LengthA.Value, frm.ByteA1.Value, frm.ByteH7.Value, frm.CPUPriority.Value})
                        Assert.Equal(4, frm.Baud.SelectedIndex)
                        Assert.True(frm.ByteA1.Hexadecimal)
@@ -21,24 +21,10 @@ Public Class IOSensorTests
 
     ''' <summary>Opens the calibration through the monitoring form and runs check in it while its dialog is up.</summary>
     Private Sub Calibrate(ByVal ncd As NCD.NCDComponent, ByVal channels As Integer, ByVal check As Action(Of ACCurrentCalibration))
-        Dim mon As New ACCurrentMonitoring : mon.NCDComponent1 = ncd : mon.Show() : Application.DoEvents()
+        Dim mon = Open(Of ACCurrentMonitoring)(ncd)
         mon.Channels.Value = channels
-        Dim failure As Exception = Nothing
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               Dim cal = Application.OpenForms.OfType(Of ACCurrentCalibration).Last()
-                               Try
-                                   check(cal)
-                               Catch ex As Exception
-                                   failure = ex
-                               End Try
-                               cal.Close()
-                           End Sub
-        t.Start()
-        mon.Calibrate.PerformClick()
+        WithDialog(Sub() mon.Calibrate.PerformClick(), check)
         mon.Close()
-        If failure IsNot Nothing Then Throw failure
     End Sub
 
     <Fact>

@@ -1,14 +1,6 @@
 ''' <summary>The KFX panel against the enhanced board and the MirW panel against the mirw board.</summary>
 Public Class KeyFobPanelTests
 
-    Private Function Open(Of T As {Form, New})(ByVal ncd As NCD.NCDComponent) As T
-        Dim frm As New T()
-        CallByName(frm, "NCDComponent1", CallType.Let, ncd)
-        frm.Show()
-        Application.DoEvents()
-        Return frm
-    End Function
-
     <Fact>
     Public Sub KfxStoredConfigurationReadsBack()
         OnBoard("enhanced", Sub(board, ncd)
@@ -43,18 +35,13 @@ Public Class KeyFobPanelTests
     Public Sub KfxCommandBuiltLandsInChannelBoxes()
         OnBoard("enhanced", Sub(board, ncd)
                  Dim frm = Open(Of frmKFXSetup)(ncd)
-                 Dim drive As New Timer With {.Interval = 100}
-                 AddHandler drive.Tick, Sub()
-                                            Dim cmd = Application.OpenForms.OfType(Of frmKFX_Commands).FirstOrDefault()
-                                            If cmd Is Nothing Then Return
-                                            drive.Stop()
-                                            cmd.TriggerEvent.SelectedItem = "Turn a Relay On"
-                                            cmd.SetRelay.Value = 5
-                                            cmd.SetBank.Value = 2
-                                            cmd.OK.PerformClick()
-                                        End Sub
-                 drive.Start()
-                 frm.Setup4.PerformClick()
+                 WithDialog(Of frmKFX_Commands)(Sub() frm.Setup4.PerformClick(),
+                                                Sub(cmd)
+                                                    cmd.TriggerEvent.SelectedItem = "Turn a Relay On"
+                                                    cmd.SetRelay.Value = 5
+                                                    cmd.SetBank.Value = 2
+                                                    cmd.OK.PerformClick()
+                                                End Sub)
                  Assert.Equal(3D, frm.TX2O.Value)
                  Assert.Equal({"254", "113", "2", "0"}, {frm.M2O1.Text, frm.M2O2.Text, frm.M2O3.Text, frm.M2O4.Text})
                  frm.Close()
