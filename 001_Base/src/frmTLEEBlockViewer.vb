@@ -14,8 +14,9 @@ Public Class frmTLEEBlockViewer
     ''' </summary>
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
         Dim F As Byte() = NCDLib.Fusion.LoadTLEEBlock(NCDComponent1, CInt(Block.Value))
+        Dim Boxes As TextBox() = Values()
         For i As Integer = 0 To 15
-            Values()(i).Text = F(i).ToString
+            Boxes(i).Text = F(i).ToString
         Next
     End Sub
 
@@ -24,12 +25,13 @@ Public Class frmTLEEBlockViewer
     ''' </summary>
     Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
         Dim F(15) As Integer
+        Dim Boxes As TextBox() = Values()
         For i As Integer = 0 To 15
-            F(i) = CInt(Val(Values()(i).Text))
+            F(i) = CInt(Val(Boxes(i).Text))
         Next
         NCDLib.Fusion.SaveTLEEBlock(NCDComponent1, CInt(Block.Value), F)
         For i As Integer = 0 To 15
-            Values()(i).Text = F(i).ToString
+            Boxes(i).Text = F(i).ToString
         Next
     End Sub
 End Class
