@@ -77,9 +77,7 @@ Public Class FusionEventTests
         Dim evaluator As frmSetupEvaluationParametersDigitalTLEE = Nothing
         Dim events As frmFusionCounterEvents = Nothing
         OnBoard("fusion", Sub(board, ncd)
-                 Dim frm As New frmTaralistIIB_Fusion
-                 frm.NCDComponent1 = ncd
-                 frm.Show()
+                 Dim frm = Open(Of frmTaralistIIB_Fusion)(ncd)
                  frm.EvaluatorNumber.Value = 3
                  WithDialog(Of frmSetupEvaluationParametersDigitalTLEE)(Sub() frm.btnEvaluator.PerformClick(), Sub(f) evaluator = f)
                  WithDialog(Of frmFusionCounters)(Sub() frm.btnCounters.PerformClick(),

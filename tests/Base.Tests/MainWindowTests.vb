@@ -76,10 +76,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ModeDialogSwitchesRunAndConfiguration()
         WithMain("fusion", Sub(main, board)
-                               Dim frm As New frmDeviceMode
-                               frm.NCDComponent1 = main.NcdComponent1
-                               frm.Show()
-                               Application.DoEvents()
+                               Dim frm = Open(Of frmDeviceMode)(main.NcdComponent1)
                                Assert.StartsWith("Run Mode", frm.lblMode.Text)
                                frm.btnConfiguration.PerformClick()
                                Assert.Equal(Board.Configuration, board.Mode)

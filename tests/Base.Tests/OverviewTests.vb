@@ -4,10 +4,7 @@ Public Class OverviewTests
     Public Sub OverviewShowsTheCountersAndKeepsThemCurrent()
         OnBoard("fusion", Sub(board, ncd)
                  frmBASE.FirmwareVersionSmall = 8
-                 Dim frm As New frmoverview
-                 frm.NCDComponent1 = ncd
-                 frm.Show()
-                 Application.DoEvents()
+                 Dim frm = Open(Of frmoverview)(ncd)
                  Assert.Equal(255, frm.TriggerEvent.Items.Count)
                  Assert.Equal("12", frm.Counter1Value.Text)
                  Assert.Equal("250", frm.Counter16Value.Text)
@@ -25,9 +22,7 @@ Public Class OverviewTests
     <Fact>
     Public Sub ViewerWritesABlockAndReadsItBack()
         OnBoard("fusion", Sub(board, ncd)
-                 Dim frm As New frmTLEEBlockViewer
-                 frm.NCDComponent1 = ncd
-                 frm.Show()
+                 Dim frm = Open(Of frmTLEEBlockViewer)(ncd)
                  frm.Block.Value = 2700
                  frm.Value3.Text = "30"
                  frm.Value15.Text = "150"
@@ -47,9 +42,7 @@ Public Class OverviewTests
     <Fact>
     Public Sub TunnelledCommandIsAnsweredByTheNeighbour()
         OnBoard("fusion", Sub(board, ncd)
-                 Dim frm As New frmTunnel
-                 frm.NCDComponent1 = ncd
-                 frm.Show()
+                 Dim frm = Open(Of frmTunnel)(ncd)
                  frm.Address.Text = "0 19 162 0 64 161 178 195"
                  frm.TXData.Text = "254 53 240 7"
                  frm.btnSend.PerformClick()
