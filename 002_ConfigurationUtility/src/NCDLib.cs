@@ -902,7 +902,7 @@ namespace ConfigurationUtility
                     else if (Operators.CompareString(text, "Distance in Meters", false) == 0)
                     {
                         int num19 = Dat;
-                        double num20 = 0.25 * num19 * 2.54 / 10.0;
+                        double num20 = 0.25 * num19 * 2.54 / 100.0;
                         string value8;
                         if (!LongDescription)
                         {

@@ -55,6 +55,7 @@ Public Class LibraryTests
         Assert.Equal("2.50 V", NCDLib.ReactorV2.Translate("8-Bit Analog Voltage", 128, False))
         Assert.Equal("1.00 Ft", NCDLib.ReactorV2.Translate("Distance in Feet", 48, False))
         Assert.Equal("30.48 Centimeters", NCDLib.ReactorV2.Translate("Distance in Centimeters", 48, True))
+        Assert.Equal("0.30 M", NCDLib.ReactorV2.Translate("Distance in Meters", 48, False))
         Assert.Equal(0, NCDLib.ReactorV2.Translate("Temperature in Celsius", 20, False))
         Assert.Equal(255, NCDLib.Safe.Limit_8BIT(300))
         Assert.Equal(0, NCDLib.Safe.Limit_12BIT(-5))
