@@ -126,15 +126,15 @@ Public Class ACCurrentCalibration
 
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MeterReading.ValueChanged
+    Private Sub MeterReading_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MeterReading.ValueChanged
         CalculateNewCalibrationValue()
     End Sub
 
-    Private Sub NumericUpDown2_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ErrantCalibrationValue.ValueChanged
+    Private Sub ErrantCalibrationValue_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ErrantCalibrationValue.ValueChanged
         CalculateNewCalibrationValue()
     End Sub
 
-    Private Sub NumericUpDown3_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SensorReading.ValueChanged
+    Private Sub SensorReading_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SensorReading.ValueChanged
         CalculateNewCalibrationValue()
     End Sub
 

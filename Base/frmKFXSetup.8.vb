@@ -236,7 +236,7 @@ Partial Public Class frmKFXSetup
     ''' <summary>
     ''' Same as Set3 but with 9, which also must lie within every TX control's range.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Set9.Click
+    Private Sub Set9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Set9.Click
         TX1C.Value = 9
         TX1O.Value = 9
         TX2C.Value = 9
@@ -278,7 +278,7 @@ Partial Public Class frmKFXSetup
     ''' Odd-numbered Setup buttons set the Closed commands and even-numbered ones the Open commands.
     ''' Setup1 and Setup2 belong to channel 1, up to Setup15 and Setup16 for channel 8.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Setup1.Click
+    Private Sub Setup1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Setup1.Click
         CreateData(TX1C, OutputChannel_1_Closed)
     End Sub
 

@@ -345,7 +345,7 @@ Public Class frmKFX_Commands
     End Sub
 
 #Region "SetRelay"
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetRelay.ValueChanged
+    Private Sub SetRelay_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetRelay.ValueChanged
         BuildCommand()
     End Sub
 #End Region
@@ -366,7 +366,7 @@ Public Class frmKFX_Commands
         BuildCommand()
     End Sub
 
-    Private Sub GroupSettings_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetGroup.ValueChanged
+    Private Sub SetGroup_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SetGroup.ValueChanged
         BuildCommand()
     End Sub
 
