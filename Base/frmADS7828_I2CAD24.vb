@@ -1,4 +1,4 @@
-Imports NCD.frmNCDLib
+Imports ConfigurationUtility.NCDLib
 
 ''' <summary>
 ''' Panel for up to three converter chips on one controller port. Each button sends one command byte

@@ -1,6 +1,5 @@
-Imports NCDCommunication
-Imports NCDComm
-Imports NCDConfigUtil
+Imports NCD
+Imports ConfigurationUtility
 
 Partial Public Class frmKFXSetup
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Imports NCDComponent.NCDComponent
+Imports NCD.NCDComponent
 Partial Public Class frmMirWSetup
     Inherits System.Windows.Forms.Form
 
