@@ -22,15 +22,10 @@ namespace ConfigurationUtility
         /// </summary>
         public static void WriteBytes(ref NCD.NCDComponent ncdObj, int sleep, params byte[] data)
         {
-            int c = 0;
+            for (int i = 0; i < data.Length; i++)
             {
-                int first = c;
-                int num = checked(data.Length - 1);
-                for (int i = first; i <= num; i = checked(i + 1))
-                {
-                    ncdObj.WriteByte(data[i]);
-                    Thread.Sleep(sleep);
-                }
+                ncdObj.WriteByte(data[i]);
+                Thread.Sleep(sleep);
             }
         }
 
@@ -41,16 +36,12 @@ namespace ConfigurationUtility
 
         public static string GetLastTransmitString()
         {
-            string result;
-            result = NCDLib.LastSendString;
-            return result;
+            return NCDLib.LastSendString;
         }
 
         public static string GetLastReceivingString()
         {
-            string result;
-            result = NCDLib.LastRecString;
-            return result;
+            return NCDLib.LastRecString;
         }
 
         /// <summary>
@@ -88,46 +79,40 @@ namespace ConfigurationUtility
                 // In framed mode the write pace is set to zero so the whole frame goes out at
                 // once.
                 ncdObj.SetTcpWritePace(0);
-                ArrayList arrayList = new ArrayList();
-                arrayList.Add(170);
+                ArrayList frame = new ArrayList();
+                frame.Add(170);
                 NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(170);
-                arrayList.Add(data.Length);
+                frame.Add(data.Length);
                 NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(data.Length);
-                arrayList.AddRange(data);
+                frame.AddRange(data);
                 // The sum starts from 170 plus the length, so the header bytes are part of the
                 // checksum, not only the payload.
-                int num = checked(170 + data.Length);
-                int first = 0;
-                int num2 = checked(data.Length - 1);
-                for (int num3 = first; num3 <= num2; num3 = checked(num3 + 1))
+                int checksum = checked(170 + data.Length);
+                for (int i = 0; i < data.Length; i++)
                 {
-                    num = checked(num + data[num3]);
-                    NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(data[num3]);
+                    checksum = checked(checksum + data[i]);
+                    NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(data[i]);
                 }
                 // Only the low byte of the running sum is kept. Overflow past 255 is expected
                 // here, not an error.
-                num %= 256;
-                arrayList.Add(num);
-                NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(num);
-                byte[] array = new byte[checked(arrayList.Count - 1 + 1)];
-                int start = 0;
-                int num5 = checked(arrayList.Count - 1);
-                for (int num4 = start; num4 <= num5; num4 = checked(num4 + 1))
+                checksum %= 256;
+                frame.Add(checksum);
+                NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(checksum);
+                byte[] packet = new byte[frame.Count];
+                for (int i = 0; i < frame.Count; i++)
                 {
-                    array[num4] = Conversions.ToByte(arrayList[num4]);
+                    packet[i] = Conversions.ToByte(frame[i]);
                 }
-                ncdObj.WriteBytes(array);
+                ncdObj.WriteBytes(packet);
                 ncdObj.Flush();
             }
             else
             {
                 ncdObj.WriteBytes(data);
                 ncdObj.Flush();
-                byte[] array = data;
-                for (int i = 0; i < array.Length; i = checked(i + 1))
+                foreach (byte dataByte in data)
                 {
-                    byte b = array[i];
-                    NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(b);
+                    NCDLib.LastSendString = NCDLib.LastSendString + NCDLib.GetShowString(dataByte);
                 }
             }
             return true;
@@ -146,81 +131,68 @@ namespace ConfigurationUtility
             // Gives the controller time to answer before the first read. Shortening this can make
             // the header read return -1 and the call fail.
             ncdObj.Sleep(200);
-            byte[] result;
-            ArrayList arrayList = new ArrayList();
+            ArrayList payload = new ArrayList();
             if (UsingAPI)
             {
-                int num = ncdObj.ReadByte();
-                if (num != 170)
+                int header = ncdObj.ReadByte();
+                if (header != 170)
                 {
                     ncdObj.Purge();
-                    result = null;
-                    return result;
+                    return null;
                 }
                 NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(170);
-                int num2 = ncdObj.ReadByte();
+                int length = ncdObj.ReadByte();
                 // The expected length is fixed by the caller. A reply of any other size is
                 // rejected even if its checksum would be valid.
-                if (num2 != bytesCount)
+                if (length != bytesCount)
                 {
                     ncdObj.Purge();
-                    result = null;
-                    return result;
+                    return null;
                 }
-                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num2);
-                int num3 = checked(170 + num2);
-                int first = 0;
-                int num4 = checked(bytesCount - 1);
-                for (int i = first; i <= num4; i = checked(i + 1))
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(length);
+                int checksum = checked(170 + length);
+                for (int i = 0; i < bytesCount; i++)
                 {
-                    int num5 = ncdObj.ReadByte();
-                    if (num5 == -1)
+                    int dataByte = ncdObj.ReadByte();
+                    if (dataByte == -1)
                     {
-                        result = null;
-                        return result;
+                        return null;
                     }
-                    arrayList.Add(num5);
-                    num3 = checked(num3 + num5);
-                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num5);
+                    payload.Add(dataByte);
+                    checksum = checked(checksum + dataByte);
+                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(dataByte);
                 }
-                int num6 = ncdObj.ReadByte();
+                int receivedChecksum = ncdObj.ReadByte();
                 // A timeout (-1) and a wrong checksum are treated alike: both purge and return
                 // null.
-                if (num6 == -1 | num6 != num3 % 256)
+                if (receivedChecksum == -1 | receivedChecksum != checksum % 256)
                 {
                     ncdObj.Purge();
-                    result = null;
-                    return result;
+                    return null;
                 }
-                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num6);
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(receivedChecksum);
             }
             else
             {
-                int first = 0;
-                int num7 = checked(bytesCount - 1);
-                for (int i = first; i <= num7; i = checked(i + 1))
+                for (int i = 0; i < bytesCount; i++)
                 {
-                    int num8 = ncdObj.ReadByte();
-                    if (num8 == -1)
+                    int dataByte = ncdObj.ReadByte();
+                    if (dataByte == -1)
                     {
-                        result = null;
-                        return result;
+                        return null;
                     }
-                    arrayList.Add(num8);
-                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num8);
+                    payload.Add(dataByte);
+                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(dataByte);
                 }
             }
             // The result always holds exactly bytesCount bytes taken from the list, in the order
             // they were received.
-            byte[] array = new byte[checked(bytesCount - 1 + 1)];
-            int start = 0;
-            int num9 = checked(bytesCount - 1);
-            for (int i = start; i <= num9; i = checked(i + 1))
+            byte[] reply = new byte[bytesCount];
+            for (int i = 0; i < bytesCount; i++)
             {
-                array[i] = Conversions.ToByte(arrayList[i]);
+                reply[i] = Conversions.ToByte(payload[i]);
             }
-            result = array;
-            return result;
+            return reply;
         }
 
         /// <summary>
@@ -230,71 +202,63 @@ namespace ConfigurationUtility
         public static byte[] ReadUnknownNumberOfBytesAPI(ref NCD.NCDComponent ncdObj, bool UsingAPI)
         {
             NCDLib.LastRecString = "";
-            int num = 0;
-            int num2 = 0;
-            ArrayList arrayList = new ArrayList();
+            int length = 0;
+            ArrayList payload = new ArrayList();
             if (UsingAPI)
             {
-                num2 = ncdObj.ReadByte();
-                if (num2 != 170)
+                int header = ncdObj.ReadByte();
+                if (header != 170)
                 {
                     ncdObj.Purge();
-                    byte[] result = null;
-                    return result;
+                    return null;
                 }
                 NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(170);
-                num2 = ncdObj.ReadByte();
-                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num2);
-                int num3 = checked(170 + num2);
+                length = ncdObj.ReadByte();
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(length);
+                int checksum = checked(170 + length);
                 // Placeholder at index 0, so list indices line up with the result array, where
                 // index 0 is overwritten with the length.
-                arrayList.Add(0);
-                int first = 1;
-                int num4 = num2;
-                for (int i = first; i <= num4; i = checked(i + 1))
+                payload.Add(0);
+                for (int i = 1; i <= length; i++)
                 {
-                    int b = ncdObj.ReadByte();
-                    arrayList.Add(b);
-                    num3 = checked(num3 + b);
-                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(b);
+                    int dataByte = ncdObj.ReadByte();
+                    payload.Add(dataByte);
+                    checksum = checked(checksum + dataByte);
+                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(dataByte);
                 }
-                int num5 = ncdObj.ReadByte();
-                if (num5 == -1 | num5 != num3 % 256)
+                int receivedChecksum = ncdObj.ReadByte();
+                if (receivedChecksum == -1 | receivedChecksum != checksum % 256)
                 {
                     ncdObj.Purge();
-                    byte[] result = null;
-                    return result;
+                    return null;
                 }
-                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num5);
+                NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(receivedChecksum);
             }
             else
             {
                 // Unframed mode reads at most 256 bytes and stops at the first -1.
-                int num6 = 0;
+                int count = 0;
                 do
                 {
-                    int num7 = ncdObj.ReadByte();
-                    if (num7 == -1)
+                    int dataByte = ncdObj.ReadByte();
+                    if (dataByte == -1)
                     {
-                        num = checked(num6 + 1);
                         break;
                     }
-                    arrayList.Add(num7);
-                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(num7);
-                    num6 = checked(num6 + 1);
+                    payload.Add(dataByte);
+                    NCDLib.LastRecString = NCDLib.LastRecString + NCDLib.GetShowString(dataByte);
+                    count = checked(count + 1);
                 }
-                while (num6 <= 255);
+                while (count <= 255);
             }
-            // The result size is always num2 + 1. num2 is only set in the framed branch.
-            byte[] array = new byte[checked(num2 + 1)];
-            array[0] = checked((byte)num2);
-            int start = 1;
-            int num8 = num2;
-            for (int i = start; i <= num8; i = checked(i + 1))
+            // The result size is always length + 1. length is only set in the framed branch.
+            byte[] reply = new byte[checked(length + 1)];
+            reply[0] = checked((byte)length);
+            for (int i = 1; i <= length; i++)
             {
-                array[i] = Conversions.ToByte(arrayList[i]);
+                reply[i] = Conversions.ToByte(payload[i]);
             }
-            return array;
+            return reply;
         }
 
         /// <summary>
@@ -303,15 +267,15 @@ namespace ConfigurationUtility
         /// </summary>
         public static int ReadByteAPI(ref NCD.NCDComponent ncdObj, bool UsingAPI)
         {
-            byte[] array = NCDLib.ReadBytesAPI(ref ncdObj, UsingAPI, 1);
+            byte[] reply = NCDLib.ReadBytesAPI(ref ncdObj, UsingAPI, 1);
             int result;
-            if (array == null)
+            if (reply == null)
             {
                 result = -1;
             }
             else
             {
-                result = (int)array[0];
+                result = reply[0];
             }
             return result;
         }
@@ -324,13 +288,13 @@ namespace ConfigurationUtility
         {
             // Splits Start into high and low bytes. For example, 0x1234 gives 18 and 52. Bits
             // above 16 are dropped by the masks.
-            int num = checked((int)System.Math.Round((Start & 65280) / 256.0));
-            int num2 = Start & 255;
+            int high = checked((int)System.Math.Round((Start & 65280) / 256.0));
+            int low = Start & 255;
             byte[] bytesOut = new byte[checked(Bytes.Length + 3 + 1)];
             bytesOut[0] = 254;
             bytesOut[1] = 56;
-            bytesOut[2] = checked((byte)num);
-            bytesOut[3] = checked((byte)num2);
+            bytesOut[2] = checked((byte)high);
+            bytesOut[3] = checked((byte)low);
             Array.Copy(Bytes, 0, bytesOut, 4, Bytes.Length);
             NCDLib.WriteBytesAPI(ref ncdObj, true, bytesOut);
             byte[] response = NCDLib.ReadBytesAPI(ref ncdObj, true, 1);
@@ -353,17 +317,16 @@ namespace ConfigurationUtility
         public static byte[] ReadExtendedEEPROMonCPU(ref NCD.NCDComponent ncdObj, int Start, int Length)
         {
             const int len = 5;
-            int num = checked((int)System.Math.Round((Start & 65280) / 256.0));
-            int num2 = Start & 255;
+            int high = checked((int)System.Math.Round((Start & 65280) / 256.0));
+            int low = Start & 255;
             byte[] bytesOut = new byte[len];
             bytesOut[0] = 254;
             bytesOut[1] = 55;
-            bytesOut[2] = checked((byte)num);
-            bytesOut[3] = checked((byte)num2);
+            bytesOut[2] = checked((byte)high);
+            bytesOut[3] = checked((byte)low);
             bytesOut[4] = checked((byte)Length);
             NCDLib.WriteBytesAPI(ref ncdObj, true, bytesOut);
-            byte[] result = NCDLib.ReadBytesAPI(ref ncdObj, true, Length);
-            return result;
+            return NCDLib.ReadBytesAPI(ref ncdObj, true, Length);
         }
 
         public object Junk()
@@ -381,41 +344,37 @@ namespace ConfigurationUtility
                 /// </summary>
                 public static void Send(ref NCD.NCDComponent _ncd, Array Address, Array TXData)
                 {
-                    ArrayList arrayList = new ArrayList();
+                    ArrayList frame = new ArrayList();
                     // The 14 counts type 1 + frame id 1 + address 8 + 255/254 2 + two zeros 2. It
                     // is correct only when Address holds 8 bytes.
                     int length = checked(TXData.Length + 14);
-                    byte b = checked((byte)(length >> 8));
-                    byte b2 = checked((byte)(length & 255));
-                    arrayList.Add(126);
-                    arrayList.Add(b);
-                    arrayList.Add(b2);
-                    arrayList.Add(16);
-                    arrayList.Add(0);
-                    arrayList.AddRange(Address);
-                    arrayList.Add(255);
-                    arrayList.Add(254);
-                    arrayList.Add(0);
-                    arrayList.Add(0);
-                    arrayList.AddRange(TXData);
+                    byte high = checked((byte)(length >> 8));
+                    byte low = checked((byte)(length & 255));
+                    frame.Add(126);
+                    frame.Add(high);
+                    frame.Add(low);
+                    frame.Add(16);
+                    frame.Add(0);
+                    frame.AddRange(Address);
+                    frame.Add(255);
+                    frame.Add(254);
+                    frame.Add(0);
+                    frame.Add(0);
+                    frame.AddRange(TXData);
                     // The checksum covers everything after the length bytes, starting at index 3.
                     // It is 255 minus the low byte of that sum. For a sum of 300, 300 % 256 = 44,
                     // giving 211.
-                    int num = 0;
-                    int first = 3;
-                    int num2 = checked(arrayList.Count - 1);
-                    for (int i = first; i <= num2; i = checked(i + 1))
+                    int checksum = 0;
+                    for (int i = 3; i < frame.Count; i++)
                     {
-                        num = Conversions.ToInteger(Operators.AddObject(num, arrayList[i]));
+                        checksum = Conversions.ToInteger(Operators.AddObject(checksum, frame[i]));
                     }
-                    num = checked(255 - num % 256);
-                    arrayList.Add(num);
-                    byte[] data = new byte[checked(arrayList.Count - 1 + 1)];
-                    int start = 0;
-                    int num4 = checked(arrayList.Count - 1);
-                    for (int i = start; i <= num4; i = checked(i + 1))
+                    checksum = checked(255 - checksum % 256);
+                    frame.Add(checksum);
+                    byte[] data = new byte[frame.Count];
+                    for (int i = 0; i < frame.Count; i++)
                     {
-                        data[i] = Conversions.ToByte(arrayList[i]);
+                        data[i] = Conversions.ToByte(frame[i]);
                     }
                     // Sent with no pause between bytes.
                     NCDLib.WriteBytes(ref _ncd, 0, data);
@@ -429,69 +388,68 @@ namespace ConfigurationUtility
                 {
                     ZigBeeData zigBeeData = new ZigBeeData();
                     zigBeeData.Valid = false;
-                    int num = _ncd.ReadByte();
-                    if (num != 126)
+                    int startByte = _ncd.ReadByte();
+                    if (startByte != 126)
                     {
                         return zigBeeData;
                     }
-                    int num2 = _ncd.ReadByte();
-                    int num3 = _ncd.ReadByte();
-                    if (num2 == -1 | num3 == -1)
+                    int lengthHigh = _ncd.ReadByte();
+                    int lengthLow = _ncd.ReadByte();
+                    if (lengthHigh == -1 | lengthLow == -1)
                     {
                         return zigBeeData;
                     }
                     // The two length bytes are big-endian. For example, 0 and 20 give 20.
-                    int num4 = checked(num2 * 256 + num3);
-                    int num5 = _ncd.ReadByte();
-                    if (num5 != 144)
+                    int length = checked(lengthHigh * 256 + lengthLow);
+                    int frameType = _ncd.ReadByte();
+                    if (frameType != 144)
                     {
                         return zigBeeData;
                     }
-                    ArrayList arrayList = new ArrayList();
-                    int num6 = 1;
+                    ArrayList address = new ArrayList();
+                    int addressCount = 1;
                     do
                     {
-                        int num7 = _ncd.ReadByte();
-                        if (num7 != -1)
+                        int addressByte = _ncd.ReadByte();
+                        if (addressByte != -1)
                         {
-                            arrayList.Add(num7);
+                            address.Add(addressByte);
                         }
                         else
                         {
                             return zigBeeData;
                         }
-                        num6 = checked(num6 + 1);
+                        addressCount = checked(addressCount + 1);
                     }
-                    while (num6 <= 8);
+                    while (addressCount <= 8);
                     // Two bytes after the 8-byte address are read and discarded.
-                    int num8 = _ncd.ReadByte();
-                    if (num8 == -1)
+                    int skipped = _ncd.ReadByte();
+                    if (skipped == -1)
                     {
                         return zigBeeData;
                     }
-                    num8 = _ncd.ReadByte();
-                    if (num8 == -1)
+                    skipped = _ncd.ReadByte();
+                    if (skipped == -1)
                     {
                         return zigBeeData;
                     }
                     // One more header byte is consumed. It is not stored.
-                    int num9 = _ncd.ReadByte();
-                    if (num9 == -1)
+                    int headerByte = _ncd.ReadByte();
+                    if (headerByte == -1)
                     {
                         return zigBeeData;
                     }
-                    ArrayList arrayList2 = new ArrayList();
-                    int first = 1;
+                    ArrayList payload = new ArrayList();
                     // The data length is the frame length minus 12, which is type 1 + address 8 +
                     // the two discarded bytes 2 + the one header byte 1. A frame length of 20
                     // leaves 8 data bytes.
-                    int num11 = checked(num4 - 12);
-                    for (int i = first; i <= num11; i = checked(i + 1))
+                    int dataLength = checked(length - 12);
+                    for (int i = 1; i <= dataLength; i++)
                     {
-                        int num10 = _ncd.ReadByte();
-                        if (num10 != -1)
+                        int dataByte = _ncd.ReadByte();
+                        if (dataByte != -1)
                         {
-                            arrayList2.Add(num10);
+                            payload.Add(dataByte);
                         }
                         else
                         {
@@ -500,28 +458,26 @@ namespace ConfigurationUtility
                     }
                     // Consumes the trailing checksum byte so the next frame starts aligned. Only a
                     // -1 here marks the frame invalid.
-                    int num12 = _ncd.ReadByte();
-                    if (num12 == -1)
+                    int checksum = _ncd.ReadByte();
+                    if (checksum == -1)
                     {
                         return zigBeeData;
                     }
-                    byte[] array = new byte[8];
-                    int num13 = 0;
+                    byte[] addr = new byte[8];
+                    int addrIndex = 0;
                     do
                     {
-                        array[num13] = Conversions.ToByte(arrayList[num13]);
-                        num13 = checked(num13 + 1);
+                        addr[addrIndex] = Conversions.ToByte(address[addrIndex]);
+                        addrIndex = checked(addrIndex + 1);
                     }
-                    while (num13 <= 7);
-                    byte[] array2 = new byte[checked(arrayList2.Count - 1 + 1)];
-                    int start = 0;
-                    int num15 = checked(arrayList2.Count - 1);
-                    for (int i = start; i <= num15; i = checked(i + 1))
+                    while (addrIndex <= 7);
+                    byte[] data = new byte[payload.Count];
+                    for (int i = 0; i < payload.Count; i++)
                     {
-                        array2[i] = Conversions.ToByte(arrayList2[i]);
+                        data[i] = Conversions.ToByte(payload[i]);
                     }
-                    zigBeeData.Addr = array;
-                    zigBeeData.Data = array2;
+                    zigBeeData.Addr = addr;
+                    zigBeeData.Data = data;
                     zigBeeData.Valid = true;
                     return zigBeeData;
                 }
@@ -547,12 +503,11 @@ namespace ConfigurationUtility
                 checked
                 {
                     object result = false;
-                    int num = RequiredFirmwareVersionLarge * 256 + RequiredFirmwareVersionSmall;
-                    int num2 = CurrentFirmwareVersionLarge * 256 + CurrentFirmwareVersionSmall;
-                    if (num2 >= num)
+                    int required = RequiredFirmwareVersionLarge * 256 + RequiredFirmwareVersionSmall;
+                    int current = CurrentFirmwareVersionLarge * 256 + CurrentFirmwareVersionSmall;
+                    if (current >= required)
                     {
-                        result = true;
-                        return result;
+                        return true;
                     }
                     if (DialogBox)
                     {
@@ -665,32 +620,31 @@ namespace ConfigurationUtility
             /// </summary>
             public static void SaveTLEEBlock(ref NCD.NCDComponent _ncd, int _BlockID, Array F)
             {
-                int num = 0;
-                int num2 = 0;
+                int clampIndex = 0;
                 do
                 {
-                    if (Operators.ConditionalCompareObjectLess(NewLateBinding.LateIndexGet(F, new object[] { num2 }, null), 0, false))
+                    if (Operators.ConditionalCompareObjectLess(NewLateBinding.LateIndexGet(F, new object[] { clampIndex }, null), 0, false))
                     {
-                        NewLateBinding.LateIndexSet(F, new object[] { num2, 0 }, null);
+                        NewLateBinding.LateIndexSet(F, new object[] { clampIndex, 0 }, null);
                     }
-                    if (Operators.ConditionalCompareObjectGreater(NewLateBinding.LateIndexGet(F, new object[] { num2 }, null), 255, false))
+                    if (Operators.ConditionalCompareObjectGreater(NewLateBinding.LateIndexGet(F, new object[] { clampIndex }, null), 255, false))
                     {
-                        NewLateBinding.LateIndexSet(F, new object[] { num2, 255 }, null);
+                        NewLateBinding.LateIndexSet(F, new object[] { clampIndex, 255 }, null);
                     }
-                    num2 = checked(num2 + 1);
+                    clampIndex = checked(clampIndex + 1);
                 }
-                while (num2 <= 15);
-                num = 0;
-                int num3 = 0;
+                while (clampIndex <= 15);
+                int checksum = 0;
+                int sumIndex = 0;
                 do
                 {
-                    num = Conversions.ToInteger(Operators.AddObject(num, NewLateBinding.LateIndexGet(F, new object[] { num3 }, null)));
-                    num3 = checked(num3 + 1);
+                    checksum = Conversions.ToInteger(Operators.AddObject(checksum, NewLateBinding.LateIndexGet(F, new object[] { sumIndex }, null)));
+                    sumIndex = checked(sumIndex + 1);
                 }
-                while (num3 <= 15);
+                while (sumIndex <= 15);
                 // The block checksum is the low byte of the sum of the 16 clamped values. It is
                 // separate from the frame checksum added by WriteBytesAPI.
-                num &= 255;
+                checksum &= 255;
                 byte[] bytesOut = new byte[]
                 {
                     0,
@@ -713,7 +667,7 @@ namespace ConfigurationUtility
                     Conversions.ToByte(NewLateBinding.LateIndexGet(F, new object[] { 13 }, null)),
                     Conversions.ToByte(NewLateBinding.LateIndexGet(F, new object[] { 14 }, null)),
                     Conversions.ToByte(NewLateBinding.LateIndexGet(F, new object[] { 15 }, null)),
-                    checked((byte)num)
+                    checked((byte)checksum)
                 };
                 NCDLib.WriteBytesAPI(ref _ncd, true, bytesOut);
             }
@@ -725,7 +679,7 @@ namespace ConfigurationUtility
             /// </summary>
             public static object LoadTLEEBlock(ref NCD.NCDComponent _ncd, int _BlockID)
             {
-                int num = 0;
+                int checksum = 0;
                 NCDLib.WriteBytesAPI(ref _ncd, true, new byte[]
                 {
                     0,
@@ -733,38 +687,38 @@ namespace ConfigurationUtility
                     NCDLib.Math.GetLSB(checked((ushort)_BlockID)),
                     NCDLib.Math.GetMSB(checked((ushort)_BlockID))
                 });
-                Array array = NCDLib.ReadBytesAPI(ref _ncd, true, 17);
-                if (array != null)
+                Array block = NCDLib.ReadBytesAPI(ref _ncd, true, 17);
+                if (block != null)
                 {
-                    int num2 = 0;
+                    int sumIndex = 0;
                     do
                     {
-                        num = Conversions.ToInteger(Operators.AddObject(num, NewLateBinding.LateIndexGet(array, new object[] { num2 }, null)));
-                        num2 = checked(num2 + 1);
+                        checksum = Conversions.ToInteger(Operators.AddObject(checksum, NewLateBinding.LateIndexGet(block, new object[] { sumIndex }, null)));
+                        sumIndex = checked(sumIndex + 1);
                     }
-                    while (num2 <= 15);
+                    while (sumIndex <= 15);
                     // The checksum matches the one written by SaveTLEEBlock: the sum of bytes
                     // 0..15 & 255, compared with byte 16.
-                    num &= 255;
-                    if (Operators.ConditionalCompareObjectEqual(num, NewLateBinding.LateIndexGet(array, new object[] { 16 }, null), false))
+                    checksum &= 255;
+                    if (Operators.ConditionalCompareObjectEqual(checksum, NewLateBinding.LateIndexGet(block, new object[] { 16 }, null), false))
                     {
-                        return array;
+                        return block;
                     }
                 }
-                if (array == null)
+                if (block == null)
                 {
-                    array = new byte[17];
+                    block = new byte[17];
                 }
-                int num3 = 0;
+                int fillIndex = 0;
                 do
                 {
                     // Only indices 0..15 are set to 255. Index 16 keeps the received checksum, or
                     // 0 when the read failed.
-                    NewLateBinding.LateIndexSet(array, new object[] { num3, 255 }, null);
-                    num3 = checked(num3 + 1);
+                    NewLateBinding.LateIndexSet(block, new object[] { fillIndex, 255 }, null);
+                    fillIndex = checked(fillIndex + 1);
                 }
-                while (num3 <= 15);
-                return array;
+                while (fillIndex <= 15);
+                return block;
             }
         }
 
@@ -782,156 +736,126 @@ namespace ConfigurationUtility
                 object result;
                 try
                 {
-                    string text = Method;
-                    if (Operators.CompareString(text, "8-Bit Analog Voltage", false) == 0)
+                    if (Operators.CompareString(Method, "8-Bit Analog Voltage", false) == 0)
                     {
-                        int num = 5;
-                        int num2 = Dat;
+                        int referenceVolts = 5;
                         // Scales 5 V over 256 steps. For example, Dat 128 gives 2.50 V. The 10-,
                         // 12- and 16-bit branches divide by 1024, 4096 and 65536 instead.
-                        double num3 = num / 256.0 * num2;
-                        string value;
+                        double volts = referenceVolts / 256.0 * Dat;
                         if (!LongDescription)
                         {
-                            value = string.Format("{0:f2} V", num3);
+                            result = string.Format("{0:f2} V", volts);
                         }
                         else
                         {
-                            value = string.Format("{0:f2} Volts.  No Not Exceed +5VDC On ANY Analog Input.", num3);
+                            result = string.Format("{0:f2} Volts.  No Not Exceed +5VDC On ANY Analog Input.", volts);
                         }
-                        result = value;
                     }
-                    else if (Operators.CompareString(text, "10-Bit Analog Voltage", false) == 0)
+                    else if (Operators.CompareString(Method, "10-Bit Analog Voltage", false) == 0)
                     {
-                        int num4 = 5;
-                        int num5 = Dat;
-                        double num6 = num4 / 1024.0 * num5;
-                        string value2;
+                        int referenceVolts = 5;
+                        double volts = referenceVolts / 1024.0 * Dat;
                         if (!LongDescription)
                         {
-                            value2 = string.Format("{0:f2} V", num6);
+                            result = string.Format("{0:f2} V", volts);
                         }
                         else
                         {
-                            value2 = string.Format("{0:f2} Volts.  No Not Exceed +5VDC On ANY Analog Input.", num6);
+                            result = string.Format("{0:f2} Volts.  No Not Exceed +5VDC On ANY Analog Input.", volts);
                         }
-                        result = value2;
                     }
-                    else if (Operators.CompareString(text, "12-Bit Analog Voltage", false) == 0)
+                    else if (Operators.CompareString(Method, "12-Bit Analog Voltage", false) == 0)
                     {
-                        int num7 = 5;
-                        int num8 = Dat;
-                        double num9 = num7 / 4096.0 * num8;
-                        string value3;
+                        int referenceVolts = 5;
+                        double volts = referenceVolts / 4096.0 * Dat;
                         if (!LongDescription)
                         {
-                            value3 = string.Format("{0:f2} V", num9);
+                            result = string.Format("{0:f2} V", volts);
                         }
                         else
                         {
-                            value3 = string.Format("{0:f2} Volts.  No Not Exceed +5VDC On ANY Analog Input.", num9);
+                            result = string.Format("{0:f2} Volts.  No Not Exceed +5VDC On ANY Analog Input.", volts);
                         }
-                        result = value3;
                     }
-                    else if (Operators.CompareString(text, "16-Bit Analog Voltage", false) == 0)
+                    else if (Operators.CompareString(Method, "16-Bit Analog Voltage", false) == 0)
                     {
-                        int num10 = 5;
-                        int num11 = Dat;
-                        double num12 = num10 / 65536.0 * num11;
-                        string value4;
+                        int referenceVolts = 5;
+                        double volts = referenceVolts / 65536.0 * Dat;
                         if (!LongDescription)
                         {
-                            value4 = string.Format("{0:f2} V", num12);
+                            result = string.Format("{0:f2} V", volts);
                         }
                         else
                         {
-                            value4 = string.Format("{0:f2} Volts.  No Not Exceed +5VDC On ANY Analog Input.", num12);
+                            result = string.Format("{0:f2} Volts.  No Not Exceed +5VDC On ANY Analog Input.", volts);
                         }
-                        result = value4;
                     }
-                    else if (Operators.CompareString(text, "Distance in Inches", false) == 0)
+                    else if (Operators.CompareString(Method, "Distance in Inches", false) == 0)
                     {
-                        int num13 = Dat;
                         // Each count is a quarter inch. Dat 48 gives 12.00 In.
-                        double num14 = 0.25 * num13;
-                        string value5;
+                        double inches = 0.25 * Dat;
                         if (!LongDescription)
                         {
-                            value5 = string.Format("{0:f2} In", num14);
+                            result = string.Format("{0:f2} In", inches);
                         }
                         else
                         {
-                            value5 = string.Format("{0:f2} Inches", num14);
+                            result = string.Format("{0:f2} Inches", inches);
                         }
-                        result = value5;
                     }
-                    else if (Operators.CompareString(text, "Distance in Feet", false) == 0)
+                    else if (Operators.CompareString(Method, "Distance in Feet", false) == 0)
                     {
-                        int num15 = Dat;
-
                         // Converts quarter inches to feet. Dat 48 gives 1.00 Ft.
-                        double num16 = 0.25 * num15 / 12.0;
-                        string value6;
+                        double feet = 0.25 * Dat / 12.0;
                         if (!LongDescription)
                         {
-                            value6 = string.Format("{0:f2} Ft", num16);
+                            result = string.Format("{0:f2} Ft", feet);
                         }
                         else
                         {
-                            value6 = string.Format("{0:f2} Feet", num16);
+                            result = string.Format("{0:f2} Feet", feet);
                         }
-                        result = value6;
                     }
-                    else if (Operators.CompareString(text, "Distance in Centimeters", false) == 0)
+                    else if (Operators.CompareString(Method, "Distance in Centimeters", false) == 0)
                     {
-                        int num17 = Dat;
-
                         // Dat 48 gives 12 in × 2.54 = 30.48 cm.
-                        double num18 = 0.25 * num17 * 2.54;
-                        string value7;
+                        double centimeters = 0.25 * Dat * 2.54;
                         if (!LongDescription)
                         {
-                            value7 = string.Format("{0:f2} cm", num18);
+                            result = string.Format("{0:f2} cm", centimeters);
                         }
                         else
                         {
-                            value7 = string.Format("{0:f2} Centimeters", num18);
+                            result = string.Format("{0:f2} Centimeters", centimeters);
                         }
-                        result = value7;
                     }
-                    else if (Operators.CompareString(text, "Distance in Meters", false) == 0)
+                    else if (Operators.CompareString(Method, "Distance in Meters", false) == 0)
                     {
-                        int num19 = Dat;
-                        double num20 = 0.25 * num19 * 2.54 / 100.0;
-                        string value8;
+                        double meters = 0.25 * Dat * 2.54 / 100.0;
                         if (!LongDescription)
                         {
-                            value8 = string.Format("{0:f2} M", num20);
+                            result = string.Format("{0:f2} M", meters);
                         }
                         else
                         {
-                            value8 = string.Format("{0:f2} Meters", num20);
+                            result = string.Format("{0:f2} Meters", meters);
                         }
-                        result = value8;
                     }
-                    else if (Operators.CompareString(text, "Current in Amps/ma ACS712ELCTR-05B 185mv per Amp", false) == 0)
+                    else if (Operators.CompareString(Method, "Current in Amps/ma ACS712ELCTR-05B 185mv per Amp", false) == 0)
                     {
-                        double num21 = 0.185;
+                        double voltsPerAmp = 0.185;
                         // 0.01953125 is 5 / 256 volts per count, and dividing by 0.185 V per amp
                         // gives amps. Dat 37 gives 0.7227 V / 0.185 ≈ 3.91 A.
-                        double num22 = 0.01953125;
-                        int num23 = Dat;
-                        double num24 = num23 * num22 / num21;
-                        string value9;
+                        double voltsPerCount = 0.01953125;
+                        double amps = Dat * voltsPerCount / voltsPerAmp;
                         if (!LongDescription)
                         {
-                            value9 = string.Format("{0:f2} A", num24);
+                            result = string.Format("{0:f2} A", amps);
                         }
                         else
                         {
-                            value9 = string.Format("{0:f2} Amps.  Amperage Values are Approximate.", num24);
+                            result = string.Format("{0:f2} Amps.  Amperage Values are Approximate.", amps);
                         }
-                        result = value9;
                     }
                     else
                     {
