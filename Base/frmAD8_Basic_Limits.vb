@@ -33,28 +33,28 @@ Public Class frmAD8_Basic_Limits
         If BIT8.Checked Then
             Do
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H96})
-                AD1.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD1.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 1:", "", False)
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H97})
-                AD2.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD2.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 2:", "", False)
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H98})
-                AD3.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD3.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 3:", "", False)
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H99})
-                AD4.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD4.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 4:", "", False)
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9A})
-                AD5.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD5.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 5:", "", False)
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9B})
-                AD6.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD6.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 6:", "", False)
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9C})
-                AD7.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD7.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 7:", "", False)
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9D})
-                AD8.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD8.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 8:", "", False)
                 RefreshText()
             Loop Until chkLoop.Checked = False
@@ -133,6 +133,7 @@ Public Class frmAD8_Basic_Limits
     Private Sub btnRead8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead8.Click
         Dim TB() As Byte
         Dim TW() As Byte
+        DisableInterface()
         ' Bar maximums are set to match the resolution before reading, because a ProgressBar
         ' throws when Value exceeds Maximum, and 10-bit readings go up to 1023.
         If BIT8.Checked Then
@@ -588,7 +589,23 @@ Public Class frmAD8_Basic_Limits
         ' the read.
         If Me.Visible = False Then Timer1.Enabled = False
         Dim Bytes() As Byte
-        ' Polling always uses the 8-bit all-channel request, whatever resolution is selected.
+        ' Polling uses the all-channel request that matches the selected resolution.
+        If BIT10.Checked Then
+            NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &HA7})
+            Bytes = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 16)
+            If Bytes Is Nothing = False Then
+                AD1.Value = CInt(ConvertWord(Bytes(0), Bytes(1)))
+                AD2.Value = CInt(ConvertWord(Bytes(2), Bytes(3)))
+                AD3.Value = CInt(ConvertWord(Bytes(4), Bytes(5)))
+                AD4.Value = CInt(ConvertWord(Bytes(6), Bytes(7)))
+                AD5.Value = CInt(ConvertWord(Bytes(8), Bytes(9)))
+                AD6.Value = CInt(ConvertWord(Bytes(10), Bytes(11)))
+                AD7.Value = CInt(ConvertWord(Bytes(12), Bytes(13)))
+                AD8.Value = CInt(ConvertWord(Bytes(14), Bytes(15)))
+            End If
+            RefreshText()
+            Exit Sub
+        End If
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &HA6})
         Bytes = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 8)
         If Bytes Is Nothing = False Then
