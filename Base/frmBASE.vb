@@ -475,8 +475,8 @@ skip:
 
     ''' <summary>
     ''' Works only over a serial port; the network path returns at once. The read timeout drops to 1
-    ''' during probing so each failed rate fails fast. The saved Timeout is put back by
-    ''' TestBaudRate's 85/86 branch. The current rate is tried first, then 21 fixed rates in this
+    ''' during probing so each failed rate fails fast. The saved Timeout is put back when
+    ''' TestBaudRate accepts a rate. The current rate is tried first, then 21 fixed rates in this
     ''' order. Progress gets the index 0 to 20.
     ''' </summary>
     Sub TestBaudAndAdjust()
@@ -619,6 +619,7 @@ exit_sub:
                 ReadJunk = NcdComponent1.ReadByte
                 If ReadJunk = 0 Or ReadJunk = 1 Then
                     If frmProgress.Visible Then frmProgress.Visible = False
+                    NcdComponent1.ReadTimeOut = Timeout
                     Flag = True
                     GoTo exit_func
                 End If
@@ -636,6 +637,7 @@ exit_sub:
                 ReadJunk = NcdComponent1.ReadByte
                 If ReadJunk <> -1 Then
                     If frmProgress.Visible Then frmProgress.Visible = False
+                    NcdComponent1.ReadTimeOut = Timeout
                     Flag = True
                     Exit For
                 End If
