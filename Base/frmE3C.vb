@@ -73,18 +73,18 @@ Public Class frmE3C
 
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
         CMD_Description.Text = Description
-        If OneWay = False Then
-            If UsingAPI = True Then
-                CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString & " Data Shown in API Format"
-            Else
-                CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString
-            End If
+        If UsingAPI = True Then
+            CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString & " Data Shown in API Format"
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString
         End If
 
-        ' Set for one-way commands too.
-        CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString
+        ' One-way commands have no reply to show.
+        If OneWay = False Then
+            CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString
+        Else
+            CMD_Receive.Text = "No Bytes Received from This Command"
+        End If
         CMD_Method.Text = Component
     End Sub
 
