@@ -20,18 +20,18 @@ Public Class frmI2CDeviceTester
     End Sub
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
         CMD_Description.Text = Description
-        ' For a one-way command the transmit box shows a fixed message instead of bytes. The
-        ' receive box is always filled from the last receive.
-        If OneWay = False Then
-            If UsingAPI = True Then
-                CMD_Transmit.Text = NCDLib.GetLastTransmitString() & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
-            Else
-                CMD_Transmit.Text = NCDLib.GetLastTransmitString()
-            End If
+        ' For a one-way command the receive box shows a fixed message instead of bytes. The
+        ' transmit box is always filled from the last transmit.
+        If UsingAPI = True Then
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString() & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString()
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString()
+        If OneWay = False Then
+            CMD_Receive.Text = NCDLib.GetLastReceivingString()
+        Else
+            CMD_Receive.Text = "No Bytes Received from This Command"
+        End If
         CMD_Method.Text = Component
     End Sub
 
@@ -66,7 +66,7 @@ Public Class frmI2CDeviceTester
         Dim BYTEPOT As Integer
         Dim NUMBYTES As Integer = DAT.Length
         Dim I As Integer
-        Dim I2CBUS(NUMBYTES + 3) As Byte
+        Dim I2CBUS(NUMBYTES + 2) As Byte
         I2CBUS(0) = 188
         I2CBUS(1) = COMMAND
         I2CBUS(2) = NUMBYTES
