@@ -18,6 +18,8 @@ Partial Public Class frmKFXSetup
 
         If ValidateMemoryCheck() = False Then
             MsgBox("Incorrect Data Entry")
+            Timer1.Enabled = True
+            StoreProgress.Visible = False
             Exit Sub
         Else
             ValidateMemoryCheckClear()
@@ -107,14 +109,14 @@ Partial Public Class frmKFXSetup
         ADValues.Value = BytesIn(12)
         ' Byte 13 is a bitmask with bit 0 for Ref1 up to bit 7 for Ref8; for example, 5 sets Ref1
         ' and Ref3.
-        If (BytesIn(13) And 1) = 1 Then Ref1.Checked = True
-        If (BytesIn(13) And 2) = 2 Then Ref2.Checked = True
-        If (BytesIn(13) And 4) = 4 Then Ref3.Checked = True
-        If (BytesIn(13) And 8) = 8 Then Ref4.Checked = True
-        If (BytesIn(13) And 16) = 16 Then Ref5.Checked = True
-        If (BytesIn(13) And 32) = 32 Then Ref6.Checked = True
-        If (BytesIn(13) And 64) = 64 Then Ref7.Checked = True
-        If (BytesIn(13) And 128) = 128 Then Ref8.Checked = True
+        Ref1.Checked = ((BytesIn(13) And 1) = 1)
+        Ref2.Checked = ((BytesIn(13) And 2) = 2)
+        Ref3.Checked = ((BytesIn(13) And 4) = 4)
+        Ref4.Checked = ((BytesIn(13) And 8) = 8)
+        Ref5.Checked = ((BytesIn(13) And 16) = 16)
+        Ref6.Checked = ((BytesIn(13) And 32) = 32)
+        Ref7.Checked = ((BytesIn(13) And 64) = 64)
+        Ref8.Checked = ((BytesIn(13) And 128) = 128)
 
     End Sub
 

@@ -27,6 +27,9 @@ Public Class KeyFobPanelTests
                  Assert.True(frm.RA.Checked)
                  Assert.Equal({4, 9}, {frm.KeyFobButtons.SelectedIndex, CInt(frm.LED8.Value)})
                  Assert.True(frm.Ref8.Checked And frm.Ref1.Checked And Not frm.Ref2.Checked)
+                 frm.Ref2.Checked = True
+                 frm.btnReadMemory.PerformClick()
+                 Assert.False(frm.Ref2.Checked)
                  frm.Close()
              End Sub)
     End Sub
