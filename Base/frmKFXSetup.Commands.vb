@@ -271,6 +271,7 @@ Partial Public Class frmKFXSetup
                 textArr(i).Text = frm.Data(i + 2).ToString
             Next
         End If
+        frm.Dispose()
         ' Runs whether the dialog returned OK or not.
         Refresh()
     End Sub
