@@ -176,7 +176,7 @@ Partial Class frmKFX_Commands
         '
         Me.SetHours.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SetHours.Location = New System.Drawing.Point(6, 19)
-        Me.SetHours.Maximum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.SetHours.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         Me.SetHours.Name = "SetHours"
         Me.SetHours.Size = New System.Drawing.Size(71, 29)
         Me.SetHours.TabIndex = 3

@@ -209,8 +209,7 @@ Public Class frmKFX_Commands
                 Byte3.Text = 50.ToString
                 ' Timer 0..15 maps to 50..65 here. The pulse branch maps it to 70..85.
                 Byte4.Text = (50 + SetTimer.Value).ToString
-                ' SetHours has a designer Maximum of 0, so this byte is always 0. Minutes and
-                ' seconds can each reach 255.
+                ' Hours, minutes and seconds can each reach 255.
                 Byte5.Text = SetHours.Value.ToString
                 Byte6.Text = SetMinutes.Value.ToString
                 Byte7.Text = SetSeconds.Value.ToString
