@@ -53,6 +53,7 @@ Public Class frmKFX_Commands
                 ' run sees an in-range value, so the recursion stops after one level.
                 If .SetRelay.Value > 7 Then .SetRelay.Value = 7
                 .SetRelay.Maximum = 7
+                .SetRelay.Minimum = 0
                 Byte2.Text = 254.ToString
                 ' Relay 0..7 maps to command 108..115; for example, relay 3 gives 111. The Off
                 ' branch uses 100..107 instead.
@@ -74,6 +75,7 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 7 Then .SetRelay.Value = 7
                 .SetRelay.Maximum = 7
+                .SetRelay.Minimum = 0
                 Byte2.Text = 254.ToString
                 Byte3.Text = (100 + SetRelay.Value).ToString
                 Byte4.Text = .SetBank.Value.ToString
@@ -93,6 +95,7 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 255 Then .SetRelay.Value = 255
                 .SetRelay.Maximum = 255
+                .SetRelay.Minimum = 0
                 Byte2.Text = 254.ToString
                 Byte3.Text = 47.ToString
                 Byte4.Text = .SetRelay.Value.ToString
@@ -160,6 +163,7 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 7 Then .SetRelay.Value = 7
                 .SetRelay.Maximum = 7
+                .SetRelay.Minimum = 0
                 ' Caps SetGroup so that the first relay plus the extra relays never passes relay
                 ' 7.
                 LimitGroupValue()
@@ -183,6 +187,7 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 7 Then .SetRelay.Value = 7
                 .SetRelay.Maximum = 7
+                .SetRelay.Minimum = 0
                 LimitGroupValue()
                 Byte2.Text = 254.ToString
                 Byte3.Text = (100 + SetRelay.Value).ToString
@@ -204,6 +209,7 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 255 Then .SetRelay.Value = 255
                 .SetRelay.Maximum = 255
+                .SetRelay.Minimum = 0
                 LimitGroupValue()
                 Byte2.Text = 254.ToString
                 Byte3.Text = 50.ToString
@@ -230,6 +236,7 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 255 Then .SetRelay.Value = 255
                 .SetRelay.Maximum = 255
+                .SetRelay.Minimum = 0
                 LimitGroupValue()
                 Byte2.Text = 254.ToString
                 Byte3.Text = 50.ToString

@@ -40,7 +40,13 @@ Public Class KeyFobPanelTests
                  Dim frm = Open(Of frmKFXSetup)(ncd)
                  WithDialog(Of frmKFX_Commands)(Sub() frm.Setup4.PerformClick(),
                                                 Sub(cmd)
+                                                    cmd.TriggerEvent.SelectedItem = "Activate a Relay for a Period of Time"
+                                                    cmd.SetHours.Value = 2
+                                                    Assert.Equal("2", cmd.Byte5.Text)
+                                                    cmd.TriggerEvent.SelectedItem = "Relay Flasher On"
                                                     cmd.TriggerEvent.SelectedItem = "Turn a Relay On"
+                                                    cmd.SetRelay.Value = 0
+                                                    Assert.Equal("108", cmd.Byte3.Text)
                                                     cmd.SetRelay.Value = 5
                                                     cmd.SetBank.Value = 2
                                                     cmd.OK.PerformClick()
