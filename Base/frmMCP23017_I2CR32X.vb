@@ -25,7 +25,7 @@ Public Class frmMCP23017_I2CR32X
         ' 32 gives 64. RXBytes 1 asks for one byte back.
         Dim Response As Byte() = I2C_TXRX(Port.Value, &H1, Address.Value * 2, &H12) 'READ GPIOA
 
-        If Response IsNot Nothing Then
+        If Response IsNot Nothing AndAlso Not (Response(0) = 4 AndAlso Response(1) = &HBC AndAlso Response(4) = &H43) Then
 
             ' The register value is taken from index 1 of the returned packet.
             UpdateGroup1(Response(1))
@@ -41,7 +41,7 @@ Public Class frmMCP23017_I2CR32X
 
         Dim Response As Byte() = I2C_TXRX(Port.Value, &H1, Address.Value * 2, &H13) 'READ GPIOB
 
-        If Response IsNot Nothing Then
+        If Response IsNot Nothing AndAlso Not (Response(0) = 4 AndAlso Response(1) = &HBC AndAlso Response(4) = &H43) Then
 
             UpdateGroup2(Response(1))
             'I2C PACKET RETURNED, PROCESS DATA
@@ -56,7 +56,7 @@ Public Class frmMCP23017_I2CR32X
         ' expander.
         Dim Response As Byte() = I2C_TXRX(Port.Value, &H1, (Address.Value * 2) + 2, &H12) 'READ GPIOA
 
-        If Response IsNot Nothing Then
+        If Response IsNot Nothing AndAlso Not (Response(0) = 4 AndAlso Response(1) = &HBC AndAlso Response(4) = &H43) Then
 
             UpdateGroup3(Response(1))
             'I2C PACKET RETURNED, PROCESS DATA
@@ -69,7 +69,7 @@ Public Class frmMCP23017_I2CR32X
 
         Dim Response As Byte() = I2C_TXRX(Port.Value, &H1, (Address.Value * 2) + 2, &H13) 'READ GPIOB
 
-        If Response IsNot Nothing Then
+        If Response IsNot Nothing AndAlso Not (Response(0) = 4 AndAlso Response(1) = &HBC AndAlso Response(4) = &H43) Then
 
             UpdateGroup4(Response(1))
             'I2C PACKET RETURNED, PROCESS DATA

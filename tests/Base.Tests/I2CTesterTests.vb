@@ -58,6 +58,11 @@ Public Class I2CTesterTests
                        Assert.Equal(New Byte() {0, 0}, chip2.Registers.Take(2))
                        Click(r32.CheckBox3)
                        Assert.Equal(4, chip1.Registers(&H12))
+                       ' No expander answers at 40, so the read leaves the boxes as they are.
+                       r32.Address.Value = 40
+                       r32.btnRead1.PerformClick()
+                       Assert.Equal({True, False}, {r32.CheckBox3.Checked, r32.CheckBox4.Checked})
+                       r32.Address.Value = 32
                        Dim r5 = r32.GroupBox5.Controls.OfType(Of Label)().Single(Function(l) l.Text = "R5")
                        Click(r32.GroupBox5.Controls.OfType(Of CheckBox)().Single(Function(b) System.Math.Abs(b.Left - r5.Left) < 10))
                        Assert.Equal(&H10, chip1.Registers(&H13))
