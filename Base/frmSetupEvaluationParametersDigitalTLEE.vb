@@ -151,10 +151,10 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
                     MasterEventListSize = MasterEventList_4_0_5.EventListSize_All
                 End If
 
-                ' Only the OFF event bytes (8-15) are range-checked here. Even bytes 0-6 go to the
-                ' match-value boxes.
-                For LoopCount As Int32 = 8 To 15
-                    If Arry(LoopCount) > MasterEventListSize Then Arry(LoopCount) = 0
+                ' The GEB bytes (1, 3, 5, 7) and the OFF event bytes (8-15) are range-checked here.
+                ' Even bytes 0-6 go to the match-value boxes.
+                For LoopCount As Int32 = 1 To 15
+                    If (LoopCount >= 8 OrElse LoopCount Mod 2 = 1) AndAlso Arry(LoopCount) > MasterEventListSize Then Arry(LoopCount) = 0
                 Next
 
                 MatchValue1.Value = Arry(0)
