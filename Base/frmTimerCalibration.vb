@@ -41,6 +41,8 @@ Public Class frmTimerCalibration
             CurrentTimerCalSelect = lowbyte + (highbyte * 256)
             If (CurrentTimerCalSelect < TimeCalSlider.Minimum) Then
                 TimeCalSlider.Value = TimeCalSlider.Minimum
+            ElseIf (CurrentTimerCalSelect > TimeCalSlider.Maximum) Then
+                TimeCalSlider.Value = TimeCalSlider.Maximum
             Else
                 ' Setting Value raises ValueChanged, which refreshes TextBox3 and the group title.
                 TimeCalSlider.Value = CurrentTimerCalSelect
@@ -66,6 +68,8 @@ Public Class frmTimerCalibration
             CurrentTimerCalSelect = lowbyte + (highbyte * 256)
             If (CurrentTimerCalSelect < TimeCalSlider.Minimum) Then
                 TimeCalSlider.Value = TimeCalSlider.Minimum
+            ElseIf (CurrentTimerCalSelect > TimeCalSlider.Maximum) Then
+                TimeCalSlider.Value = TimeCalSlider.Maximum
             Else
                 TimeCalSlider.Value = CurrentTimerCalSelect
             End If

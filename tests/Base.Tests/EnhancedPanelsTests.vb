@@ -168,6 +168,10 @@ Public Class EnhancedPanelsTests
                       Dim seconds = CDbl(frm.TextBox1.Text.Substring(10))
                       Assert.InRange(seconds, 0.6, 1.4)
                   Next
+                  ' A blank EEPROM reads 65535, above the slider's range.
+                  board.TimerCalibration = 65535
+                  frm.ReadCal.PerformClick()
+                  Assert.Equal(frm.TimeCalSlider.Maximum, frm.TimeCalSlider.Value)
                   frm.Close()
                   Assert.False(board.TimerTest)
               End Sub)
