@@ -85,16 +85,15 @@ Partial Public Class frmMirWSetup
             LED7.Value = ControllerResp(10)
             LED8.Value = ControllerResp(11)
             ADValues.Value = ControllerResp(12)
-            ' Bit 0 maps to Ref1 through bit 7 to Ref8. A stored 5 (1 + 4) checks Ref1 and Ref3. A
-            ' cleared bit does not uncheck a box, so earlier ticks stay.
-            If (ControllerResp(13) And 1) = 1 Then Ref1.Checked = True
-            If (ControllerResp(13) And 2) = 2 Then Ref2.Checked = True
-            If (ControllerResp(13) And 4) = 4 Then Ref3.Checked = True
-            If (ControllerResp(13) And 8) = 8 Then Ref4.Checked = True
-            If (ControllerResp(13) And 16) = 16 Then Ref5.Checked = True
-            If (ControllerResp(13) And 32) = 32 Then Ref6.Checked = True
-            If (ControllerResp(13) And 64) = 64 Then Ref7.Checked = True
-            If (ControllerResp(13) And 128) = 128 Then Ref8.Checked = True
+            ' Bit 0 maps to Ref1 through bit 7 to Ref8. A stored 5 (1 + 4) checks Ref1 and Ref3.
+            Ref1.Checked = ((ControllerResp(13) And 1) = 1)
+            Ref2.Checked = ((ControllerResp(13) And 2) = 2)
+            Ref3.Checked = ((ControllerResp(13) And 4) = 4)
+            Ref4.Checked = ((ControllerResp(13) And 8) = 8)
+            Ref5.Checked = ((ControllerResp(13) And 16) = 16)
+            Ref6.Checked = ((ControllerResp(13) And 32) = 32)
+            Ref7.Checked = ((ControllerResp(13) And 64) = 64)
+            Ref8.Checked = ((ControllerResp(13) And 128) = 128)
         End If
     End Sub
 

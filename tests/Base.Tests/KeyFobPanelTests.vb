@@ -97,6 +97,9 @@ Public Class KeyFobPanelTests
                  Assert.Equal({4D, 184D, 4D, 9D}, {frm.BankMonitor.Value, frm.TimeSlotInterval.Value, frm.TX5C.Value, frm.LED1.Value})
                  Assert.Equal("12", frm.M5C4.Text)
                  Assert.True(frm.Ref2.Checked)
+                 frm.Ref4.Checked = True
+                 frm.btnReadMemory.PerformClick()
+                 Assert.False(frm.Ref4.Checked)
                  frm.Close()
              End Sub)
     End Sub
