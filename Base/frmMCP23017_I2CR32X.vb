@@ -25,7 +25,7 @@ Public Class frmMCP23017_I2CR32X
         ' 32 gives 64. RXBytes 1 asks for one byte back.
         Dim Response As Byte() = I2C_TXRX(Port.Value, &H1, Address.Value * 2, &H12) 'READ GPIOA
 
-        If Response IsNot Nothing AndAlso Not (Response(0) = 4 AndAlso Response(1) = &HBC AndAlso Response(4) = &H43) Then
+        If Response IsNot Nothing Then
 
             ' The register value is taken from index 1 of the returned packet.
             UpdateGroup1(Response(1))
@@ -41,7 +41,7 @@ Public Class frmMCP23017_I2CR32X
 
         Dim Response As Byte() = I2C_TXRX(Port.Value, &H1, Address.Value * 2, &H13) 'READ GPIOB
 
-        If Response IsNot Nothing AndAlso Not (Response(0) = 4 AndAlso Response(1) = &HBC AndAlso Response(4) = &H43) Then
+        If Response IsNot Nothing Then
 
             UpdateGroup2(Response(1))
             'I2C PACKET RETURNED, PROCESS DATA
@@ -56,7 +56,7 @@ Public Class frmMCP23017_I2CR32X
         ' expander.
         Dim Response As Byte() = I2C_TXRX(Port.Value, &H1, (Address.Value * 2) + 2, &H12) 'READ GPIOA
 
-        If Response IsNot Nothing AndAlso Not (Response(0) = 4 AndAlso Response(1) = &HBC AndAlso Response(4) = &H43) Then
+        If Response IsNot Nothing Then
 
             UpdateGroup3(Response(1))
             'I2C PACKET RETURNED, PROCESS DATA
@@ -69,7 +69,7 @@ Public Class frmMCP23017_I2CR32X
 
         Dim Response As Byte() = I2C_TXRX(Port.Value, &H1, (Address.Value * 2) + 2, &H13) 'READ GPIOB
 
-        If Response IsNot Nothing AndAlso Not (Response(0) = 4 AndAlso Response(1) = &HBC AndAlso Response(4) = &H43) Then
+        If Response IsNot Nothing Then
 
             UpdateGroup4(Response(1))
             'I2C PACKET RETURNED, PROCESS DATA
@@ -150,8 +150,8 @@ Public Class frmMCP23017_I2CR32X
 
     ''' <summary>
     ''' Sends one framed I2C request and returns the reply packet, or Nothing when no reply arrives.
-    ''' TXDAT holds the register number followed by any data bytes. Error packets are returned too,
-    ''' not Nothing, and only the _ERROR label marks them.
+    ''' TXDAT holds the register number followed by any data bytes. An I2C error packet shows in the
+    ''' _ERROR label and returns Nothing too, so no caller takes it for register data.
     ''' </summary>
     Public Function I2C_TXRX(ByVal I2C_Port As Integer, ByVal RXBytes As Integer, ByVal Address As Integer, ByVal ParamArray TXDAT() As Byte) As Byte()
 
@@ -235,6 +235,7 @@ Public Class frmMCP23017_I2CR32X
                     If Response(2) = &H5C AndAlso Response(3) = &HA3 Then
                         _ERROR.Text = "ERROR: Count Not Set the Address of the Device."
                     End If
+                    Return Nothing
                 End If
             End If
 
