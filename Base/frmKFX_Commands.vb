@@ -14,6 +14,8 @@ Public Class frmKFX_Commands
     ''' bytes stay.
     ''' </summary>
     Public Sub BuildCommand()
+        ' Only the flasher actions below raise the first relay to 1; every other action starts at 0.
+        SetRelay.Minimum = 0
         ' Byte2 to Byte9 are zeroed so stale values are not returned. Byte1 becomes 0 through
         ' RefreshBytes.
         If TriggerEvent.SelectedItem = "Do Nothing" Then
@@ -53,7 +55,6 @@ Public Class frmKFX_Commands
                 ' run sees an in-range value, so the recursion stops after one level.
                 If .SetRelay.Value > 7 Then .SetRelay.Value = 7
                 .SetRelay.Maximum = 7
-                .SetRelay.Minimum = 0
                 Byte2.Text = 254.ToString
                 ' Relay 0..7 maps to command 108..115; for example, relay 3 gives 111. The Off
                 ' branch uses 100..107 instead.
@@ -75,7 +76,6 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 7 Then .SetRelay.Value = 7
                 .SetRelay.Maximum = 7
-                .SetRelay.Minimum = 0
                 Byte2.Text = 254.ToString
                 Byte3.Text = (100 + SetRelay.Value).ToString
                 Byte4.Text = .SetBank.Value.ToString
@@ -95,7 +95,6 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 255 Then .SetRelay.Value = 255
                 .SetRelay.Maximum = 255
-                .SetRelay.Minimum = 0
                 Byte2.Text = 254.ToString
                 Byte3.Text = 47.ToString
                 Byte4.Text = .SetRelay.Value.ToString
@@ -163,7 +162,6 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 7 Then .SetRelay.Value = 7
                 .SetRelay.Maximum = 7
-                .SetRelay.Minimum = 0
                 ' Caps SetGroup so that the first relay plus the extra relays never passes relay
                 ' 7.
                 LimitGroupValue()
@@ -187,7 +185,6 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 7 Then .SetRelay.Value = 7
                 .SetRelay.Maximum = 7
-                .SetRelay.Minimum = 0
                 LimitGroupValue()
                 Byte2.Text = 254.ToString
                 Byte3.Text = (100 + SetRelay.Value).ToString
@@ -209,7 +206,6 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 255 Then .SetRelay.Value = 255
                 .SetRelay.Maximum = 255
-                .SetRelay.Minimum = 0
                 LimitGroupValue()
                 Byte2.Text = 254.ToString
                 Byte3.Text = 50.ToString
@@ -236,7 +232,6 @@ Public Class frmKFX_Commands
             With Me
                 If .SetRelay.Value > 255 Then .SetRelay.Value = 255
                 .SetRelay.Maximum = 255
-                .SetRelay.Minimum = 0
                 LimitGroupValue()
                 Byte2.Text = 254.ToString
                 Byte3.Text = 50.ToString
