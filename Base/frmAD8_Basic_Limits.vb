@@ -178,16 +178,7 @@ Public Class frmAD8_Basic_Limits
                 ' first. For example, 3 and 255 give 3*256+255 = 1023.
                 TW = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 16)
                 CMD_Data("Read 10-Bit 8-Channels at a Time:", "", False)
-                If TW Is Nothing = False Then
-                    AD1.Value = CInt(ConvertWord(TW(0), TW(1)))
-                    AD2.Value = CInt(ConvertWord(TW(2), TW(3)))
-                    AD3.Value = CInt(ConvertWord(TW(4), TW(5)))
-                    AD4.Value = CInt(ConvertWord(TW(6), TW(7)))
-                    AD5.Value = CInt(ConvertWord(TW(8), TW(9)))
-                    AD6.Value = CInt(ConvertWord(TW(10), TW(11)))
-                    AD7.Value = CInt(ConvertWord(TW(12), TW(13)))
-                    AD8.Value = CInt(ConvertWord(TW(14), TW(15)))
-                End If
+                If TW Is Nothing = False Then ShowWords(TW)
                 RefreshText()
             Loop Until chkLoop.Checked = False
         End If
@@ -424,6 +415,18 @@ Public Class frmAD8_Basic_Limits
         ConvertWord = (MSB * 256) + LSB
     End Function
 
+    ' Shows a 16-byte all-channel 10-bit reply, two bytes per channel in channel order.
+    Sub ShowWords(ByVal Reply() As Byte)
+        AD1.Value = CInt(ConvertWord(Reply(0), Reply(1)))
+        AD2.Value = CInt(ConvertWord(Reply(2), Reply(3)))
+        AD3.Value = CInt(ConvertWord(Reply(4), Reply(5)))
+        AD4.Value = CInt(ConvertWord(Reply(6), Reply(7)))
+        AD5.Value = CInt(ConvertWord(Reply(8), Reply(9)))
+        AD6.Value = CInt(ConvertWord(Reply(10), Reply(11)))
+        AD7.Value = CInt(ConvertWord(Reply(12), Reply(13)))
+        AD8.Value = CInt(ConvertWord(Reply(14), Reply(15)))
+    End Sub
+
 #Region "  Form Load and Initialization Controls"
     ''' <summary>
     ''' Order matters here. BuildArrays must run before ReadMemory, which writes through the lists.
@@ -593,16 +596,7 @@ Public Class frmAD8_Basic_Limits
         If BIT10.Checked Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &HA7})
             Bytes = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 16)
-            If Bytes Is Nothing = False Then
-                AD1.Value = CInt(ConvertWord(Bytes(0), Bytes(1)))
-                AD2.Value = CInt(ConvertWord(Bytes(2), Bytes(3)))
-                AD3.Value = CInt(ConvertWord(Bytes(4), Bytes(5)))
-                AD4.Value = CInt(ConvertWord(Bytes(6), Bytes(7)))
-                AD5.Value = CInt(ConvertWord(Bytes(8), Bytes(9)))
-                AD6.Value = CInt(ConvertWord(Bytes(10), Bytes(11)))
-                AD7.Value = CInt(ConvertWord(Bytes(12), Bytes(13)))
-                AD8.Value = CInt(ConvertWord(Bytes(14), Bytes(15)))
-            End If
+            If Bytes Is Nothing = False Then ShowWords(Bytes)
             RefreshText()
             Exit Sub
         End If
