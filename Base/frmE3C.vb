@@ -60,6 +60,7 @@ Public Class frmE3C
     Private Sub DiscoverE3C_Click(sender As System.Object, e As System.EventArgs) Handles DiscoverE3C.Click
         Dim frmNac As New frmE3CDiscovery
         frmNac.NCDComponent1 = NCDComponent1
+        frmNac.UsingAPI = UsingAPI
         frmNac.ShowDialog(Me)
 
     End Sub

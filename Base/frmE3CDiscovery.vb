@@ -88,7 +88,7 @@ Public Class frmE3CDiscovery
         CancelDiscovery.Enabled = True
         ' Discards bytes already received so they are not taken as the start of a packet.
         NCDComponent1.Purge()
-        NCDComponent1.WriteBytes({&HFE, &HF7, 2})
+        NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &HF7, 2})
 
         Temp = 0
         SumBytes = 0

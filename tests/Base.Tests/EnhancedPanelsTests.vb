@@ -44,31 +44,36 @@ Public Class EnhancedPanelsTests
     Public Sub DiscoveryListsTheNetworkAndTestsARange()
         Panel(Sub(board, ncd)
                   Dim e3c = Open(Of frmE3C)(ncd)
-                  Dim frm As New frmE3CDiscovery : frm.NCDComponent1 = ncd : frm.Show(e3c) : Application.DoEvents()
-                  Dim cancel As New Timer With {.Interval = 1500}
-                  AddHandler cancel.Tick, Sub()
-                                              cancel.Stop()
-                                              frm.CancelDiscovery.PerformClick()
-                                          End Sub
-                  cancel.Start()
-                  frm.Discover2.PerformClick()
-                  Assert.Equal({"003   Pump House", "007   Bench Controller", "012   Gate Opener"},
-                               frm.Devices.Items.Cast(Of String).Select(Function(i) i.TrimEnd()).ToArray())
-                  Assert.True(frm.Discover.Enabled)
-                  frm.Devices.SelectedIndex = 2
-                  Assert.Equal(12, e3c.E3C.Value)
-                  Assert.Equal("12", e3c.TextBox3.Text)
+                  e3c.chkE3CHint.Checked = True
+                  NCDLib.SetStringFormat(0)
+                  WithDialog(Of frmE3CDiscovery)(Sub() e3c.DiscoverE3C.PerformClick(),
+                      Sub(frm)
+                          Dim cancel As New Timer With {.Interval = 1500}
+                          AddHandler cancel.Tick, Sub()
+                                                      cancel.Stop()
+                                                      frm.CancelDiscovery.PerformClick()
+                                                  End Sub
+                          cancel.Start()
+                          frm.Discover2.PerformClick()
+                          ' The panel runs in API mode, so its discovery sends the request framed.
+                          Assert.Equal("170 3 254 247 2 164 ", NCDLib.GetLastTransmitString())
+                          Assert.Equal({"003   Pump House", "007   Bench Controller", "012   Gate Opener"},
+                                       frm.Devices.Items.Cast(Of String).Select(Function(i) i.TrimEnd()).ToArray())
+                          Assert.True(frm.Discover.Enabled)
+                          frm.Devices.SelectedIndex = 2
+                          Assert.Equal(12, e3c.E3C.Value)
+                          Assert.Equal("12", e3c.TextBox3.Text)
 
-                  frm.StartE3CDevice.Value = 2
-                  frm.StopE3CDevice.Value = 8
-                  frm.TestRange.PerformClick()
-                  Pump(Function() frm.txtFail.Text.Contains("2 Failed"), 10000)
-                  frm.TestRange.PerformClick()
-                  Dim failed = frm.txtFail.Lines.Where(Function(l) l <> "").ToArray()
-                  Assert.Equal({"4 Failed", "5 Failed", "6 Failed", "8 Failed", "2 Failed"}, failed)
-                  frm.ClearList.PerformClick()
-                  Assert.Equal("", frm.txtFail.Text)
-                  frm.Close()
+                          frm.StartE3CDevice.Value = 2
+                          frm.StopE3CDevice.Value = 8
+                          frm.TestRange.PerformClick()
+                          Pump(Function() frm.txtFail.Text.Contains("2 Failed"), 10000)
+                          frm.TestRange.PerformClick()
+                          Dim failed = frm.txtFail.Lines.Where(Function(l) l <> "").ToArray()
+                          Assert.Equal({"4 Failed", "5 Failed", "6 Failed", "8 Failed", "2 Failed"}, failed)
+                          frm.ClearList.PerformClick()
+                          Assert.Equal("", frm.txtFail.Text)
+                      End Sub)
                   e3c.Close()
               End Sub)
     End Sub
