@@ -18,6 +18,9 @@ Public Class frmFusionCounterEvents
     Public DataSource As Integer
     Private EventArray As New ArrayList
     Public LastPageSelected As Integer = 1
+    ' Whether both records of the page shown were read. A page that was not read is not stored,
+    ' so the values the controls still hold from another page are never written over it.
+    Private PageRead As Boolean
 
 
     Private Sub frmFusionTimersConfiguration_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -138,6 +141,7 @@ Public Class frmFusionCounterEvents
 
         WriteBytesAPI(ALDAVOComponent1, True, 0, 3, ConfigurationUtility.NCDLib.Math.GetLSB(address), ConfigurationUtility.NCDLib.Math.GetMSB(address))
         Temp = ReadBytesAPI(ALDAVOComponent1, True, 17)
+        PageRead = Temp IsNot Nothing
 
         ' If the read returns Nothing, the controls keep what they showed before.
         If Temp IsNot Nothing Then
@@ -184,6 +188,7 @@ Public Class frmFusionCounterEvents
 
         WriteBytesAPI(ALDAVOComponent1, True, 0, 3, ConfigurationUtility.NCDLib.Math.GetLSB(address), ConfigurationUtility.NCDLib.Math.GetMSB(address))
         Temp = ReadBytesAPI(ALDAVOComponent1, True, 17)
+        PageRead = PageRead And Temp IsNot Nothing
 
         If Temp IsNot Nothing Then
 
@@ -221,6 +226,7 @@ Public Class frmFusionCounterEvents
         Dim WriteData(16) As Integer
         Dim Checksum As Integer
 
+        If Not PageRead Then Exit Sub
         ' Decimal values are narrowed to Integer implicitly.
         WriteData(0) = CounterA.Value
         WriteData(1) = CounterB.Value

@@ -19,6 +19,13 @@ Public Class FusionEventTests
                  Assert.Equal(New Byte() {200, 0, 0, 7}, board.TleeBlocks(2703).Take(4).ToArray())
                  Assert.Equal(254, board.TleeBlocks(2719)(14))
                  Assert.Equal(0, frm.CounterA.Value)
+                 ' Page 3's read fails, so the controls keep page 2's 42, which must not reach page 3.
+                 frm.CounterA.Value = 42
+                 board.Tlee = False
+                 frm.Page3.Checked = True
+                 board.Tlee = True
+                 frm.Page1.Checked = True
+                 Assert.Equal(0, board.TleeBlocks(2767)(0))
                  frm.Close()
 
                  frm = New frmFusionCounterEvents
