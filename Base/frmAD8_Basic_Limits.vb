@@ -470,9 +470,9 @@ Public Class frmAD8_Basic_Limits
     Sub WriteMemory()
         Dim Array(12) As Byte, I, Temp As Integer
         For I = 0 To 7
-            ' A channel with no limit type selected (-1) makes CByte throw an OverflowException,
-            ' so every combo needs a selection before storing.
-            Array(I) = CByte(LimitType(I).SelectedIndex)
+            ' A channel with no limit type selected (-1), as ReadMemory leaves one whose stored
+            ' type is 2 or more, is stored as 0, a single limit.
+            If LimitType(I).SelectedIndex >= 0 Then Array(I) = CByte(LimitType(I).SelectedIndex)
         Next
         Temp = &HC0
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H36, CByte(Temp), Array(0), Array(1), Array(2), Array(3), Array(4), Array(5), Array(6), Array(7)})

@@ -135,6 +135,8 @@ Public Class EnhancedPanelsTests
     <Fact>
     Public Sub AD8LimitsAreStoredAndReadBackAndInputsShowLive()
         Panel(Sub(board, ncd)
+                  ' Channel 8's limit type is erased, so its combo is left without a selection.
+                  board.Eeprom(199) = 255
                   Dim frm = Open(Of frmAD8_Basic_Limits)(ncd)
                   Assert.Equal({0, 1}, {frm.LimitType1.SelectedIndex, frm.LimitType2.SelectedIndex})
                   Assert.Equal({50D, 200D}, {frm.LL1.Value, frm.UL1.Value})
@@ -150,7 +152,7 @@ Public Class EnhancedPanelsTests
                   Dim again = Open(Of frmAD8_Basic_Limits)(ncd)
                   Assert.Equal(1, again.LimitType1.SelectedIndex)
                   Assert.Equal({199D, 7D}, {again.LL1.Value, again.UL3.Value})
-                  Assert.Equal({1, 199, 7}, {CInt(board.Eeprom(192)), board.Eeprom(200), board.Eeprom(210)})
+                  Assert.Equal({1, 199, 7, 0}, {CInt(board.Eeprom(192)), board.Eeprom(200), board.Eeprom(210), board.Eeprom(199)})
                   again.Close()
               End Sub, "mirw")
     End Sub
