@@ -86,8 +86,8 @@ Public Class frmE3CDiscovery
         Discover.Enabled = False
         Discover2.Enabled = False
         CancelDiscovery.Enabled = True
-        ' Discards bytes already received so they are not taken as the start of a packet.
-        NCDComponent1.Purge()
+        ' WriteBytesAPI discards bytes already received, so they are not taken as the start of a
+        ' packet.
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &HF7, 2})
 
         Temp = 0
